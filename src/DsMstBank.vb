@@ -1,0 +1,2 @@
+Partial Class DsMstBank
+End Class
