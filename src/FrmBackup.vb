@@ -8,7 +8,7 @@ Public Class FrmBackup
             ' An empty setting leaves both fields blank, so no default file name is built below.
             If My.Settings.ConnectionString.Length > 0 Then
                 Dim strDecryptConnectionString As String
-                strDecryptConnectionString = ClsCommonKeyCryptosystem.DecryptString(My.Settings.ConnectionString, "YOUR_ENCRYPTION_KEY")
+                strDecryptConnectionString = ClsCommonKeyCryptosystem.DecryptString(My.Settings.ConnectionString, ENCRYPTION_PASS)
                 ' Takes the server name from the first ';' segment and the DB name from the
                 ' second, each as the text after its last '='. For example, "Data
                 ' Source=SRV01;Initial Catalog=SalesDB" gives SRV01 and SalesDB. A string with
@@ -20,8 +20,8 @@ Public Class FrmBackup
         Else
             If My.Settings.ConnectionString.Length > 0 Then
                 Dim strDecryptConnectionString As String
-                strDecryptConnectionString = ClsCommonKeyCryptosystem.DecryptString(My.Settings.ConnectionString, "YOUR_ENCRYPTION_KEY")
-                strDecryptConnectionString = ClsCommonKeyCryptosystem.DecryptString(My.Settings.ConnectionString, "YOUR_ENCRYPTION_KEY")
+                strDecryptConnectionString = ClsCommonKeyCryptosystem.DecryptString(My.Settings.ConnectionString, ENCRYPTION_PASS)
+                strDecryptConnectionString = ClsCommonKeyCryptosystem.DecryptString(My.Settings.ConnectionString, ENCRYPTION_PASS)
                 Dim strBuf() As String = strDecryptConnectionString.Split(";"c)
                 txtServerName.Text = strBuf(0).Substring(strBuf(0).LastIndexOf("=") + 1)
                 txtDBName.Text = strBuf(1).Substring(strBuf(1).LastIndexOf("=") + 1)

@@ -536,7 +536,7 @@ Public Class FrmDataBaseMng
         ' IDENTITY(1,1) numbers codes from 1 upward, so inserts leave BankCD out unless
         ' IDENTITY_INSERT is turned on.
         sScript = sScript & " 	[BankCD] [int] IDENTITY(1,1) NOT NULL," & vbCrLf
-        sScript = sScript & " 	[BankName] [nvarchar](64) NOT NULL CONSTRAINT [DF_Mst_Bank_BankName]  DEFAULT (''))," & vbCrLf
+        sScript = sScript & " 	[BankName] [nvarchar](64) NOT NULL CONSTRAINT [DF_Mst_Bank_BankName]  DEFAULT ('')," & vbCrLf
         ' Constraint names must be unique across the whole database, so each DEFAULT carries a
         ' name built from its table and column.
         sScript = sScript & " 	[BranchName] [nvarchar](64) NOT NULL CONSTRAINT [DF_Mst_Bank_BranchName]  DEFAULT ('')," & vbCrLf
@@ -1671,7 +1671,7 @@ Public Class FrmDataBaseMng
         End If
 
         ' ConnectionStringを暗号化する
-        Dim cry_conStr As String = ClsCommonKeyCryptosystem.EncryptString(sConnectionString, "YOUR_ENCRYPTION_KEY")
+        Dim cry_conStr As String = ClsCommonKeyCryptosystem.EncryptString(sConnectionString, ENCRYPTION_PASS)
 
         ' Only the encrypted form of the connection string is put into the settings.
         My.Settings.ConnectionString = cry_conStr

@@ -211,7 +211,7 @@ Public Class FrmEnvironment
             ' filled with the default server and database instead.
             If My.Settings.ConnectionString.Length > 0 Then
                 '接続文字列を取得
-                Dim dncstr As String = ClsCommonKeyCryptosystem.DecryptString(My.Settings.ConnectionString, "YOUR_ENCRYPTION_KEY")
+                Dim dncstr As String = ClsCommonKeyCryptosystem.DecryptString(My.Settings.ConnectionString, ENCRYPTION_PASS)
 
                 'サーバー名
                 Dim split As String() = dncstr.Split(CChar(";"))
@@ -246,8 +246,8 @@ Public Class FrmEnvironment
 
             If My.Settings.ConnectionString.Length > 0 Then
                 '接続文字列を取得
-                Dim dncstr As String = ClsCommonKeyCryptosystem.DecryptString(My.Settings.ConnectionString, "YOUR_ENCRYPTION_KEY")
-                dncstr = ClsCommonKeyCryptosystem.DecryptString(My.Settings.ConnectionString, "YOUR_ENCRYPTION_KEY")
+                Dim dncstr As String = ClsCommonKeyCryptosystem.DecryptString(My.Settings.ConnectionString, ENCRYPTION_PASS)
+                dncstr = ClsCommonKeyCryptosystem.DecryptString(My.Settings.ConnectionString, ENCRYPTION_PASS)
 
                 'サーバー名
                 Dim split As String() = dncstr.Split(CChar(";"))
@@ -817,7 +817,7 @@ Public Class FrmEnvironment
         End If
 
         '取得した接続文字列を保存
-        enbstr = ClsCommonKeyCryptosystem.EncryptString(connectionString, "YOUR_ENCRYPTION_KEY")
+        enbstr = ClsCommonKeyCryptosystem.EncryptString(connectionString, ENCRYPTION_PASS)
         My.Settings.ConnectionString = enbstr
         ' Only the encrypted string is written by this Save call. The plain string is put into
         ' DBConnectionString after the call, so this Save does not write it, while the running

@@ -48,7 +48,7 @@ Public Class FrmMenu
         lblVersion.Text = "Ver " & My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor & "." & My.Application.Info.Version.Build
 
         If My.Settings.ConnectionString.Length > 0 Then
-            sqlServer = ClsCommonKeyCryptosystem.DecryptString(My.Settings.ConnectionString, "ENCRYPTION_KEY_PLACEHOLDER")
+            sqlServer = ClsCommonKeyCryptosystem.DecryptString(My.Settings.ConnectionString, ENCRYPTION_PASS)
         End If
         My.Settings.Item("DBConnectionString") = sqlServer
 
@@ -127,7 +127,7 @@ Public Class FrmMenu
         End If
         Dim dateValue As String
         If regValue.Trim.Length > 0 Then
-            dateValue = ClsCommonKeyCryptosystem.DecryptString(regValue, "")
+            dateValue = ClsCommonKeyCryptosystem.DecryptString(regValue, ENCRYPTION_PASS)
         Else
             dateValue = ""
         End If
@@ -136,7 +136,7 @@ Public Class FrmMenu
             Dim setDate As DateTime = DateTime.Parse(dateValue)
             Try
                 If setDate > (Now.AddDays(10)).Date Then
-                    regValue = ClsCommonKeyCryptosystem.EncryptString("1900/01/01 00:00:00", "ENCRYPTION_KEY_PLACEHOLDER")
+                    regValue = ClsCommonKeyCryptosystem.EncryptString("1900/01/01 00:00:00", ENCRYPTION_PASS)
                     regKey = Microsoft.Win32.Registry.LocalMachine
 
                     regKey = regKey.OpenSubKey("Software\SyriLor\SalesUp", Microsoft.Win32.RegistryKeyPermissionCheck.ReadWriteSubTree)
@@ -152,7 +152,7 @@ Public Class FrmMenu
 
         Else
             Try
-                regValue = ClsCommonKeyCryptosystem.EncryptString(Now.ToString("yyyy/MM/dd HH:mm:ss"), "ENCRYPTION_KEY_PLACEHOLDER")
+                regValue = ClsCommonKeyCryptosystem.EncryptString(Now.ToString("yyyy/MM/dd HH:mm:ss"), ENCRYPTION_PASS)
                 regKey = Microsoft.Win32.Registry.LocalMachine
 
                 regKey = regKey.OpenSubKey("Software\SyriLor\SalesUp", Microsoft.Win32.RegistryKeyPermissionCheck.ReadWriteSubTree)

@@ -31,7 +31,7 @@ Public Class FrmRestore
             If My.Settings.ConnectionString.Length > 0 Then
                 ' 設定ファイルの接続文字列を取得
                 Dim sTempConnString As String = ClsCommonKeyCryptosystem.DecryptString( _
-                                                            My.Settings.ConnectionString, "<CRYPT_KEY>")
+                                                            My.Settings.ConnectionString, ENCRYPTION_PASS)
 
                 ' 接続文字列を分解する
                 aConnStringSplited = sTempConnString.Split(";"c)
@@ -61,13 +61,13 @@ Public Class FrmRestore
             If My.Settings.ConnectionString.Length > 0 Then
                 ' 設定ファイルの接続文字列を取得
                 Dim sTempConnString As String = ClsCommonKeyCryptosystem.DecryptString( _
-                                                               My.Settings.ConnectionString, "<CRYPT_KEY>")
+                                                               My.Settings.ConnectionString, ENCRYPTION_PASS)
 
                 ' The decrypted string is read by position: field 0 is the server, 1 the database,
                 ' 2 the user and 3 the password. Each field keeps the text after its last "=", so
                 ' "Data Source=SV01" gives "SV01".
                 sTempConnString = ClsCommonKeyCryptosystem.DecryptString( _
-                                                               My.Settings.ConnectionString, "<CRYPT_KEY>")
+                                                               My.Settings.ConnectionString, ENCRYPTION_PASS)
 
                 ' 接続文字列を分解する
                 aConnStringSplited = sTempConnString.Split(";"c)

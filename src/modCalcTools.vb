@@ -159,7 +159,7 @@ Module modCalcTools
             nearDate = neXtYear
         End If
 
-        getNearDate = Year(nearDate) & "/" & Month(nearDate).ToString.PadLeft(2, "0") & "/" & Day(nearDate).ToString.PadLeft(2, "0")
+        getNearDate = Year(nearDate) & "/" & Month(nearDate).ToString.PadLeft(2, "0") & "/" & DateAndTime.Day(nearDate).ToString.PadLeft(2, "0")
 
     End Function
 

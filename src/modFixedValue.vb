@@ -29,6 +29,7 @@ Module ModFixedValue
     Friend Const FIRST_INSTALL_DATE_KEY As String = "DataAccessParam"
     Friend Const TRIAL_DAYS As Integer = 60     ' トライアル日数
     Friend Const DATETIME_MIN_VALUE As String = "1900/01/01 00:00:00"
+    Friend Const vbKeyReturn As Keys = Keys.Return   ' Enterキー
 
     '会社情報プロパティキー用定数（使用時に使用）
     Friend Const PROPERTY_CORPORATION_NAME As String = "CorporationName"            '会社名
