@@ -164,6 +164,12 @@ Friend Module TSql
         For Each t In toks
             If t.Kind = TK.Op AndAlso t.Text = "(" Then depth += 1
             If t.Kind = TK.Op AndAlso t.Text = ")" Then depth -= 1
+            ' T-SQL needs no semicolon between statements: a SET at the top level of anything but an
+            ' UPDATE starts the next one (SqlClient appends "SET FMTONLY OFF" that way).
+            If depth <= 0 AndAlso t.Is_("SET") AndAlso cur.Count > 0 AndAlso Not cur(0).Is_("UPDATE") AndAlso Not cur(0).Is_("SET") AndAlso Not cur(0).Is_("ALTER") Then
+                res.Add(cur)
+                cur = New List(Of Tok)
+            End If
             If t.Kind = TK.Op AndAlso t.Text = ";" AndAlso depth <= 0 Then
                 If cur.Count > 0 Then res.Add(cur)
                 cur = New List(Of Tok)
@@ -496,6 +502,9 @@ Friend Module TSql
         Next
         Dim tableName = t(open - 1).Text
         Dim close = Closing(t, open)
+        If close + 1 < t.Count AndAlso Not t(close + 1).Is_("ON") Then
+            Throw New ServerError(102, 15, "Incorrect syntax near '" & t(close + 1).Text & "'.")
+        End If
         ' split definitions at top-level commas
         Dim defs As New List(Of List(Of Tok))
         Dim cur As New List(Of Tok)
