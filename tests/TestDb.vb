@@ -10,6 +10,8 @@ Imports solnetor
 ''' (stubs/SqlCmd), and points the program's connection setting at one of them.
 ''' Used as an xunit class fixture; disposing it stops the server and removes the folder.
 ''' </summary>
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class TestDb
     Implements IDisposable
 

@@ -1,0 +1,67 @@
+Imports solnetor
+
+Public Class SalesRegTests
+    Implements IClassFixture(Of TestDb)
+
+    Private ReadOnly db As TestDb
+
+    Public Sub New(ByVal fixture As TestDb)
+        db = fixture
+    End Sub
+
+    ''' <summary>
+    ''' 売上入力: a customer and two lines, 登録, then the saved sale opened again by its number the
+    ''' way 売上一覧 opens it.
+    ''' </summary>
+    <Fact>
+    Public Sub RegistSavesTwoLinesUnderNewSalesNoAndTheSaleReopens()
+        db.CreateDatabase("SalesReg").Dispose()
+        db.UseForProgram("SalesReg")
+        Dim iStaffCD As Integer = RegTestData.AddStaff("売上担当")
+        Dim iCustomerCD As Integer = RegTestData.AddCustomer("売上テスト工業")
+
+        Dim frm As New FrmSalesReg
+        Try
+            frm.Show()
+            frm.txtCustomerCD.Text = CStr(iCustomerCD)
+            RegTestData.PressEnter(frm.txtCustomerCD)
+            Assert.Equal("売上テスト工業", frm.txtCustomerName.Text)
+            frm.txtSubject.Text = "納品"
+            frm.cboStaff.SelectedValue = iStaffCD
+            RegTestData.EnterLine(frm.grdSales, frm.DsSales.Tbl_SalesDetail, "棚", "3", "5000")
+            RegTestData.EnterLine(frm.grdSales, frm.DsSales.Tbl_SalesDetail, "台車", "1", "12000")
+            Assert.Equal("27,000", frm.txtPrice.Text)
+
+            Dim captions = Dialogs.CloseDialogsDuring(Sub() frm.btnRegist.PerformClick())
+            Assert.Contains("登録", captions)
+            Assert.Equal("", frm.txtSalesNo.Text)
+        Finally
+            frm.Dispose()
+        End Try
+
+        Dim head = RegTestData.Rows("SELECT SalesNo, CustomerCD, StaffCD, Price, Tax, TotalPrice FROM Tbl_Sales")
+        Assert.Equal(1, head.Rows.Count)
+        Dim sSalesNo As String = head.Rows(0)("SalesNo")
+        Assert.Equal((Now.Year Mod 100).ToString("00") & "0001", sSalesNo)
+        Assert.Equal(iCustomerCD, CInt(head.Rows(0)("CustomerCD")))
+        Assert.Equal(27000D, CDec(head.Rows(0)("Price")))
+        Assert.Equal(28350D, CDec(head.Rows(0)("TotalPrice")))
+        Dim lines = RegTestData.Rows("SELECT SalesNo, DetailNo, ProductName, Suu, Price FROM Tbl_SalesDetail ORDER BY DetailNo")
+        Assert.Equal(2, lines.Rows.Count)
+        Assert.Equal(sSalesNo, lines.Rows(0)("SalesNo"))
+        Assert.Equal("棚", lines.Rows(0)("ProductName"))
+        Assert.Equal(15000D, CDec(lines.Rows(0)("Price")))
+        Assert.Equal("台車", lines.Rows(1)("ProductName"))
+
+        Dim reopened As New FrmSalesReg(sSalesNo)
+        Try
+            reopened.Show()
+            Assert.Equal(sSalesNo, reopened.txtSalesNo.Text)
+            Assert.Equal("売上テスト工業", reopened.txtCustomerName.Text)
+            Assert.Equal({"棚", "台車"}, reopened.DsSales.Tbl_SalesDetail.Select(Function(r) r.ProductName).ToArray())
+        Finally
+            reopened.Dispose()
+        End Try
+    End Sub
+
+End Class
