@@ -106,6 +106,10 @@ Public Class TestDb
     ''' <summary>Points the program's adapters and forms at a database, as FrmMenu does at start.</summary>
     Public Sub UseForProgram(ByVal db As String)
         solnetor.My.MySettings.Default.Item("DBConnectionString") = ConnectionString(db)
+        ' The printers as 環境設定 sets them: the CUPS PDF printer that .ci/run installs.
+        With solnetor.My.MySettings.Default
+            .EstimatePrinter = "PDF" : .OrderPrinter = "PDF" : .DeliveryPrinter = "PDF" : .DemandPrinter = "PDF" : .OtherPrinter = "PDF"
+        End With
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
