@@ -29,7 +29,7 @@ Partial Class FrmBank
         Me.btnReg = New System.Windows.Forms.Button()
         Me.btnClose = New System.Windows.Forms.Button()
         Me.chkSearchDel = New System.Windows.Forms.CheckBox()
-        Me.grdBank = New System.Windows.Forms.DataGridView()
+        Me.grdBank = New solnetor.ClsDataGridView()
         Me.Mst_BankTableAdapter = New solnetor.DsMstBankTableAdapters.Mst_BankTableAdapter()
         Me.lblNote = New System.Windows.Forms.Label()
         Me.grpSearchCondition = New System.Windows.Forms.GroupBox()

@@ -29,7 +29,7 @@ Partial Class FrmCustomer
         Me.btnClose = New System.Windows.Forms.Button()
         Me.btnPrint = New System.Windows.Forms.Button()
         Me.chkSearchDel = New System.Windows.Forms.CheckBox()
-        Me.grdCustomer = New System.Windows.Forms.DataGridView()
+        Me.grdCustomer = New solnetor.ClsDataGridView()
         Me.DsMstCustomer = New solnetor.DsMstCustomer()
         Me.Mst_CustomerTableAdapter = New solnetor.DsMstCustomerTableAdapters.Mst_CustomerTableAdapter()
         Me.DsMstCustomerGrp = New solnetor.DsMstCustomerGrp()

@@ -28,7 +28,7 @@ Partial Class FrmCustomerGrp
         Me.chkSearchDel = New System.Windows.Forms.CheckBox
         Me.btnClose = New System.Windows.Forms.Button
         Me.btnReg = New System.Windows.Forms.Button
-        Me.grdCustomerGrp = New System.Windows.Forms.DataGridView
+        Me.grdCustomerGrp = New solnetor.ClsDataGridView()
         Me.DsMstCustomerGrp = New solnetor.DsMstCustomerGrp
         Me.Mst_CustomerGrpTableAdapter = New solnetor.DsMstCustomerGrpTableAdapters.Mst_CustomerGrpTableAdapter
         Me.grpSearchCondition = New System.Windows.Forms.GroupBox

@@ -28,7 +28,7 @@ Partial Class FrmMaker
         Me.btnReg = New System.Windows.Forms.Button()
         Me.btnClose = New System.Windows.Forms.Button()
         Me.chkSearchDel = New System.Windows.Forms.CheckBox()
-        Me.grdMaker = New System.Windows.Forms.DataGridView()
+        Me.grdMaker = New solnetor.ClsDataGridView()
         Me.Mst_MakerBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.DsMstMaker = New solnetor.DsMstMaker()
         Me.Mst_MakerTableAdapter = New solnetor.DsMstMakerTableAdapters.Mst_MakerTableAdapter()

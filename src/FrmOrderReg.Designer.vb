@@ -70,7 +70,7 @@ Partial Class FrmOrderReg
         Me.DsMstStaff = New solnetor.DsMstStaff()
         Me.txtSubject = New System.Windows.Forms.TextBox()
         Me.lblSubject = New System.Windows.Forms.Label()
-        Me.grdDetail = New System.Windows.Forms.DataGridView()
+        Me.grdDetail = New solnetor.ClsDataGridView()
         Me.grdDetail_OrderNo = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.grdDetail_DetailNo = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.grdDetail_ProductCD = New System.Windows.Forms.DataGridViewTextBoxColumn()

@@ -31,7 +31,7 @@ Partial Class FrmProduct
         Me.btnClose = New System.Windows.Forms.Button()
         Me.btnProductPrice = New System.Windows.Forms.Button()
         Me.chkSearchDel = New System.Windows.Forms.CheckBox()
-        Me.grdProduct = New System.Windows.Forms.DataGridView()
+        Me.grdProduct = New solnetor.ClsDataGridView()
         Me.DsMstProduct = New solnetor.DsMstProduct()
         Me.Mst_ProductTableAdapter = New solnetor.DsMstProductTableAdapters.Mst_ProductTableAdapter()
         Me.DsMstProductCategory = New solnetor.DsMstProductCategory()

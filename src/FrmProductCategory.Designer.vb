@@ -28,7 +28,7 @@ Partial Class FrmProductCategory
         Me.btnReg = New System.Windows.Forms.Button()
         Me.btnClose = New System.Windows.Forms.Button()
         Me.chkSearchDel = New System.Windows.Forms.CheckBox()
-        Me.grdProductCategory = New System.Windows.Forms.DataGridView()
+        Me.grdProductCategory = New solnetor.ClsDataGridView()
         Me.DsMstProductCategory = New solnetor.DsMstProductCategory()
         Me.Mst_ProductCategoryTableAdapter = New solnetor.DsMstProductCategoryTableAdapters.Mst_ProductCategoryTableAdapter()
         Me.grpSearchCondition = New System.Windows.Forms.GroupBox()

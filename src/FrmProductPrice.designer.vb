@@ -42,7 +42,7 @@ Partial Class FrmProductPrice
         Me.lblCostUnitPrice = New System.Windows.Forms.Label()
         Me.txtUnitPrice = New System.Windows.Forms.TextBox()
         Me.lblUnitPrice = New System.Windows.Forms.Label()
-        Me.grdProductPrice = New System.Windows.Forms.DataGridView()
+        Me.grdProductPrice = New solnetor.ClsDataGridView()
         Me.grdProductPrice_ProductCD = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.grdProductPrice_CustomerCD = New System.Windows.Forms.DataGridViewComboBoxColumn()
         Me.SelectCustomerBindingSource = New System.Windows.Forms.BindingSource(Me.components)

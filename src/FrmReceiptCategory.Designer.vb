@@ -28,7 +28,7 @@ Partial Class FrmReceiptCategory
         Me.btnReg = New System.Windows.Forms.Button()
         Me.btnClose = New System.Windows.Forms.Button()
         Me.chkSearchDel = New System.Windows.Forms.CheckBox()
-        Me.grdReceiptCategory = New System.Windows.Forms.DataGridView()
+        Me.grdReceiptCategory = New solnetor.ClsDataGridView()
         Me.grdReceiptCategory_ReceiptCategoryCD = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.grdReceiptCategory_ReceiptCategoryName = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.grdReceiptCategory_ReceiptGrpCD = New System.Windows.Forms.DataGridViewComboBoxColumn()

@@ -37,7 +37,7 @@ Partial Class FrmReceiptReg
         Me.btnSearch = New System.Windows.Forms.Button()
         Me.lblCustomerName = New System.Windows.Forms.Label()
         Me.lblCustomerCD = New System.Windows.Forms.Label()
-        Me.grdReceipt = New System.Windows.Forms.DataGridView()
+        Me.grdReceipt = New solnetor.ClsDataGridView()
         Me.DsMstReceiptCategory = New solnetor.DsMstReceiptCategory()
         Me.Tbl_ReceiptDetailBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.DsReceipt = New solnetor.DsReceipt()

@@ -28,7 +28,7 @@ Partial Class FrmStaff
         Me.btnReg = New System.Windows.Forms.Button()
         Me.btnClose = New System.Windows.Forms.Button()
         Me.chkSearchDel = New System.Windows.Forms.CheckBox()
-        Me.grdStaff = New System.Windows.Forms.DataGridView()
+        Me.grdStaff = New solnetor.ClsDataGridView()
         Me.DsMstStaff = New solnetor.DsMstStaff()
         Me.Mst_StaffTableAdapter = New solnetor.DsMstStaffTableAdapters.Mst_StaffTableAdapter()
         Me.grpSearchCondition = New System.Windows.Forms.GroupBox()

@@ -1,0 +1,225 @@
+Imports System.ComponentModel
+Imports System.Reflection
+
+''' <summary>
+''' データバインド時の新規行の動作をMonoで.NETと同じにするDataGridView
+''' </summary>
+''' <remarks>
+''' Mono の DataGridView は、バインドした表に新規行を表示すると、表の読込み中や新規行に入っただけで
+''' 行を追加し、セルを確定するたびに行を確定して次の新規行を追加する。また、バインドした行では
+''' RowsAdded を発生させない。Mono で動くときだけ、新規行を.NETと同じ流れ（新規行に入ると AddNew、
+''' 編集を始めると行が実在の行になり次の新規行と RowsAdded、何も入力せずに出ると取消し）で扱う。
+''' .NET では DataGridView そのままに動く。
+''' </remarks>
+Public Class ClsDataGridView
+    Inherits DataGridView
+
+    Private Shared ReadOnly bMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
+    Private Const FLAGS As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
+    Private Shared ReadOnly fldNewRowEditing As FieldInfo = GetType(DataGridView).GetField("new_row_editing", FLAGS)
+    Private Shared ReadOnly fldEditingRow As FieldInfo = GetType(DataGridView).GetField("editing_row", FLAGS)
+    Private Shared ReadOnly fldCurrentCell As FieldInfo = GetType(DataGridView).GetField("currentCell", FLAGS)
+    Private Shared ReadOnly fldCurrentCellAddress As FieldInfo = GetType(DataGridView).GetField("currentCellAddress", FLAGS)
+    Private Shared ReadOnly mtdPrepareEditingRow As MethodInfo = GetType(DataGridView).GetMethod("PrepareEditingRow", FLAGS)
+    Private Shared ReadOnly mtdRemoveEditingRow As MethodInfo = GetType(DataGridView).GetMethod("RemoveEditingRow", FLAGS)
+    Private Shared ReadOnly mtdRemoveAtInternal As MethodInfo = GetType(DataGridViewRowCollection).GetMethod("RemoveAtInternal", FLAGS)
+
+    ''' <summary>グリッド自身の行の移動を止めている深さ</summary>
+    Private intQuiet As Integer
+    ''' <summary>AddNew で行を作っている間</summary>
+    Private bAddingNew As Boolean
+    ''' <summary>表示前の行へ位置が移ったので、行の追加後に現在のセルを合わせる</summary>
+    Private bSyncPosition As Boolean
+    Private objManager As CurrencyManager
+
+    Private Property NewRowEditing() As Boolean
+        Get
+            Return CBool(fldNewRowEditing.GetValue(Me))
+        End Get
+        Set(ByVal value As Boolean)
+            fldNewRowEditing.SetValue(Me, value)
+        End Set
+    End Property
+
+    Private ReadOnly Property HasPlaceholder() As Boolean
+        Get
+            Return fldEditingRow.GetValue(Me) IsNot Nothing
+        End Get
+    End Property
+
+    Private ReadOnly Property Manager() As CurrencyManager
+        Get
+            If DataSource Is Nothing OrElse BindingContext Is Nothing Then Return Nothing
+            Return TryCast(BindingContext(DataSource, DataMember), CurrencyManager)
+        End Get
+    End Property
+
+    ''' <summary>イベントを起こさずに現在のセルを外す</summary>
+    Private Sub DropCurrentCell()
+        fldCurrentCell.SetValue(Me, Nothing)
+        fldCurrentCellAddress.SetValue(Me, New Point(-1, -1))
+    End Sub
+
+    ''' <summary>未確定の新規行（AddNew した行）の上にいるか</summary>
+    Private Function OnPendingRow() As Boolean
+        Return NewRowEditing AndAlso CurrentCellAddress.Y >= 0 AndAlso CurrentCellAddress.Y = NewRowIndex
+    End Function
+
+    Private Function FirstVisibleColumn(ByVal columnIndex As Integer) As Integer
+        If columnIndex >= 0 AndAlso columnIndex < Columns.Count AndAlso Columns(columnIndex).Visible Then Return columnIndex
+        Dim col As DataGridViewColumn = Columns.GetFirstColumn(DataGridViewElementStates.Visible)
+        Return If(col Is Nothing, -1, col.Index)
+    End Function
+
+    Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
+        If Not bMono Then Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+        If intQuiet > 0 Then Return False
+        Dim cm As CurrencyManager = Manager
+        If cm Is Nothing OrElse Not AllowUserToAddRows Then Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+
+        If CurrentCellAddress.Y >= 0 AndAlso rowIndex <> CurrentCellAddress.Y AndAlso Not OnPendingRow() Then
+            ' 行を出る前に行を確定する。確定できないときは.NETと同じく DataError を起こして行に留まる
+            If IsCurrentCellInEditMode AndAlso Not EndEdit() Then Return False
+            If Not EndRowEdit(cm) Then Return False
+        End If
+
+        If rowIndex >= 0 AndAlso rowIndex = NewRowIndex AndAlso Not NewRowEditing Then
+            ' 表に行が増えて位置が先に移ったときは、グリッドが行を足した後で合わせる
+            If cm.Position = rowIndex AndAlso cm.Count > rowIndex Then
+                bSyncPosition = True
+                Return False
+            End If
+            ' 新規行に入る：.NETと同じく AddNew した行を新規行として置く
+            If IsCurrentCellInEditMode AndAlso Not EndEdit() Then Return False
+            Return EnterNewRow(columnIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+        End If
+
+        If OnPendingRow() AndAlso rowIndex <> CurrentCellAddress.Y Then
+            ' 何も入力せずに新規行を出る：AddNew を取り消す
+            If IsCurrentCellInEditMode AndAlso Not EndEdit() Then Return False
+            If OnPendingRow() Then
+                intQuiet += 1
+                Try
+                    DropCurrentCell()
+                    NewRowEditing = False
+                    cm.CancelCurrentEdit()
+                    mtdPrepareEditingRow.Invoke(Me, New Object() {False, False})
+                Finally
+                    intQuiet -= 1
+                End Try
+                If rowIndex >= Rows.Count Then rowIndex = Rows.Count - 1
+                If rowIndex = NewRowIndex Then rowIndex = -1
+                If rowIndex < 0 Then columnIndex = -1
+            End If
+            Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+        End If
+
+        If OnPendingRow() Then
+            ' 新規行の中のセル移動では行を取り消さない
+            NewRowEditing = False
+            Try
+                Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+            Finally
+                NewRowEditing = True
+            End Try
+        End If
+
+        Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+    End Function
+
+    Private Function EndRowEdit(ByVal cm As CurrencyManager) As Boolean
+        Try
+            cm.EndCurrentEdit()
+            Return True
+        Catch ex As Exception
+            Dim e As New DataGridViewDataErrorEventArgs(ex, CurrentCellAddress.X, CurrentCellAddress.Y, DataGridViewDataErrorContexts.Commit Or DataGridViewDataErrorContexts.CurrentCellChange)
+            OnDataError(True, e)
+            If e.ThrowException Then Throw
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>新規行の位置に AddNew した行を置き、そこへ現在のセルを移す</summary>
+    Private Function EnterNewRow(ByVal columnIndex As Integer, ByVal setAnchorCellAddress As Boolean, ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
+        Dim cm As CurrencyManager = Manager
+        intQuiet += 1
+        bAddingNew = True
+        Try
+            DropCurrentCell()
+            mtdRemoveEditingRow.Invoke(Me, Nothing)
+            NewRowEditing = True
+            cm.AddNew()
+        Catch
+            NewRowEditing = False
+            If Not HasPlaceholder Then mtdPrepareEditingRow.Invoke(Me, New Object() {False, False})
+            Throw
+        Finally
+            bAddingNew = False
+            intQuiet -= 1
+        End Try
+        Return MyBase.SetCurrentCellAddressCore(FirstVisibleColumn(columnIndex), NewRowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+    End Function
+
+    ''' <summary>新規行の編集を始めたら実在の行にし、次の新規行を置いて RowsAdded を起こす</summary>
+    Private Sub CommitPendingRow()
+        If Not OnPendingRow() Then Exit Sub
+        NewRowEditing = False
+        mtdPrepareEditingRow.Invoke(Me, New Object() {False, False})
+        OnRowsAdded(New DataGridViewRowsAddedEventArgs(NewRowIndex, 1))
+    End Sub
+
+    Protected Overrides Sub OnUserAddedRow(ByVal e As DataGridViewRowEventArgs)
+        ' Mono では新規行の追加をこのクラスで行う
+        If Not bMono Then MyBase.OnUserAddedRow(e)
+    End Sub
+
+    Protected Overrides Sub OnCellBeginEdit(ByVal e As DataGridViewCellCancelEventArgs)
+        MyBase.OnCellBeginEdit(e)
+        If bMono AndAlso Not e.Cancel AndAlso e.RowIndex = CurrentCellAddress.Y Then CommitPendingRow()
+    End Sub
+
+    Protected Overrides Sub OnCellValueChanged(ByVal e As DataGridViewCellEventArgs)
+        If bMono AndAlso intQuiet = 0 AndAlso e.RowIndex >= 0 AndAlso e.RowIndex = CurrentCellAddress.Y Then CommitPendingRow()
+        MyBase.OnCellValueChanged(e)
+    End Sub
+
+    Protected Overrides Sub OnDataBindingComplete(ByVal e As DataGridViewBindingCompleteEventArgs)
+        ' グリッドの ListChanged の後で動くように、バインドし直すたびに付け直す
+        If bMono Then
+            If objManager IsNot Nothing Then RemoveHandler objManager.ListChanged, AddressOf Manager_ListChanged
+            objManager = Manager
+            If objManager IsNot Nothing Then AddHandler objManager.ListChanged, AddressOf Manager_ListChanged
+        End If
+        MyBase.OnDataBindingComplete(e)
+    End Sub
+
+    Private Sub Manager_ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+        If objManager Is Nothing OrElse e.ListChangedType <> ListChangedType.ItemAdded Then Exit Sub
+        Dim intRows As Integer = Rows.Count - If(HasPlaceholder, 1, 0)
+        If intRows > objManager.Count Then
+            ' 確定した新規行が二度追加と通知されるので、余分な行を除く
+            intQuiet += 1
+            Try
+                Dim cur As DataGridViewCell = CurrentCell
+                Do While intRows > objManager.Count
+                    intRows -= 1
+                    If cur IsNot Nothing AndAlso cur.RowIndex = intRows Then DropCurrentCell()
+                    mtdRemoveAtInternal.Invoke(Rows, New Object() {intRows})
+                Loop
+            Finally
+                intQuiet -= 1
+            End Try
+            Exit Sub
+        End If
+        If bAddingNew Then Exit Sub
+        If bSyncPosition AndAlso intQuiet = 0 Then
+            bSyncPosition = False
+            If objManager.Position >= 0 AndAlso objManager.Position < intRows AndAlso CurrentCellAddress.Y <> objManager.Position Then
+                Dim col As Integer = FirstVisibleColumn(CurrentCellAddress.X)
+                If col >= 0 Then CurrentCell = Item(col, objManager.Position)
+            End If
+        End If
+        ' .NETと同じく、表に足された行にも RowsAdded を起こす
+        OnRowsAdded(New DataGridViewRowsAddedEventArgs(e.NewIndex, 1))
+    End Sub
+End Class
