@@ -593,6 +593,7 @@ Public Class FrmEnvironment
         Me.Visible = False
         'プレビューフォームを表示する
         previewForm.ShowDialog()
+        previewForm.Dispose()
         '非表示にしていたフォームを表示する
         Me.Visible = True
     End Sub
@@ -832,6 +833,7 @@ Public Class FrmEnvironment
     Private Sub btnLicenseInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLicenseInfo.Click
         Dim objForm As FrmLicenseMng = New FrmLicenseMng()
         objForm.ShowDialog()
+        objForm.Dispose()
     End Sub
 
     Private Sub btnDBMng_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDBMng.Click
@@ -846,6 +848,7 @@ Public Class FrmEnvironment
 
         'バックアップ・リストア用フォームショー
         dbForm.ShowDialog()
+        dbForm.Dispose()
 
         '環境設定画面を非表示を戻す
         Me.Visible = True

@@ -95,7 +95,6 @@ Partial Class FrmGridColumnCustomize
         '
         Me.MstGridColumnCustomizeBindingSource.DataMember = "Mst_GridColumnCustomize"
         Me.MstGridColumnCustomizeBindingSource.DataSource = Me.DsGridColumnCustomize
-        Me.MstGridColumnCustomizeBindingSource.Sort = "Sort"
         '
         'DsGridColumnCustomize
         '
@@ -273,6 +272,8 @@ Partial Class FrmGridColumnCustomize
         CType(Me.grdColumnCustomize, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.MstGridColumnCustomizeBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DsGridColumnCustomize, System.ComponentModel.ISupportInitialize).EndInit()
+        ' MonoのBindingSourceは初期化中(BeginInit～EndInit)に並べ替えを設定できないため、EndInitの後で設定する
+        Me.MstGridColumnCustomizeBindingSource.Sort = "Sort"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

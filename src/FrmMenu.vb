@@ -6,6 +6,7 @@ Imports System.Environment
 
 Public Class FrmMenu
     Dim objMutex As System.Threading.Mutex
+    Dim objLockFile As System.IO.FileStream
     Dim frmLicenseMng As FrmLicenseMng
 
     Private Sub FrmMenu_Load(sender As Object, e As System.EventArgs) Handles Me.Load
@@ -34,7 +35,15 @@ Public Class FrmMenu
         Dim table As New DsProperty.Mst_PropertyDataTable
 
         objMutex = New System.Threading.Mutex(False, My.Application.Info.AssemblyName)
-        If objMutex.WaitOne(0, False) = False Then
+        Dim isRunning As Boolean = objMutex.WaitOne(0, False) = False
+        ' Monoでは名前付きMutexがプロセス間で共有されないため、ロックファイルの排他ロックでも判定する
+        objLockFile = New System.IO.FileStream(System.IO.Path.Combine(System.IO.Path.GetTempPath(), My.Application.Info.AssemblyName & ".lock"), System.IO.FileMode.OpenOrCreate, System.IO.FileAccess.ReadWrite, System.IO.FileShare.ReadWrite)
+        Try
+            objLockFile.Lock(0, 1)
+        Catch ex As System.IO.IOException
+            isRunning = True
+        End Try
+        If isRunning Then
             Dim Msg As String
             Msg = "すでに " & My.Application.Info.AssemblyName & " が起動しています。"
             MsgBox(Msg, MsgBoxStyle.OkOnly, _
@@ -120,7 +129,7 @@ Public Class FrmMenu
 
         regKey = regKey.OpenSubKey("Software\SyriLor\SalesUp")
         If Not IsNothing(regKey) Then
-            regValue = CStr(regKey.GetValue("DataAccessParam"))
+            regValue = CStr(regKey.GetValue("DataAccessParam", ""))
             regKey.Close()
         Else
             regValue = ""
@@ -401,7 +410,7 @@ Public Class FrmMenu
                                             "よろしいですか？", MsgBoxStyle.OkCancel, "DB復元")
         If button = MsgBoxResult.Ok Then
             Dim prs As New System.Diagnostics.Process()
-            prs.StartInfo.FileName = "solnetor.exe"
+            prs.StartInfo.FileName = Application.ExecutablePath
             prs.StartInfo.Arguments = "restore"
             prs.StartInfo.UseShellExecute = False
             prs.Start()

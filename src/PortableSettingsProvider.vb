@@ -50,6 +50,8 @@ Public Class PortableSettingsProvider
 
         For Each value As SettingsPropertyValue In collection
             If Not isUserScoped(value.Property) Then Continue For
+            ' 読み込まれず変更もされていない値はファイルの内容のまま残す（Monoはその値を空文字列で返すため）
+            If Not value.IsDirty AndAlso Not value.Deserialized Then Continue For
             Dim element As XElement = doc.Root.Elements("setting").FirstOrDefault(Function(x) CStr(x.Attribute("name")) = value.Name)
             If element IsNot Nothing Then element.Remove()
             If value.SerializedValue IsNot Nothing Then

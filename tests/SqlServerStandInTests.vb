@@ -60,12 +60,15 @@ Public Class SqlServerStandInTests
         banks(0).BankName = "銀行B"
         Assert.Equal(1, adapter.Update(banks))
 
-        Using cn As New SqlConnection(db.ConnectionString("master"))
-            Dim cmd As New SqlCommand("RESTORE DATABASE @DbName FROM DISK = @FileName WITH REPLACE", cn)
-            cmd.Parameters.AddWithValue("@DbName", "BackupCheck")
-            cmd.Parameters.AddWithValue("@FileName", bak)
-            cn.Open()
-            cmd.ExecuteNonQuery()
+        ' DB復元: the restore screen reads the saved connection, 接続テスト enables 復元実行
+        solnetor.My.Settings.DBAuthMode = "SQL"
+        solnetor.My.Settings.ConnectionString = ClsCommonKeyCryptosystem.EncryptString(db.ConnectionString("BackupCheck"), ENCRYPTION_PASS)
+        Using f As New FrmRestore
+            f.Show()
+            Assert.Equal("BackupCheck", f.txtDbName.Text)
+            f.txtFileName.Text = bak
+            Assert.Equal({"DB接続テスト"}, Dialogs.CloseDialogsDuring(Sub() f.btnTestConn.PerformClick()))
+            Assert.Equal({"DB復元"}, Dialogs.CloseDialogsDuring(Sub() f.btnRestore.PerformClick()))
         End Using
 
         Dim restored As New DsMstBank.Mst_BankDataTable
