@@ -108,9 +108,10 @@ Partial Public Class FrmSalesReg
             End If
         End If
 
-        grdCost.Item(grdCost_ProductCD.Index, e.RowIndex).Value = tblProduct(0).ProductCD
+        ' Written only when different, as in setSalesDetail.
+        If Not Equals(grdCost.Item(grdCost_ProductCD.Index, e.RowIndex).Value, tblProduct(0).ProductCD) Then grdCost.Item(grdCost_ProductCD.Index, e.RowIndex).Value = tblProduct(0).ProductCD
         grdCost.Item(grdCost_ProductName.Index, e.RowIndex).Value = tblProduct(0).ProductName
-        grdCost.Item(grdCost_Type.Index, e.RowIndex).Value = tblProduct(0).Type
+        If Not Equals(grdCost.Item(grdCost_Type.Index, e.RowIndex).Value, tblProduct(0).Type) Then grdCost.Item(grdCost_Type.Index, e.RowIndex).Value = tblProduct(0).Type
         If tblProduct(0).IsProductCategoryCDNull = False Then
             grdCost.Item(grdCost_ProductCategoryCD.Index, e.RowIndex).Value = tblProduct(0).ProductCategoryCD
         Else

@@ -58,9 +58,11 @@ Partial Public Class FrmSalesReg
 
         End If
 
-        grdSales.Item(grdSales_ProductCD.Index, e.RowIndex).Value = tblProduct(0).ProductCD '商品CD
+        ' The code and the model number are written only when they differ: Mono raises
+        ' CellValueChanged for an unchanged value too, and its handler would call this again.
+        If Not Equals(grdSales.Item(grdSales_ProductCD.Index, e.RowIndex).Value, tblProduct(0).ProductCD) Then grdSales.Item(grdSales_ProductCD.Index, e.RowIndex).Value = tblProduct(0).ProductCD '商品CD
         grdSales.Item(grdSales_ProductName.Index, e.RowIndex).Value = tblProduct(0).ProductName '商品名
-        grdSales.Item(grdSales_Type.Index, e.RowIndex).Value = tblProduct(0).Type     '型式番号
+        If Not Equals(grdSales.Item(grdSales_Type.Index, e.RowIndex).Value, tblProduct(0).Type) Then grdSales.Item(grdSales_Type.Index, e.RowIndex).Value = tblProduct(0).Type     '型式番号
         '商品カテゴリCD
         If Not tblProduct(0).IsProductCategoryCDNull Then
             grdSales.Item(grdSales_ProductCategoryCD.Index, e.RowIndex).Value = tblProduct(0).ProductCategoryCD
