@@ -168,6 +168,33 @@ Public Class ClsDataGridView
         OnRowsAdded(New DataGridViewRowsAddedEventArgs(NewRowIndex, 1))
     End Sub
 
+    Protected Overrides Function CreateRowsInstance() As DataGridViewRowCollection
+        Return New ClsRowCollection(Me)
+    End Function
+
+    ''' <summary>
+    ''' Mono はバインドした行をグリッドから除いても表の行を消さないので、.NETと同じく表から消す
+    ''' </summary>
+    Private Class ClsRowCollection
+        Inherits DataGridViewRowCollection
+
+        Private ReadOnly grid As ClsDataGridView
+
+        Public Sub New(ByVal grid As ClsDataGridView)
+            MyBase.New(grid)
+            Me.grid = grid
+        End Sub
+
+        Public Overrides Sub RemoveAt(ByVal index As Integer)
+            Dim cm As CurrencyManager = If(bMono, grid.Manager, Nothing)
+            If cm IsNot Nothing AndAlso index < cm.Count AndAlso Not (grid.OnPendingRow() AndAlso index = grid.NewRowIndex) Then
+                cm.RemoveAt(index)
+            Else
+                MyBase.RemoveAt(index)
+            End If
+        End Sub
+    End Class
+
     Protected Overrides Sub OnUserAddedRow(ByVal e As DataGridViewRowEventArgs)
         ' Mono では新規行の追加をこのクラスで行う
         If Not bMono Then MyBase.OnUserAddedRow(e)
