@@ -62,8 +62,8 @@ Partial Class FrmMakeDemand
         '
         'cboCustomer
         '
-        Me.cboCustomer.DataSource = Me.DsMstCustomer
-        Me.cboCustomer.DisplayMember = "SelectCustomer.CustomerName"
+        Me.cboCustomer.DataSource = Me.DsMstCustomer.SelectCustomer
+        Me.cboCustomer.DisplayMember = "CustomerName"
         Me.cboCustomer.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboCustomer.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cboCustomer.FormattingEnabled = True
@@ -72,7 +72,7 @@ Partial Class FrmMakeDemand
         Me.cboCustomer.Name = "cboCustomer"
         Me.cboCustomer.Size = New System.Drawing.Size(296, 24)
         Me.cboCustomer.TabIndex = 30
-        Me.cboCustomer.ValueMember = "SelectCustomer.CustomerCD"
+        Me.cboCustomer.ValueMember = "CustomerCD"
         '
         'DsMstCustomer
         '
@@ -103,8 +103,8 @@ Partial Class FrmMakeDemand
         '
         'cboClosingDate
         '
-        Me.cboClosingDate.DataSource = Me.DsMstCustomer
-        Me.cboClosingDate.DisplayMember = "SelectClosingDate.ClosingDateName"
+        Me.cboClosingDate.DataSource = Me.DsMstCustomer.SelectClosingDate
+        Me.cboClosingDate.DisplayMember = "ClosingDateName"
         Me.cboClosingDate.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboClosingDate.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cboClosingDate.FormattingEnabled = True
@@ -112,7 +112,7 @@ Partial Class FrmMakeDemand
         Me.cboClosingDate.Name = "cboClosingDate"
         Me.cboClosingDate.Size = New System.Drawing.Size(121, 24)
         Me.cboClosingDate.TabIndex = 20
-        Me.cboClosingDate.ValueMember = "SelectClosingDate.ClosingDate"
+        Me.cboClosingDate.ValueMember = "ClosingDate"
         '
         'btnCreateData
         '
