@@ -82,8 +82,8 @@ Partial Class FrmCustomerGuide
         '
         'cboSearchCustomerGrp
         '
-        Me.cboSearchCustomerGrp.DataSource = Me.DsMstCustomerGrpSearch
-        Me.cboSearchCustomerGrp.DisplayMember = "CustomerGrp_Select.CustomerGrpName"
+        Me.cboSearchCustomerGrp.DataSource = Me.DsMstCustomerGrpSearch.CustomerGrp_Select
+        Me.cboSearchCustomerGrp.DisplayMember = "CustomerGrpName"
         Me.cboSearchCustomerGrp.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboSearchCustomerGrp.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cboSearchCustomerGrp.FormattingEnabled = True
@@ -93,7 +93,7 @@ Partial Class FrmCustomerGuide
         Me.cboSearchCustomerGrp.Size = New System.Drawing.Size(100, 24)
         Me.cboSearchCustomerGrp.TabIndex = 30
         Me.cboSearchCustomerGrp.TabStop = False
-        Me.cboSearchCustomerGrp.ValueMember = "CustomerGrp_Select.CustomerGrpCD"
+        Me.cboSearchCustomerGrp.ValueMember = "CustomerGrpCD"
         '
         'lblSearchCustomerGrp
         '

@@ -185,9 +185,9 @@ Partial Public Class FrmEstimateReg
         ' The typed code is overwritten with the master row's code, and in the Type path the first
         ' matching master row wins. Writing these cells raises CellValueChanged for their columns,
         ' so the ProductCD and Type branches of that handler can run again from here.
-        grdCost.Item(grdCost_ProductCD.Index, e.RowIndex).Value = tblProduct.Item(0).ProductCD
+        If Not Equals(grdCost.Item(grdCost_ProductCD.Index, e.RowIndex).Value, tblProduct.Item(0).ProductCD) Then grdCost.Item(grdCost_ProductCD.Index, e.RowIndex).Value = tblProduct.Item(0).ProductCD
         grdCost.Item(grdCost_ProductName.Index, e.RowIndex).Value = tblProduct.Item(0).ProductName
-        grdCost.Item(grdCost_Type.Index, e.RowIndex).Value = tblProduct.Item(0).Type
+        If Not Equals(grdCost.Item(grdCost_Type.Index, e.RowIndex).Value, tblProduct.Item(0).Type) Then grdCost.Item(grdCost_Type.Index, e.RowIndex).Value = tblProduct.Item(0).Type
 
         If Not tblProduct.Item(0).IsProductCategoryCDNull Then
             grdCost.Item(grdCost_ProductCategoryCD.Index, e.RowIndex).Value = tblProduct.Item(0).ProductCategoryCD

@@ -120,12 +120,12 @@ Partial Public Class FrmEstimateReg
 
 
         '-- 商品コード 変更に伴い、各項目も変更
-        grdEstimate.Item(grdEstimate_ProductCD.Index, e.RowIndex).Value = tblProduct(0).ProductCD
+        If Not Equals(grdEstimate.Item(grdEstimate_ProductCD.Index, e.RowIndex).Value, tblProduct(0).ProductCD) Then grdEstimate.Item(grdEstimate_ProductCD.Index, e.RowIndex).Value = tblProduct(0).ProductCD
         ' The product code was written back just above and the type is written just below. Both
         ' columns are watched by grdEstimate_CellValueChanged, so these writes can start a further
         ' lookup for the same row.
         grdEstimate.Item(grdEstimate_ProductName.Index, e.RowIndex).Value = tblProduct(0).ProductName
-        grdEstimate.Item(grdEstimate_Type.Index, e.RowIndex).Value = tblProduct(0).Type
+        If Not Equals(grdEstimate.Item(grdEstimate_Type.Index, e.RowIndex).Value, tblProduct(0).Type) Then grdEstimate.Item(grdEstimate_Type.Index, e.RowIndex).Value = tblProduct(0).Type
         If tblProduct(0).IsProductCategoryCDNull = False Then
             grdEstimate.Item(grdEstimate_ProductCategoryCD.Index, e.RowIndex).Value = tblProduct(0).ProductCategoryCD
         Else

@@ -686,9 +686,9 @@ Public Class FrmOrderReg
 
         End If
 
-        grdDetail(grdDetail_ProductCD.Index, e.RowIndex).Value = tblProduct.Item(0).ProductCD
+        If Not Equals(grdDetail(grdDetail_ProductCD.Index, e.RowIndex).Value, tblProduct.Item(0).ProductCD) Then grdDetail(grdDetail_ProductCD.Index, e.RowIndex).Value = tblProduct.Item(0).ProductCD
         grdDetail(grdDetail_ProductName.Index, e.RowIndex).Value = tblProduct.Item(0).ProductName
-        grdDetail(grdDetail_Type.Index, e.RowIndex).Value = tblProduct.Item(0).Type
+        If Not Equals(grdDetail(grdDetail_Type.Index, e.RowIndex).Value, tblProduct.Item(0).Type) Then grdDetail(grdDetail_Type.Index, e.RowIndex).Value = tblProduct.Item(0).Type
 
 
         If Not tblProduct.Item(0).IsProductCategoryCDNull Then

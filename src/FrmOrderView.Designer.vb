@@ -123,8 +123,8 @@ Partial Class FrmOrderView
         '
         'cboStaff
         '
-        Me.cboStaff.DataSource = Me.DsMstStaff
-        Me.cboStaff.DisplayMember = "SelectStaff.StaffName"
+        Me.cboStaff.DataSource = Me.DsMstStaff.SelectStaff
+        Me.cboStaff.DisplayMember = "StaffName"
         Me.cboStaff.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboStaff.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cboStaff.FormattingEnabled = True
@@ -133,7 +133,7 @@ Partial Class FrmOrderView
         Me.cboStaff.Name = "cboStaff"
         Me.cboStaff.Size = New System.Drawing.Size(121, 24)
         Me.cboStaff.TabIndex = 45
-        Me.cboStaff.ValueMember = "SelectStaff.StaffCD"
+        Me.cboStaff.ValueMember = "StaffCD"
         '
         'DsMstStaff
         '

@@ -167,8 +167,8 @@ Partial Class FrmProductGuide
         '
         'cboProductCategory
         '
-        Me.cboProductCategory.DataSource = Me.DsMstProductCategory
-        Me.cboProductCategory.DisplayMember = "SelectProductCategory.ProductCategoryName"
+        Me.cboProductCategory.DataSource = Me.DsMstProductCategory.SelectProductCategory
+        Me.cboProductCategory.DisplayMember = "ProductCategoryName"
         Me.cboProductCategory.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboProductCategory.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cboProductCategory.FormattingEnabled = True
@@ -176,12 +176,12 @@ Partial Class FrmProductGuide
         Me.cboProductCategory.Name = "cboProductCategory"
         Me.cboProductCategory.Size = New System.Drawing.Size(140, 24)
         Me.cboProductCategory.TabIndex = 20
-        Me.cboProductCategory.ValueMember = "SelectProductCategory.ProductCategoryCD"
+        Me.cboProductCategory.ValueMember = "ProductCategoryCD"
         '
         'cboMaker
         '
-        Me.cboMaker.DataSource = Me.DsMstMaker
-        Me.cboMaker.DisplayMember = "SelectMaker.MakerName"
+        Me.cboMaker.DataSource = Me.DsMstMaker.SelectMaker
+        Me.cboMaker.DisplayMember = "MakerName"
         Me.cboMaker.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboMaker.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cboMaker.FormattingEnabled = True
@@ -189,7 +189,7 @@ Partial Class FrmProductGuide
         Me.cboMaker.Name = "cboMaker"
         Me.cboMaker.Size = New System.Drawing.Size(140, 24)
         Me.cboMaker.TabIndex = 30
-        Me.cboMaker.ValueMember = "SelectMaker.MakerCD"
+        Me.cboMaker.ValueMember = "MakerCD"
         '
         'lblMaker
         '

@@ -125,7 +125,7 @@ Public Module RegTestData
     ''' the grid, which prices the line and the totals.
     ''' </summary>
     Public Sub EnterLine(ByVal grd As DataGridView, ByVal tbl As DataTable, ByVal sName As String, ByVal sSuu As String, ByVal sUnitPrice As String)
-        Dim grids = New DataGridView() {grd, CType(grd.FindForm().Controls.Find("grdCost", True)(0), DataGridView)}
+        Dim grids = New DataGridView() {grd}.Concat(grd.FindForm().Controls.Find("grdCost", True).OfType(Of DataGridView)()).ToArray()
         For Each g In grids
             g.AllowUserToAddRows = False
         Next
