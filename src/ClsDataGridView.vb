@@ -205,6 +205,12 @@ Public Class ClsDataGridView
         If bMono AndAlso Not e.Cancel AndAlso e.RowIndex = CurrentCellAddress.Y Then CommitPendingRow()
     End Sub
 
+    Protected Overrides Sub OnValidating(ByVal e As CancelEventArgs)
+        MyBase.OnValidating(e)
+        ' .NETと同じく、グリッドを離れるときに現在の行を確定する
+        If bMono AndAlso Not e.Cancel AndAlso Manager IsNot Nothing AndAlso CurrentCellAddress.Y >= 0 AndAlso Not OnPendingRow() Then e.Cancel = Not EndRowEdit(Manager)
+    End Sub
+
     Protected Overrides Sub OnCellValueChanged(ByVal e As DataGridViewCellEventArgs)
         If bMono AndAlso intQuiet = 0 AndAlso e.RowIndex >= 0 AndAlso e.RowIndex = CurrentCellAddress.Y Then CommitPendingRow()
         MyBase.OnCellValueChanged(e)

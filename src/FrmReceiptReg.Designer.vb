@@ -553,12 +553,12 @@ Partial Class FrmReceiptReg
         'grdReceipt_ReceiptCategoryCD
         '
         Me.grdReceipt_ReceiptCategoryCD.DataPropertyName = "ReceiptCategoryCD"
-        Me.grdReceipt_ReceiptCategoryCD.DataSource = Me.DsMstReceiptCategory
-        Me.grdReceipt_ReceiptCategoryCD.DisplayMember = "SelectReceiptCategory.ReceiptCategoryName"
+        Me.grdReceipt_ReceiptCategoryCD.DataSource = Me.DsMstReceiptCategory.SelectReceiptCategory
+        Me.grdReceipt_ReceiptCategoryCD.DisplayMember = "ReceiptCategoryName"
         Me.grdReceipt_ReceiptCategoryCD.HeaderText = "入金区分"
         Me.grdReceipt_ReceiptCategoryCD.Name = "grdReceipt_ReceiptCategoryCD"
         Me.grdReceipt_ReceiptCategoryCD.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.grdReceipt_ReceiptCategoryCD.ValueMember = "SelectReceiptCategory.ReceiptCategoryCD"
+        Me.grdReceipt_ReceiptCategoryCD.ValueMember = "ReceiptCategoryCD"
         '
         'grdReceipt_Amount
         '

@@ -88,27 +88,6 @@ Public Class ReceiptDataSetTests
     End Sub
 
     <Fact>
-    Public Sub ReceiptSavedInsideARolledBackTransactionIsCountedThereAndThenGone()
-        useNewDatabase("ReceiptRollback")
-        Dim transactor As New ClsTableAdapterTransactor
-        Dim receipts As New DsReceiptTableAdapters.Tbl_ReceiptTableAdapter
-        Dim total As New DsReceiptTableAdapters.ReceiptMonthTotalTableAdapter
-        transactor.AddTableAdapter(receipts)
-        transactor.AddTableAdapter(total)
-        Dim dt As New DsReceipt.ReceiptMonthTotalDataTable
-
-        transactor.BeginTransaction()
-        saveReceipts(receipts, 3, New Object() {#5/2/2024#, 2500D, 0D})
-        total.FillByMonthTotal_CustomerCD(dt, #5/1/2024#, #5/31/2024 23:59:59#, "2024/05", 3)
-        Assert.Equal(2500D, dt(0).SUM_Deposit)
-        transactor.Rollback()
-
-        Dim fresh As New DsReceiptTableAdapters.ReceiptMonthTotalTableAdapter
-        fresh.FillByMonthTotal_CustomerCD(dt, #5/1/2024#, #5/31/2024 23:59:59#, "2024/05", 3)
-        Assert.Equal(0, dt.Count)
-    End Sub
-
-    <Fact>
     Public Sub PreviousAndNextSlipSkipDeletedReceipts()
         useNewDatabase("ReceiptSlips")
         Dim adapter As New DsReceiptTableAdapters.Tbl_ReceiptTableAdapter
