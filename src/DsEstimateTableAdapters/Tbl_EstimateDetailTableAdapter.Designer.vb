@@ -380,7 +380,7 @@ Namespace DsEstimateTableAdapters
                 "Tbl_EstimateDetail.RegMachine, Tbl_EstimateDetail.ChgDate, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      Tbl_Estim"& _ 
                 "ateDetail.ChgMachine"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            Tbl_EstimateDetail INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      Tbl_Es"& _ 
                 "timate ON Tbl_EstimateDetail.EstimateNo = Tbl_Estimate.EstimateNo"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE           (Tbl_Es"& _ 
-                "timate.DelDate IS NOT NULL) AND "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      (Tbl_EstimateDetail.MakerCD = @MakerCD)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY     "& _ 
+                "timate.DelDate IS NULL) AND "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      (Tbl_EstimateDetail.MakerCD = @MakerCD)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY     "& _ 
                 "Tbl_Estimate.EstimateNo, Tbl_EstimateDetail.DetailNo"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@MakerCD", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "MakerCD", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -399,7 +399,7 @@ Namespace DsEstimateTableAdapters
                 "ateDetail.ChgMachine"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            Tbl_EstimateDetail INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      Tbl_Es"& _ 
                 "timate ON Tbl_EstimateDetail.EstimateNo = Tbl_Estimate.EstimateNo"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE           (Tbl_Es"& _ 
                 "timateDetail.ProductCategoryCD = @ProductCategoryCD) AND "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      (Tbl_Estimate.DelDate I"& _ 
-                "S NOT NULL)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY     Tbl_Estimate.EstimateNo, Tbl_EstimateDetail.DetailNo"
+                "S NULL)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY     Tbl_Estimate.EstimateNo, Tbl_EstimateDetail.DetailNo"
             Me._commandCollection(3).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(3).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ProductCategoryCD", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "ProductCategoryCD", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub

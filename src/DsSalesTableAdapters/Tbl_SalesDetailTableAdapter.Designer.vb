@@ -348,7 +348,7 @@ Namespace DsSalesTableAdapters
                 "                      Tbl_SalesDetail.ChgMachine"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "FROM            Tbl_SalesDetail INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                      Tbl_Sales ON Tbl_SalesDetail.SalesNo = Tbl_Sales.SalesNo"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "WHERE           (Tbl_Sales.DelDate IS NOT NULL) AND (Tbl_SalesDetail.MakerCD = @MakerCD)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "WHERE           (Tbl_Sales.DelDate IS NULL) AND (Tbl_SalesDetail.MakerCD = @MakerCD)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "ORDER BY     Tbl_Sales.SalesNo, Tbl_SalesDetail.DetailNo"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@MakerCD", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "MakerCD", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -365,7 +365,7 @@ Namespace DsSalesTableAdapters
                 "FROM            Tbl_SalesDetail INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                      Tbl_Sales ON Tbl_SalesDetail.SalesNo = Tbl_Sales.SalesNo"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "WHERE           (Tbl_SalesDetail.ProductCategoryCD = @ProductCategoryCD) AND "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "                      (Tbl_Sales.DelDate IS NOT NULL)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "                      (Tbl_Sales.DelDate IS NULL)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "ORDER BY     Tbl_Sales.SalesNo, Tbl_SalesDetail.DetailNo"
             Me._commandCollection(3).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(3).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ProductCategoryCD", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "ProductCategoryCD", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
