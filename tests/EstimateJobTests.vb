@@ -233,6 +233,32 @@ Public Class EstimateJobTests
     End Sub
 
     ''' <summary>登録 without a customer is refused with its message and nothing is saved.</summary>
+    ''' <summary>行挿入 puts a blank line before the current one; 行削除 takes it out again.</summary>
+    <Fact>
+    Public Sub InsertRowAddsABlankLineBeforeTheCurrentOneAndDelRowRemovesIt()
+        useNewDatabase("EstimateRows")
+        Dim frm As New FrmEstimateReg
+        Try
+            frm.Show()
+            RegTestData.EnterLine(frm.grdEstimate, frm.DsEstimate.Tbl_EstimateDetail, "会議机", "2", "15000")
+            RegTestData.EnterLine(frm.grdEstimate, frm.DsEstimate.Tbl_EstimateDetail, "会議椅子", "4", "8000")
+            Dim names = Function() frm.DsEstimate.Tbl_EstimateDetail.Select("", "DetailNo", DataViewRowState.CurrentRows).Select(Function(r) CStr(r("ProductName"))).ToArray()
+
+            frm.grdEstimate.CurrentCell = frm.grdEstimate(frm.grdEstimate_ProductName.Index, 1)
+            frm.btnInsertRow.PerformClick()
+            Assert.Equal({"会議机", "", "会議椅子"}, names())
+            Assert.Equal(3, frm.grdEstimate.RowCount - 1)
+
+            frm.grdEstimate.CurrentCell = frm.grdEstimate(frm.grdEstimate_ProductName.Index, 1)
+            frm.btnDelRow.PerformClick()
+            Assert.Equal({"会議机", "会議椅子"}, names())
+            Assert.Equal(frm.grdEstimate.RowCount, frm.grdCost.RowCount)
+            Assert.Equal("62,000", frm.txtPrice.Text)
+        Finally
+            JobDialogs.Answer(Sub() frm.Dispose(), reply:=DialogResult.No)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub RegistWithoutCustomerIsRefused()
         useNewDatabase("EstimateNoCustomer")
