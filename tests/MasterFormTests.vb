@@ -35,7 +35,7 @@ Public Class MasterFormTests
     ''' A new row as the grid commits it once typed in (Mono's grid cannot take one in its new row):
     ''' the defaults the screens' RowsAdded handlers give, then the typed cells (column, value, ...).
     ''' </summary>
-    Private Shared Sub addRow(ByVal tbl As DataTable, ByVal ParamArray cells() As Object)
+    Friend Shared Sub addRow(ByVal tbl As DataTable, ByVal ParamArray cells() As Object)
         Dim row As DataRow = tbl.NewRow()
         For Each col As DataColumn In tbl.Columns
             If Not col.AllowDBNull AndAlso Not col.AutoIncrement AndAlso IsDBNull(row(col)) Then
@@ -74,7 +74,7 @@ Public Class MasterFormTests
         grd.EndEdit()
     End Sub
 
-    Private Shared Sub raise(ByVal grd As DataGridView, ByVal sMethod As String, ByVal e As DataGridViewCellEventArgs)
+    Friend Shared Sub raise(ByVal grd As DataGridView, ByVal sMethod As String, ByVal e As DataGridViewCellEventArgs)
         GetType(DataGridView).GetMethod(sMethod, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grd, New Object() {e})
     End Sub
 
@@ -105,7 +105,7 @@ Public Class MasterFormTests
     End Function
 
     ''' <summary>登録 answered OK: the confirmation and the end message, no error.</summary>
-    Private Shared Sub pressReg(ByVal btnReg As Button)
+    Friend Shared Sub pressReg(ByVal btnReg As Button)
         Assert.Equal({"登録", "登録"}, Dialogs.CloseDialogsDuring(Sub() btnReg.PerformClick()))
     End Sub
 
