@@ -9,6 +9,8 @@ Imports System.Reflection
 ''' 行を追加し、セルを確定するたびに行を確定して次の新規行を追加する。また、バインドした行では
 ''' RowsAdded を発生させない。Mono で動くときだけ、新規行を.NETと同じ流れ（新規行に入ると AddNew、
 ''' 編集を始めると行が実在の行になり次の新規行と RowsAdded、何も入力せずに出ると取消し）で扱う。
+''' また Mono はセルの編集を確定するとき CellValidated の後で値を書くので、.NETと同じく CellValidating
+''' の後で値を書き（CellValueChanged）、CellValidated で直した値（取り消したチェックなど）を残す。
 ''' .NET では DataGridView そのままに動く。
 ''' </remarks>
 Public Class ClsDataGridView
@@ -31,6 +33,10 @@ Public Class ClsDataGridView
     ''' <summary>表示前の行へ位置が移ったので、行の追加後に現在のセルを合わせる</summary>
     Private bSyncPosition As Boolean
     Private objManager As CurrencyManager
+    ''' <summary>セルの確定：0 なし、1 CellValidating の後で値を書いた、2 CellValidated の後、3 値を戻している</summary>
+    Private intCommitState As Integer
+    ''' <summary>CellValidated を終えたときのセルの値</summary>
+    Private objValidatedValue As Object
 
     Private Property NewRowEditing() As Boolean
         Get
@@ -211,7 +217,41 @@ Public Class ClsDataGridView
         If bMono AndAlso Not e.Cancel AndAlso Manager IsNot Nothing AndAlso CurrentCellAddress.Y >= 0 AndAlso Not OnPendingRow() Then e.Cancel = Not EndRowEdit(Manager)
     End Sub
 
+    Protected Overrides Sub OnCellValidating(ByVal e As DataGridViewCellValidatingEventArgs)
+        intCommitState = 0
+        MyBase.OnCellValidating(e)
+        ' Mono は CellValidated の後で値を書くので、.NETと同じくここで値を書く（Mono の FormattedValue は解析済みの値）
+        If bMono AndAlso Not e.Cancel AndAlso IsCurrentCellInEditMode AndAlso CurrentCellAddress = New Point(e.ColumnIndex, e.RowIndex) Then
+            CurrentCell.Value = e.FormattedValue
+            intCommitState = 1
+        End If
+    End Sub
+
+    Protected Overrides Sub OnCellValidated(ByVal e As DataGridViewCellEventArgs)
+        MyBase.OnCellValidated(e)
+        If intCommitState = 1 Then
+            objValidatedValue = CurrentCell.Value
+            intCommitState = 2
+        End If
+    End Sub
+
+    Protected Overrides Sub OnCellEndEdit(ByVal e As DataGridViewCellEventArgs)
+        intCommitState = 0
+        MyBase.OnCellEndEdit(e)
+    End Sub
+
     Protected Overrides Sub OnCellValueChanged(ByVal e As DataGridViewCellEventArgs)
+        If intCommitState = 3 Then Exit Sub
+        If intCommitState = 2 AndAlso CurrentCellAddress = New Point(e.ColumnIndex, e.RowIndex) Then
+            ' Mono が CellValidated の後で値をもう一度書いた：イベントは起こさず、CellValidated を終えたときの値に戻す
+            intCommitState = 3
+            Try
+                If Not Equals(CurrentCell.Value, objValidatedValue) Then CurrentCell.Value = objValidatedValue
+            Finally
+                intCommitState = 0
+            End Try
+            Exit Sub
+        End If
         If bMono AndAlso intQuiet = 0 AndAlso e.RowIndex >= 0 AndAlso e.RowIndex = CurrentCellAddress.Y Then CommitPendingRow()
         MyBase.OnCellValueChanged(e)
     End Sub

@@ -154,7 +154,8 @@ Public Class FrmReceiptCategory
     ''' </summary>
     Private Sub grdReceiptCategory_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grdReceiptCategory.CellValueChanged
 
-        If IsNothing(grdReceiptCategory.CurrentCell) Then
+        ' The stamps written below raise this event again and are not edits themselves.
+        If IsNothing(grdReceiptCategory.CurrentCell) OrElse e.ColumnIndex = grdReceiptCategory_ChgDate.Index OrElse e.ColumnIndex = grdReceiptCategory_ChgMachine.Index Then
             Exit Sub
         End If
 

@@ -80,9 +80,8 @@ Public Class MasterFormTests
 
     ''' <summary>
     ''' Clicks 削除 on the row showing sKey (the click toggles the box and raises CellContentClick),
-    ''' then the tick is committed and CellValidated raised, which runs the screen's in-use check, in
-    ''' .NET's order: Mono's grid raises CellValidated before it commits the value, so its own
-    ''' CellValidated still sees the box unticked. Gives back the captions of the messages shown.
+    ''' then moves to the key cell, which commits the tick and runs the screen's in-use check. Gives
+    ''' back the captions of the messages shown.
     ''' </summary>
     Private Shared Function clickDelete(ByVal grd As DataGridView, ByVal sKeyColumn As String, ByVal sKey As String) As List(Of String)
         Dim iRow As Integer = rowOf(grd, sKeyColumn, sKey)
@@ -90,8 +89,6 @@ Public Class MasterFormTests
             Sub()
                 grd.CurrentCell = grd(grd.Name & "_DelFlg", iRow)
                 raise(grd, "OnCellContentClick", New DataGridViewCellEventArgs(grd.CurrentCell.ColumnIndex, iRow))
-                grd.EndEdit()
-                raise(grd, "OnCellValidated", New DataGridViewCellEventArgs(grd.CurrentCell.ColumnIndex, iRow))
                 grd.CurrentCell = grd(grd.Name & "_" & sKeyColumn, iRow)
             End Sub)
     End Function
@@ -364,6 +361,42 @@ Public Class MasterFormTests
             Assert.Equal(sorted("家具類", "文具"), values(frm.DsMstProductCategory.Mst_ProductCategory, "ProductCategoryName"))
             frm.chkSearchDel.Checked = True
             Assert.Equal({"雑貨"}, values(frm.DsMstProductCategory.Mst_ProductCategory, "ProductCategoryName"))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' 入金区分: a category typed into the new row, one renamed and one deleted; the one on a live
+    ''' receipt is refused and stays in the cell until unticked. Reopened, the screen lists the rest
+    ''' and 削除済 the deleted one.
+    ''' </summary>
+    <Fact>
+    Public Sub ReceiptCategoriesAddedEditedDeletedAndRefusedWhileOnAReceipt()
+        useNewDatabase("MasterReceiptCategory")
+        exec("INSERT INTO Tbl_Receipt (ReceiptDate, CustomerCD, Deposit, Adjustment, Amount, RegDate) VALUES (@p0, 1, 0, 0, 0, @p0)", Now)
+        exec("INSERT INTO Tbl_ReceiptDetail (ReceiptNo, DetailNo, ReceiptCategoryCD, RegDate) VALUES (1, 1, @p0, @p1)", codeOf("Mst_ReceiptCategory", "ReceiptCategoryName", "現金"), Now)
+        Dim sBefore() As String
+        Using frm As New FrmReceiptCategory
+            frm.Show()
+            Dim grd As DataGridView = frm.grdReceiptCategory
+            sBefore = values(frm.DsMstReceiptCategory.Mst_ReceiptCategory, "ReceiptCategoryName")
+            grd.CurrentCell = grd("grdReceiptCategory_ReceiptCategoryName", grd.NewRowIndex)
+            grd.BeginEdit(True)
+            grd.EditingControl.Text = "手形"
+            grd.NotifyCurrentCellDirty(True)
+            grd.EndEdit()
+            typeCell(grd, "ReceiptCategoryName", "振込", "ReceiptCategoryName", "振込み")
+            Assert.Empty(clickDelete(grd, "ReceiptCategoryName", "小切手"))
+            Assert.Equal({"削除"}, clickDelete(grd, "ReceiptCategoryName", "現金"))
+            Assert.Equal("grdReceiptCategory_DelFlg", grd.CurrentCell.OwningColumn.Name)
+            Assert.Empty(clickDelete(grd, "ReceiptCategoryName", "現金"))
+            pressReg(frm.btnReg)
+        End Using
+        Using frm As New FrmReceiptCategory
+            frm.Show()
+            Dim sLeft As List(Of String) = sBefore.Except({"小切手", "振込"}).Concat({"振込み", "手形"}).ToList()
+            Assert.Equal(sorted(sLeft.ToArray()), values(frm.DsMstReceiptCategory.Mst_ReceiptCategory, "ReceiptCategoryName"))
+            frm.chkSearchDel.Checked = True
+            Assert.Equal({"小切手"}, values(frm.DsMstReceiptCategory.Mst_ReceiptCategory, "ReceiptCategoryName"))
         End Using
     End Sub
 
