@@ -212,7 +212,6 @@ Public Class EstimateJobTests
 
             JobDialogs.Answer(Sub() frm.btnCopy.PerformClick())
             Assert.Equal("", frm.txtEstimateNo.Text)
-            JobDialogs.ShowAllRows(frm.grdEstimate, frm.grdCost)
             JobDialogs.Answer(Sub() frm.btnRegist.PerformClick(), previews)
             Dim sCopyNo As String = (Now.Year Mod 100).ToString("00") & "0002"
             Assert.Equal("棚", RegTestData.Rows("SELECT ProductName FROM Tbl_EstimateDetail WHERE EstimateNo = @Name", sCopyNo).Rows(0)(0))
@@ -357,18 +356,6 @@ Public Module JobDialogs
     ''' <summary>Runs one of a screen's own event handlers, as the grid raises it on a click.</summary>
     Public Sub Handler(ByVal frm As Form, ByVal sName As String, ParamArray args() As Object)
         frm.GetType().GetMethod(sName, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(frm, args)
-    End Sub
-
-    ''' <summary>
-    ''' Mono's bound DataGridView does not show rows the screen adds to or loads into its table
-    ''' (see JOBS.md); turning the new-row line off and on again makes both grids show them, as
-    ''' they do under .NET, before the screen reads them back from the grids.
-    ''' </summary>
-    Public Sub ShowAllRows(ByVal ParamArray grids() As DataGridView)
-        For Each g In grids
-            g.AllowUserToAddRows = False
-            g.AllowUserToAddRows = True
-        Next
     End Sub
 
     Public Sub TypeCell(ByVal grd As DataGridView, ByVal iColumn As Integer, ByVal iRow As Integer, ByVal sText As String)

@@ -116,13 +116,9 @@ Public Module RegTestData
     End Sub
 
     ''' <summary>
-    ''' One product line. Mono's DataGridView cannot take a line in the new-row placeholder of a
-    ''' bound grid: the first row added to an empty list moves the position onto the placeholder
-    ''' before the grid has the row, and the grid starts a second, empty pending row that breaks
-    ''' the table's NOT NULL columns. So the line goes into the bound detail table as the grid's
-    ''' commit puts it there (with the defaults the screens' RowsAdded handlers give a new line)
-    ''' while both grids leave out the placeholder; then the quantity and unit price are typed into
-    ''' the grid, which prices the line and the totals.
+    ''' One product line: it goes into the bound detail table as the grid's commit puts it there
+    ''' (with the defaults the screens' RowsAdded handlers give a new line); then the quantity and
+    ''' unit price are typed into the grid, which prices the line and the totals.
     ''' </summary>
     Public Sub EnterLine(ByVal grd As DataGridView, ByVal tbl As DataTable, ByVal sName As String, ByVal sSuu As String, ByVal sUnitPrice As String)
         Dim grids = New DataGridView() {grd}.Concat(grd.FindForm().Controls.Find("grdCost", True).OfType(Of DataGridView)()).ToArray()

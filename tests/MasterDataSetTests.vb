@@ -25,8 +25,7 @@ Public Class MasterDataSetTests
         Try
             frm.Show()
             Assert.Equal(0, frm.DsMstMaker.Mst_Maker.Count)
-            ' The row as the grid leaves it once a user has typed it in: under Mono, entering the
-            ' grid's new row adds two rows at once and the first, still empty, fails NOT NULL.
+            ' The row as the grid leaves it once a user has typed it in.
             Dim row As DsMstMaker.Mst_MakerRow = frm.DsMstMaker.Mst_Maker.NewMst_MakerRow
             row.MakerName = "青葉工業"
             row.MakerNameKana = "あおばこうぎょう"

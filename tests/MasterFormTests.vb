@@ -21,18 +21,7 @@ Public Class MasterFormTests
     End Sub
 
     ''' <summary>
-    ''' Mono's grid, filled while bound, shows none of the rows and keeps a pending new row: the
-    ''' pending row is dropped and the grid bound again, so it shows the rows as .NET's does.
-    ''' </summary>
-    Private Shared Sub showRows(ByVal grd As DataGridView)
-        Dim bs As BindingSource = CType(grd.DataSource, BindingSource)
-        bs.CancelEdit()
-        grd.DataSource = Nothing
-        grd.DataSource = bs
-    End Sub
-
-    ''' <summary>
-    ''' A new row as the grid commits it once typed in (Mono's grid cannot take one in its new row):
+    ''' A new row as the grid commits it once typed in:
     ''' the defaults the screens' RowsAdded handlers give, then the typed cells (column, value, ...).
     ''' </summary>
     Friend Shared Sub addRow(ByVal tbl As DataTable, ByVal ParamArray cells() As Object)
@@ -154,7 +143,6 @@ Public Class MasterFormTests
         addSale("260002", codeOf("Mst_Staff", "StaffName", "鈴木"), True)
         Using frm As New FrmStaff
             frm.Show()
-            showRows(frm.grdStaff)
             typeCell(frm.grdStaff, "StaffName", "山田", "StaffName", "山田太郎")
             Assert.Empty(clickDelete(frm.grdStaff, "StaffName", "鈴木"))
             Assert.Equal({"削除"}, clickDelete(frm.grdStaff, "StaffName", "佐藤"))
@@ -190,7 +178,6 @@ Public Class MasterFormTests
         addEstimate(codeOf("Mst_Customer", "CustomerName", "上田産業"), "ProductName", "机")
         Using frm As New FrmCustomer
             frm.Show()
-            showRows(frm.grdCustomer)
             typeCell(frm.grdCustomer, "CustomerName", "井上工業", "Tel", "03-1111-2222")
             Assert.Empty(clickDelete(frm.grdCustomer, "CustomerName", "青木商事"))
             Assert.Equal({"削除"}, clickDelete(frm.grdCustomer, "CustomerName", "上田産業"))
@@ -227,7 +214,6 @@ Public Class MasterFormTests
         Dim sShownName As String = Nothing
         Using frm As New FrmProduct
             frm.Show()
-            showRows(frm.grdProduct)
             typeCell(frm.grdProduct, "ProductName", "机", "UnitPrice", "16000")
             Assert.Empty(clickDelete(frm.grdProduct, "ProductName", "椅子"))
             Assert.Equal({"削除"}, clickDelete(frm.grdProduct, "ProductName", "棚"))
@@ -279,7 +265,6 @@ Public Class MasterFormTests
         addSale("260001", 1, False, "MakerCD", codeOf("Mst_Maker", "MakerName", "白樺電機"))
         Using frm As New FrmMaker
             frm.Show()
-            showRows(frm.grdMaker)
             typeCell(frm.grdMaker, "MakerName", "青葉工業", "MakerName", "青葉工業株式会社")
             Assert.Empty(clickDelete(frm.grdMaker, "MakerName", "紅葉製作所"))
             Assert.Equal({"削除"}, clickDelete(frm.grdMaker, "MakerName", "白樺電機"))
@@ -319,7 +304,6 @@ Public Class MasterFormTests
         exec("UPDATE Mst_Customer SET CustomerGrpCD = @p0 WHERE CustomerCD = @p1", codeOf("Mst_CustomerGrp", "CustomerGrpName", "小売"), RegTestData.AddCustomer("区分テスト商事"))
         Using frm As New FrmCustomerGrp
             frm.Show()
-            showRows(frm.grdCustomerGrp)
             typeCell(frm.grdCustomerGrp, "CustomerGrpName", "卸", "CustomerGrpName", "卸売")
             Assert.Empty(clickDelete(frm.grdCustomerGrp, "CustomerGrpName", "官公庁"))
             Assert.Equal({"削除"}, clickDelete(frm.grdCustomerGrp, "CustomerGrpName", "小売"))
@@ -350,7 +334,6 @@ Public Class MasterFormTests
         addEstimate(1, "ProductCategoryCD", codeOf("Mst_ProductCategory", "ProductCategoryName", "文具"))
         Using frm As New FrmProductCategory
             frm.Show()
-            showRows(frm.grdProductCategory)
             typeCell(frm.grdProductCategory, "ProductCategoryName", "家具", "ProductCategoryName", "家具類")
             Assert.Empty(clickDelete(frm.grdProductCategory, "ProductCategoryName", "雑貨"))
             Assert.Equal({"削除"}, clickDelete(frm.grdProductCategory, "ProductCategoryName", "文具"))
@@ -415,7 +398,6 @@ Public Class MasterFormTests
         End Using
         Using frm As New FrmBank
             frm.Show()
-            showRows(frm.grdBank)
             typeCell(frm.grdBank, "BankName", "青葉銀行", "AccountNo", "1111111")
             Assert.Empty(clickDelete(frm.grdBank, "BankName", "白樺信金"))
             pressReg(frm.btnReg)

@@ -52,10 +52,7 @@ Public Class OrderJobTests
                                   Dim frm = TryCast(f, FrmOrderReg)
                                   If frm Is Nothing Then Return False
                                   frm.BeginInvoke(New Action(Sub()
-                                                                 ' the lines come from the estimate at its cost prices; totaled
-                                                                 ' again once the grid shows them all, as Load does under .NET
-                                                                 JobDialogs.ShowAllRows(frm.grdDetail)
-                                                                 JobDialogs.Handler(frm, "calcPrice")
+                                                                 ' the lines come from the estimate at its cost prices
                                                                  frm.txtSupplierCD.Text = CStr(iSupplierCD)
                                                                  RegTestData.PressEnter(frm.txtSupplierCD)
                                                                  frm.txtSubject.Text = "倉庫棚発注"

@@ -58,8 +58,6 @@ Public Class ReportJobTests
     ''' <summary>
     ''' The May demands (closing day 31) as 請求データ作成 saves them: the month's sales totals from
     ''' SalesMonthTotalTableAdapter, no earlier demand or receipt, through Tbl_DemandTableAdapter.
-    ''' (The screen itself does not open under Mono: its closing-day combo, bound to the DataSet
-    ''' with a "Table.Column" member, hands SelectedIndexChanged the DataSet's row view.)
     ''' </summary>
     Private Shared Sub makeMayDemands()
         Dim adpTotal As New DsSalesTableAdapters.SalesMonthTotalTableAdapter
@@ -100,10 +98,8 @@ Public Class ReportJobTests
             frm.txtSubject.Text = "納品"
             frm.cboStaff.SelectedValue = iStaff
             For Each l In lines
-                ' The product's master values go into the line as the product code lookup puts them
-                ' (typing the code makes Mono's grid call setSalesDetail over and over, since its
-                ' cells raise CellValueChanged even for the same value); the quantity is typed again
-                ' so the line is priced with them.
+                ' The product's master values go into the line as the product code lookup puts them;
+                ' the quantity is typed again so the line is priced with them.
                 Dim p = RegTestData.Rows("SELECT ProductName, ProductCategoryCD, UnitCostPrice, UnitPrice FROM Mst_Product WHERE ProductCD = " & l(0)).Rows(0)
                 RegTestData.EnterLine(frm.grdSales, frm.DsSales.Tbl_SalesDetail, p("ProductName"), CStr(l(1)), CStr(CInt(p("UnitPrice"))))
                 Dim row = frm.DsSales.Tbl_SalesDetail(frm.DsSales.Tbl_SalesDetail.Count - 1)
