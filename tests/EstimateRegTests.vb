@@ -146,16 +146,8 @@ Public Module RegTestData
             g.AllowUserToAddRows = True
         Next
         Dim iRow As Integer = tbl.Rows.Count - 1
-        TypeCell(grd, grd.Name & "_Suu", iRow, sSuu)
-        TypeCell(grd, grd.Name & "_UnitPrice", iRow, sUnitPrice)
-    End Sub
-
-    Private Sub TypeCell(ByVal grd As DataGridView, ByVal sColumn As String, ByVal iRow As Integer, ByVal sText As String)
-        grd.CurrentCell = grd(sColumn, iRow)
-        grd.BeginEdit(True)
-        grd.EditingControl.Text = sText
-        grd.NotifyCurrentCellDirty(True)
-        grd.EndEdit()
+        JobDialogs.TypeCell(grd, grd.Columns(grd.Name & "_Suu").Index, iRow, sSuu)
+        JobDialogs.TypeCell(grd, grd.Columns(grd.Name & "_UnitPrice").Index, iRow, sUnitPrice)
     End Sub
 
 End Module

@@ -56,11 +56,7 @@ Public Class MasterFormTests
 
     ''' <summary>Types into a cell of the row showing sKey, as a user does.</summary>
     Private Shared Sub typeCell(ByVal grd As DataGridView, ByVal sKeyColumn As String, ByVal sKey As String, ByVal sColumn As String, ByVal sText As String)
-        grd.CurrentCell = grd(grd.Name & "_" & sColumn, rowOf(grd, sKeyColumn, sKey))
-        grd.BeginEdit(True)
-        grd.EditingControl.Text = sText
-        grd.NotifyCurrentCellDirty(True)
-        grd.EndEdit()
+        JobDialogs.TypeCell(grd, grd.Columns(grd.Name & "_" & sColumn).Index, rowOf(grd, sKeyColumn, sKey), sText)
     End Sub
 
     Friend Shared Sub raise(ByVal grd As DataGridView, ByVal sMethod As String, ByVal e As DataGridViewCellEventArgs)

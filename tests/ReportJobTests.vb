@@ -104,21 +104,13 @@ Public Class ReportJobTests
                 RegTestData.EnterLine(frm.grdSales, frm.DsSales.Tbl_SalesDetail, p("ProductName"), CStr(l(1)), CStr(CInt(p("UnitPrice"))))
                 Dim row = frm.DsSales.Tbl_SalesDetail(frm.DsSales.Tbl_SalesDetail.Count - 1)
                 row.ProductCD = l(0) : row.ProductCategoryCD = p("ProductCategoryCD") : row.UnitCostPrice = p("UnitCostPrice")
-                typeCell(frm.grdSales, "grdSales_Suu", frm.DsSales.Tbl_SalesDetail.Count - 1, CStr(l(1)))
+                JobDialogs.TypeCell(frm.grdSales, frm.grdSales_Suu.Index, frm.DsSales.Tbl_SalesDetail.Count - 1, CStr(l(1)))
             Next
             Dim captions = Dialogs.CloseDialogsDuring(Sub() frm.btnRegist.PerformClick())
             Assert.Contains("登録", captions)
         Finally
             frm.Dispose()
         End Try
-    End Sub
-
-    Private Shared Sub typeCell(ByVal grd As DataGridView, ByVal sColumn As String, ByVal iRow As Integer, ByVal sText As String)
-        grd.CurrentCell = grd(sColumn, iRow)
-        grd.BeginEdit(True)
-        grd.EditingControl.Text = sText
-        grd.NotifyCurrentCellDirty(True)
-        grd.EndEdit()
     End Sub
 
     ''' <summary>Runs an action that opens a modal form, looks at the form once loaded, then closes it.</summary>

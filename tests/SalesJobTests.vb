@@ -29,15 +29,6 @@ Public Class SalesJobTests
         End Using
     End Sub
 
-    ''' <summary>Types into a cell the way a user does (the new row too), and commits the cell.</summary>
-    Private Shared Sub TypeAt(ByVal grd As DataGridView, ByVal iColumn As Integer, ByVal iRow As Integer, ByVal sText As String)
-        grd.CurrentCell = grd(iColumn, iRow)
-        grd.BeginEdit(True)
-        grd.EditingControl.Text = sText
-        grd.NotifyCurrentCellDirty(True)
-        grd.EndEdit()
-    End Sub
-
     ''' <summary>The text the print preview's viewer shows, for each preview the action opens.</summary>
     Private Shared Function PreviewsDuring(ByVal action As Action, Optional ByVal answer As DialogResult = DialogResult.Yes) As List(Of String)
         Dim texts As New List(Of String)
@@ -87,13 +78,13 @@ Public Class SalesJobTests
             frm.txtCustomerCD.Text = CStr(iCustomerCD)
             RegTestData.PressEnter(frm.txtCustomerCD)
             frm.cboStaff.SelectedValue = iStaffCD
-            TypeAt(frm.grdSales, frm.grdSales_ProductCD.Index, frm.grdSales.NewRowIndex, "1")
+            JobDialogs.TypeCell(frm.grdSales, frm.grdSales_ProductCD.Index, frm.grdSales.NewRowIndex, "1")
             Assert.Equal("書庫", frm.grdSales(frm.grdSales_ProductName.Index, 0).Value)
             Assert.Equal(9000D, CDec(frm.grdSales(frm.grdSales_UnitPrice.Index, 0).Value))
-            TypeAt(frm.grdSales, frm.grdSales_Suu.Index, 0, "3")
-            TypeAt(frm.grdSales, frm.grdSales_ProductName.Index, frm.grdSales.NewRowIndex, "配送費")
-            TypeAt(frm.grdSales, frm.grdSales_Suu.Index, 1, "1")
-            TypeAt(frm.grdSales, frm.grdSales_UnitPrice.Index, 1, "1999")
+            JobDialogs.TypeCell(frm.grdSales, frm.grdSales_Suu.Index, 0, "3")
+            JobDialogs.TypeCell(frm.grdSales, frm.grdSales_ProductName.Index, frm.grdSales.NewRowIndex, "配送費")
+            JobDialogs.TypeCell(frm.grdSales, frm.grdSales_Suu.Index, 1, "1")
+            JobDialogs.TypeCell(frm.grdSales, frm.grdSales_UnitPrice.Index, 1, "1999")
             frm.grdSales.CurrentCell = frm.grdSales(frm.grdSales_ProductName.Index, frm.grdSales.NewRowIndex)
             Assert.Equal("28,999", frm.txtPrice.Text)
             Assert.Equal("1,449", frm.txtTax.Text)
@@ -137,9 +128,9 @@ Public Class SalesJobTests
             RegTestData.PressEnter(est.txtCustomerCD)
             est.txtSubject.Text = "倉庫整理"
             est.cboStaff.SelectedValue = iStaffCD
-            TypeAt(est.grdEstimate, est.grdEstimate_ProductName.Index, est.grdEstimate.NewRowIndex, "棚")
-            TypeAt(est.grdEstimate, est.grdEstimate_Suu.Index, 0, "3")
-            TypeAt(est.grdEstimate, est.grdEstimate_UnitPrice.Index, 0, "1000")
+            JobDialogs.TypeCell(est.grdEstimate, est.grdEstimate_ProductName.Index, est.grdEstimate.NewRowIndex, "棚")
+            JobDialogs.TypeCell(est.grdEstimate, est.grdEstimate_Suu.Index, 0, "3")
+            JobDialogs.TypeCell(est.grdEstimate, est.grdEstimate_UnitPrice.Index, 0, "1000")
             est.grdEstimate.CurrentCell = est.grdEstimate(est.grdEstimate_ProductName.Index, est.grdEstimate.NewRowIndex)
             PreviewsDuring(Sub() est.btnRegist.PerformClick())
         Finally
@@ -161,9 +152,9 @@ Public Class SalesJobTests
             frm.txtCustomerCD.Text = CStr(iCustomerCD)
             RegTestData.PressEnter(frm.txtCustomerCD)
             frm.cboStaff.SelectedValue = iStaffCD
-            TypeAt(frm.grdSales, frm.grdSales_ProductName.Index, frm.grdSales.NewRowIndex, "追加品")
-            TypeAt(frm.grdSales, frm.grdSales_Suu.Index, 0, "1")
-            TypeAt(frm.grdSales, frm.grdSales_UnitPrice.Index, 0, "500")
+            JobDialogs.TypeCell(frm.grdSales, frm.grdSales_ProductName.Index, frm.grdSales.NewRowIndex, "追加品")
+            JobDialogs.TypeCell(frm.grdSales, frm.grdSales_Suu.Index, 0, "1")
+            JobDialogs.TypeCell(frm.grdSales, frm.grdSales_UnitPrice.Index, 0, "500")
             ' Enter moves on to the next line, which commits the one typed
             frm.grdSales.CurrentCell = frm.grdSales(frm.grdSales_ProductName.Index, frm.grdSales.NewRowIndex)
             PreviewsDuring(Sub() frm.btnRegist.PerformClick())
@@ -227,9 +218,9 @@ Public Class SalesJobTests
                 reg.txtCustomerCD.Text = CStr(sale.Item1)
                 RegTestData.PressEnter(reg.txtCustomerCD)
                 reg.cboStaff.SelectedValue = sale.Item2
-                TypeAt(reg.grdSales, reg.grdSales_ProductName.Index, reg.grdSales.NewRowIndex, sale.Item3)
-                TypeAt(reg.grdSales, reg.grdSales_Suu.Index, 0, "2")
-                TypeAt(reg.grdSales, reg.grdSales_UnitPrice.Index, 0, "15000")
+                JobDialogs.TypeCell(reg.grdSales, reg.grdSales_ProductName.Index, reg.grdSales.NewRowIndex, sale.Item3)
+                JobDialogs.TypeCell(reg.grdSales, reg.grdSales_Suu.Index, 0, "2")
+                JobDialogs.TypeCell(reg.grdSales, reg.grdSales_UnitPrice.Index, 0, "15000")
                 reg.grdSales.CurrentCell = reg.grdSales(reg.grdSales_ProductName.Index, reg.grdSales.NewRowIndex)
                 PreviewsDuring(Sub() reg.btnRegist.PerformClick())
             Finally
