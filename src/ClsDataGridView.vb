@@ -256,6 +256,27 @@ Public Class ClsDataGridView
         MyBase.OnCellValueChanged(e)
     End Sub
 
+    Protected Overrides Sub OnMouseDoubleClick(ByVal e As MouseEventArgs)
+        MyBase.OnMouseDoubleClick(e)
+        ' Mono は CellContentDoubleClick を起こさないので、.NETと同じくセルの内容（文字のセルは文字）をダブルクリックしたときに起こす
+        If Not bMono OrElse e.Button <> MouseButtons.Left Then Exit Sub
+        Dim hti As HitTestInfo = HitTest(e.X, e.Y)
+        If hti.Type <> DataGridViewHitTestType.Cell Then Exit Sub
+        Dim cell As DataGridViewCell = Item(hti.ColumnIndex, hti.RowIndex)
+        Dim rctCell As Rectangle = GetCellDisplayRectangle(hti.ColumnIndex, hti.RowIndex, False)
+        Dim rctContent As Rectangle = cell.GetContentBounds(hti.RowIndex)
+        ' Mono の文字のセルの内容の範囲（GetContentBounds）は配置によらず左端にあるので、文字を描く位置へ移す
+        If TypeOf cell Is DataGridViewTextBoxCell Then
+            Select Case cell.InheritedStyle.Alignment
+                Case DataGridViewContentAlignment.TopRight, DataGridViewContentAlignment.MiddleRight, DataGridViewContentAlignment.BottomRight
+                    rctContent.X = rctCell.Width - rctContent.Width
+                Case DataGridViewContentAlignment.TopCenter, DataGridViewContentAlignment.MiddleCenter, DataGridViewContentAlignment.BottomCenter
+                    rctContent.X = (rctCell.Width - rctContent.Width) \ 2
+            End Select
+        End If
+        If rctContent.Contains(e.X - rctCell.X, e.Y - rctCell.Y) Then OnCellContentDoubleClick(New DataGridViewCellEventArgs(hti.ColumnIndex, hti.RowIndex))
+    End Sub
+
     Protected Overrides Sub OnDataBindingComplete(ByVal e As DataGridViewBindingCompleteEventArgs)
         ' グリッドの ListChanged の後で動くように、バインドし直すたびに付け直す
         If bMono Then

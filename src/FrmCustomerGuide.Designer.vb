@@ -36,7 +36,7 @@ Partial Class FrmCustomerGuide
         Me.lblCustomerName = New System.Windows.Forms.Label()
         Me.btnSelect = New System.Windows.Forms.Button()
         Me.btnClose = New System.Windows.Forms.Button()
-        Me.grdCustomer = New System.Windows.Forms.DataGridView()
+        Me.grdCustomer = New solnetor.ClsDataGridView()
         Me.grdCustomer_CustomerCD = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.grdCustomer_CustomerName = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.grdCustomer_CustomerNameKana = New System.Windows.Forms.DataGridViewTextBoxColumn()

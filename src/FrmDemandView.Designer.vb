@@ -32,7 +32,7 @@ Partial Class FrmDemandView
         Me.lblCustomer = New System.Windows.Forms.Label
         Me.txtCustomer = New System.Windows.Forms.TextBox
         Me.btnSearch = New System.Windows.Forms.Button
-        Me.grdDemand = New System.Windows.Forms.DataGridView
+        Me.grdDemand = New solnetor.ClsDataGridView()
         Me.grdDemand_Detail = New System.Windows.Forms.DataGridViewButtonColumn
         Me.grdDemand_DemandYearMonth = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.grdDemand_CustomerCD = New System.Windows.Forms.DataGridViewTextBoxColumn

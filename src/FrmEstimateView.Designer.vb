@@ -31,7 +31,7 @@ Partial Class FrmEstimateView
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmEstimateView))
         Me.btnClose = New System.Windows.Forms.Button()
         Me.btnAddNew = New System.Windows.Forms.Button()
-        Me.grdEstimate = New System.Windows.Forms.DataGridView()
+        Me.grdEstimate = New solnetor.ClsDataGridView()
         Me.grdEstimate_EstimateNo = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.grdEstimate_EstimateDate = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.grdEstimate_CustomerCD = New System.Windows.Forms.DataGridViewTextBoxColumn()

@@ -44,7 +44,7 @@ Partial Class FrmOrderView
         Me.txtSupplierName = New System.Windows.Forms.TextBox()
         Me.btnAddNew = New System.Windows.Forms.Button()
         Me.btnClose = New System.Windows.Forms.Button()
-        Me.grdOrder = New System.Windows.Forms.DataGridView()
+        Me.grdOrder = New solnetor.ClsDataGridView()
         Me.cmsOrderView = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.tsmCopy = New System.Windows.Forms.ToolStripMenuItem()
         Me.OrderViewBindingSource = New System.Windows.Forms.BindingSource(Me.components)

@@ -26,7 +26,7 @@ Partial Class FrmProductGuide
         Dim DataGridViewCellStyle12 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle13 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmProductGuide))
-        Me.grdProduct = New System.Windows.Forms.DataGridView()
+        Me.grdProduct = New solnetor.ClsDataGridView()
         Me.DsMstProductCategory = New solnetor.DsMstProductCategory()
         Me.DsMstMaker = New solnetor.DsMstMaker()
         Me.DsMstProduct = New solnetor.DsMstProduct()

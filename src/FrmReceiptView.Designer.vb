@@ -34,7 +34,7 @@ Partial Class FrmReceiptView
         Me.lblDateFromTo = New System.Windows.Forms.Label()
         Me.txtDateFrom = New System.Windows.Forms.TextBox()
         Me.lblDate = New System.Windows.Forms.Label()
-        Me.grdReceipt = New System.Windows.Forms.DataGridView()
+        Me.grdReceipt = New solnetor.ClsDataGridView()
         Me.grdReceipt_ReceiptNo = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.grdReceipt_ReceiptDate = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.grdReceipt_CustomerCD = New System.Windows.Forms.DataGridViewTextBoxColumn()

@@ -38,7 +38,7 @@ Partial Class FrmSalesView
         Me.lblDateFromTo = New System.Windows.Forms.Label()
         Me.txtDateFrom = New System.Windows.Forms.TextBox()
         Me.lblDate = New System.Windows.Forms.Label()
-        Me.grdSales = New System.Windows.Forms.DataGridView()
+        Me.grdSales = New solnetor.ClsDataGridView()
         Me.grdSales_SalesNo = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.grdSales_SalesDate = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.grdSales_CustomerCD = New System.Windows.Forms.DataGridViewTextBoxColumn()

@@ -92,7 +92,7 @@ Public Class MasterFormTests
     End Sub
 
     ''' <summary>A slip row as the slip screens save it; @p0, @p1, ... take the values.</summary>
-    Private Shared Sub exec(ByVal sSql As String, ByVal ParamArray args() As Object)
+    Friend Shared Sub exec(ByVal sSql As String, ByVal ParamArray args() As Object)
         Using cn As New SqlConnection(solnetor.My.MySettings.Default.DBConnectionString)
             cn.Open()
             Dim cmd As New SqlCommand(sSql, cn)
@@ -115,7 +115,7 @@ Public Class MasterFormTests
     End Sub
 
     ''' <summary>A live estimate with one line.</summary>
-    Private Shared Sub addEstimate(ByVal iCustomerCD As Integer, ByVal sLineColumn As String, ByVal oLineValue As Object)
+    Friend Shared Sub addEstimate(ByVal iCustomerCD As Integer, ByVal sLineColumn As String, ByVal oLineValue As Object)
         exec("INSERT INTO Tbl_Estimate (EstimateNo, EstimateDate, CustomerCD, StaffCD, Cost, Price, Tax, TotalPrice, RegDate) VALUES ('00000001', @p0, @p1, 1, 0, 0, 0, 0, @p0)", Now, iCustomerCD)
         exec("INSERT INTO Tbl_EstimateDetail (EstimateNo, DetailNo, " & sLineColumn & ", RegDate) VALUES ('00000001', 1, @p0, @p1)", oLineValue, Now)
     End Sub
