@@ -3,6 +3,7 @@ Imports solnetor
 
 ''' <summary>
 ''' 見積書の印刷: ClsPrtEstimate が開くプレビューから PDF プリンターへ印刷し、PDF保存でファイルに書く。
+''' 用紙の幅を越える行も、印刷したページに値がすべて載る。
 ''' </summary>
 Public Class PrintPreviewTests
     Implements IClassFixture(Of TestDb)
@@ -131,6 +132,45 @@ Public Class PrintPreviewTests
         Assert.Contains("事務机", printedText)
         Assert.Contains("事務椅子", printedText)
         File.Delete(saved)
+    End Sub
+
+    ''' <summary>
+    ''' 売上一覧の 印刷: 用紙の幅を越える行は折り返され、プレビューの行(PDF保存が書くのと同じ行)の値が
+    ''' すべて印刷したページに載る。~/PDF には他の印刷も届くので、ジョブは見出しに入れた印で見分ける。
+    ''' </summary>
+    <Fact>
+    Public Sub SalesListLinesWiderThanThePageArePrintedWhole()
+        solnetor.My.MySettings.Default.OtherPrinter = "PDF"
+        Dim ds As New DsSales
+        ds.SalesView.AddSalesViewRow("260002", New Date(2026, 4, 1), "会議室の机と椅子と書庫一式の入れ替え工事", 7, "株式会社とても長い名前の得意先商事", "総務部施設管理課", "様", 3, "営業担当者", "搬入は平日の午前中に北側の通用口から行うこと", 3000, 4945, 494, 5439, "E0000123", New Date(2026, 4, 1), "PC-01", New Date(2026, 4, 2), "PC-02", New Date(2026, 4, 3), "PC-03")
+        Dim sMarker As String = "印刷幅 " & Guid.NewGuid().ToString("N")
+        Dim printed As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim before As New HashSet(Of String)(If(Directory.Exists(printed), Directory.GetFiles(printed), New String() {}))
+
+        Dim viewerText As String
+        Dim frm As New FrmPreview("売上一覧", ds, sMarker)
+        Try
+            frm.Show()
+            viewerText = AllControls(frm.CrystalReportViewer1).OfType(Of TextBox)().First().Text
+            frm.btnPrint.PerformClick()
+        Finally
+            frm.Dispose()
+        End Try
+
+        Dim job As String = Nothing
+        Dim until As Date = Now.AddSeconds(60)
+        While job Is Nothing AndAlso Now < until
+            Threading.Thread.Sleep(500)
+            job = Directory.GetFiles(printed).FirstOrDefault(Function(f) Not before.Contains(f) AndAlso PdfText(f).Contains(sMarker))
+        End While
+        Assert.NotNull(job)
+        ' 折り返された行は続けて読む
+        Dim printedText As String = Text.RegularExpressions.Regex.Replace(PdfText(job), "\s", "")
+        Dim lines() As String = viewerText.Split(New String() {vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Assert.Contains(lines, Function(l) l.Contains("5439") AndAlso l.Contains("株式会社とても長い名前の得意先商事"))
+        For Each line As String In lines
+            Assert.Contains(Text.RegularExpressions.Regex.Replace(line, "\s", ""), printedText)
+        Next
     End Sub
 
 End Class

@@ -88,20 +88,24 @@ Namespace CrystalDecisions.CrystalReports.Engine
             Using font As Font = ReportFont(9.0F)
                 AddHandler doc.PrintPage,
                     Sub(sender As Object, e As PrintPageEventArgs)
+                        ' Mono places and sizes text on a printer page in points whatever the page unit, while
+                        ' the margin bounds are in hundredths of an inch; in points both agree.
+                        e.Graphics.PageUnit = GraphicsUnit.Point
+                        Dim bounds As New RectangleF(e.MarginBounds.Left * 0.72F, e.MarginBounds.Top * 0.72F, e.MarginBounds.Width * 0.72F, e.MarginBounds.Height * 0.72F)
                         Dim lineHeight As Single = font.GetHeight(e.Graphics)
                         If pages Is Nothing Then
                             ' Lines are cut to the printable width as the printer's Graphics measures them.
                             Dim wrapped As New List(Of String)
                             For Each line As String In lines
-                                wrapped.AddRange(WrapToWidth(e.Graphics, font, line, e.MarginBounds.Width))
+                                wrapped.AddRange(WrapToWidth(e.Graphics, font, line, bounds.Width))
                             Next
-                            pages = ReportText.Paginate(wrapped, CInt(Math.Floor(e.MarginBounds.Height / lineHeight)))
+                            pages = ReportText.Paginate(wrapped, CInt(Math.Floor(bounds.Height / lineHeight)))
                             index = Math.Min(If(startPageN > 0, startPageN, 1), pages.Count) - 1
                             last = If(endPageN > 0, Math.Min(endPageN, pages.Count), pages.Count)
                         End If
-                        Dim y As Single = e.MarginBounds.Top
+                        Dim y As Single = bounds.Top
                         For Each line As String In pages(index)
-                            e.Graphics.DrawString(line, font, Brushes.Black, e.MarginBounds.Left, y, StringFormat.GenericTypographic)
+                            e.Graphics.DrawString(line, font, Brushes.Black, bounds.Left, y, StringFormat.GenericTypographic)
                             y += lineHeight
                         Next
                         index += 1
