@@ -201,6 +201,54 @@ Public Class ClsDataGridView
         End Sub
     End Class
 
+    Protected Overrides Sub OnColumnAdded(ByVal e As DataGridViewColumnEventArgs)
+        ' Mono ではコンボボックスの列のセルを、値と名前を対応付けるセルにする
+        Dim template As DataGridViewComboBoxCell = TryCast(e.Column.CellTemplate, DataGridViewComboBoxCell)
+        If bMono AndAlso template IsNot Nothing AndAlso Not TypeOf template Is ClsComboBoxCell Then
+            e.Column.CellTemplate = New ClsComboBoxCell With {.DataSource = template.DataSource, .DisplayMember = template.DisplayMember, .ValueMember = template.ValueMember}
+        End If
+        MyBase.OnColumnAdded(e)
+    End Sub
+
+    ''' <summary>
+    ''' Mono のコンボボックスのセルは値と DisplayMember の名前を対応付けず、値をそのまま表示し、選んだ名前を
+    ''' そのまま値として書く。.NETと同じく値を名前で表示し、編集を始めるとその名前を選び、選んだ名前を
+    ''' ValueMember の値にして書く
+    ''' </summary>
+    Private Class ClsComboBoxCell
+        Inherits DataGridViewComboBoxCell
+
+        ''' <summary>DataSource の項目のうち sFrom が oValue の項目の sTo（なければ Nothing）</summary>
+        Private Function Lookup(ByVal sFrom As String, ByVal oValue As Object, ByVal sTo As String) As Object
+            If DataSource Is Nothing OrElse String.IsNullOrEmpty(sFrom) OrElse String.IsNullOrEmpty(sTo) Then Return Nothing
+            Dim list As IList = ListBindingHelper.GetList(DataSource)
+            Dim props As PropertyDescriptorCollection = ListBindingHelper.GetListItemProperties(list)
+            If props(sFrom) Is Nothing OrElse props(sTo) Is Nothing Then Return Nothing
+            For Each item As Object In list
+                If Equals(props(sFrom).GetValue(item), oValue) Then Return props(sTo).GetValue(item)
+            Next
+            Return Nothing
+        End Function
+
+        Protected Overrides Function GetFormattedValue(ByVal value As Object, ByVal rowIndex As Integer, ByRef cellStyle As DataGridViewCellStyle, ByVal valueTypeConverter As TypeConverter, ByVal formattedValueTypeConverter As TypeConverter, ByVal context As DataGridViewDataErrorContexts) As Object
+            Dim sName As Object = Lookup(ValueMember, value, DisplayMember)
+            If sName IsNot Nothing Then Return sName
+            Return MyBase.GetFormattedValue(value, rowIndex, cellStyle, valueTypeConverter, formattedValueTypeConverter, context)
+        End Function
+
+        Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, ByVal formattedValueTypeConverter As TypeConverter, ByVal valueTypeConverter As TypeConverter) As Object
+            Dim oValue As Object = Lookup(DisplayMember, formattedValue, ValueMember)
+            If oValue IsNot Nothing Then Return oValue
+            Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
+        End Function
+
+        Public Overrides Sub InitializeEditingControl(ByVal rowIndex As Integer, ByVal initialFormattedValue As Object, ByVal dataGridViewCellStyle As DataGridViewCellStyle)
+            MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
+            Dim cbo As ComboBox = CType(DataGridView.EditingControl, ComboBox)
+            If DataSource IsNot Nothing Then cbo.SelectedIndex = cbo.FindStringExact(CStr(initialFormattedValue))
+        End Sub
+    End Class
+
     Protected Overrides Sub OnUserAddedRow(ByVal e As DataGridViewRowEventArgs)
         ' Mono では新規行の追加をこのクラスで行う
         If Not bMono Then MyBase.OnUserAddedRow(e)

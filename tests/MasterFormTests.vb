@@ -47,7 +47,7 @@ Public Class MasterFormTests
         tbl.Rows.Add(row)
     End Sub
 
-    Private Shared Function rowOf(ByVal grd As DataGridView, ByVal sColumn As String, ByVal sValue As String) As Integer
+    Friend Shared Function rowOf(ByVal grd As DataGridView, ByVal sColumn As String, ByVal sValue As String) As Integer
         For Each r As DataGridViewRow In grd.Rows
             If Not r.IsNewRow AndAlso CStr(r.Cells(grd.Name & "_" & sColumn).Value) = sValue Then Return r.Index
         Next
@@ -92,7 +92,7 @@ Public Class MasterFormTests
     End Sub
 
     ''' <summary>A slip row as the slip screens save it; @p0, @p1, ... take the values.</summary>
-    Private Shared Sub exec(ByVal sSql As String, ByVal ParamArray args() As Object)
+    Friend Shared Sub exec(ByVal sSql As String, ByVal ParamArray args() As Object)
         Using cn As New SqlConnection(solnetor.My.MySettings.Default.DBConnectionString)
             cn.Open()
             Dim cmd As New SqlCommand(sSql, cn)
@@ -103,7 +103,7 @@ Public Class MasterFormTests
         End Using
     End Sub
 
-    Private Shared Function codeOf(ByVal sTable As String, ByVal sNameColumn As String, ByVal sName As String) As Integer
+    Friend Shared Function codeOf(ByVal sTable As String, ByVal sNameColumn As String, ByVal sName As String) As Integer
         Return CInt(RegTestData.Rows("SELECT " & sNameColumn.Replace("Name", "CD") & " FROM " & sTable & " WHERE " & sNameColumn & " = @Name", sName).Rows(0)(0))
     End Function
 
