@@ -47,7 +47,7 @@ Public Class MasterFormTests
         tbl.Rows.Add(row)
     End Sub
 
-    Private Shared Function rowOf(ByVal grd As DataGridView, ByVal sColumn As String, ByVal sValue As String) As Integer
+    Friend Shared Function rowOf(ByVal grd As DataGridView, ByVal sColumn As String, ByVal sValue As String) As Integer
         For Each r As DataGridViewRow In grd.Rows
             If Not r.IsNewRow AndAlso CStr(r.Cells(grd.Name & "_" & sColumn).Value) = sValue Then Return r.Index
         Next
@@ -103,7 +103,7 @@ Public Class MasterFormTests
         End Using
     End Sub
 
-    Private Shared Function codeOf(ByVal sTable As String, ByVal sNameColumn As String, ByVal sName As String) As Integer
+    Friend Shared Function codeOf(ByVal sTable As String, ByVal sNameColumn As String, ByVal sName As String) As Integer
         Return CInt(RegTestData.Rows("SELECT " & sNameColumn.Replace("Name", "CD") & " FROM " & sTable & " WHERE " & sNameColumn & " = @Name", sName).Rows(0)(0))
     End Function
 
