@@ -68,10 +68,15 @@ Partial Public Class FrmEstimateReg
         FrmGridColumnCustomize.setGridColumn(Me.Name, grdCost)
 
         ' Nothing means no font has been saved, and the designer fonts stay in place. Setting the
-        ' font on the tab pages lets controls that keep the default font take it on.
+        ' font on the tab pages lets controls that keep the default font take it on; the grids
+        ' draw their cells and headers in their own cell styles' font, which is set too.
         If Not IsNothing(My.Settings.EstimateGridFont) Then
             Me.tbpEstimate.Font = My.Settings.EstimateGridFont
             Me.tbpCost.Font = My.Settings.EstimateGridFont
+            Me.grdEstimate.DefaultCellStyle.Font = My.Settings.EstimateGridFont
+            Me.grdEstimate.ColumnHeadersDefaultCellStyle.Font = My.Settings.EstimateGridFont
+            Me.grdCost.DefaultCellStyle.Font = My.Settings.EstimateGridFont
+            Me.grdCost.ColumnHeadersDefaultCellStyle.Font = My.Settings.EstimateGridFont
         End If
 
         ' The cursor starts in the quotation date field.

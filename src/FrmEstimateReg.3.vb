@@ -327,10 +327,14 @@ Partial Public Class FrmEstimateReg
         font.AllowVectorFonts = False
 
         If font.ShowDialog = DialogResult.OK Then
-            ' The font is applied to both tab pages and saved in user settings, so it applies to
-            ' both grids and lasts across runs.
+            ' The font is applied to both tab pages and to both grids' cell styles, and saved in
+            ' user settings, so it lasts across runs.
             Me.tbpEstimate.Font = font.Font
             Me.tbpCost.Font = font.Font
+            Me.grdEstimate.DefaultCellStyle.Font = font.Font
+            Me.grdEstimate.ColumnHeadersDefaultCellStyle.Font = font.Font
+            Me.grdCost.DefaultCellStyle.Font = font.Font
+            Me.grdCost.ColumnHeadersDefaultCellStyle.Font = font.Font
             My.Settings.EstimateGridFont = font.Font
             My.Settings.Save()
         End If

@@ -70,10 +70,15 @@ Partial Public Class FrmSalesReg
         '設定読み込みと反映
         FrmGridColumnCustomize.setGridColumn(Me.Name, grdSales)
         FrmGridColumnCustomize.setGridColumn(Me.Name, grdCost)
-        ' The saved font is applied to both tabs only when one has been stored.
+        ' The saved font is applied to both tabs and both grids' cell styles only when one has
+        ' been stored.
         If Not IsNothing(My.Settings.SalesGridFont) Then
             tbpSales.Font = My.Settings.SalesGridFont
             tbpCost.Font = My.Settings.SalesGridFont
+            grdSales.DefaultCellStyle.Font = My.Settings.SalesGridFont
+            grdSales.ColumnHeadersDefaultCellStyle.Font = My.Settings.SalesGridFont
+            grdCost.DefaultCellStyle.Font = My.Settings.SalesGridFont
+            grdCost.ColumnHeadersDefaultCellStyle.Font = My.Settings.SalesGridFont
         End If
 
         txtSalesDate.Select()

@@ -448,8 +448,12 @@ Partial Public Class FrmSalesReg
             '選択されたフォントに更新
             tbpSales.Font = fd.Font
             ' Both tab pages take the font, and controls on them without their own font inherit
-            ' it.
+            ' it. The grids draw their cells and headers in their cell styles' font.
             tbpCost.Font = fd.Font
+            grdSales.DefaultCellStyle.Font = fd.Font
+            grdSales.ColumnHeadersDefaultCellStyle.Font = fd.Font
+            grdCost.DefaultCellStyle.Font = fd.Font
+            grdCost.ColumnHeadersDefaultCellStyle.Font = fd.Font
 
             'セッティングの保存
             My.Settings.SalesGridFont = fd.Font
