@@ -181,6 +181,13 @@ Public Class FrmGridColumnCustomize
                 ' (DisplayIndex 2). Each saved ColumnObjectName must match a column Name in the
                 ' target grid.
                 olGrid.Columns(oDataTable(i).ColumnObjectName).DisplayIndex = oDataTable(i).Sort - 1
+                ' Mono は DisplayIndex を設定しても他の列をずらさず、同じ番号になった列との前後が
+                ' 決まらない。列がその位置に入らなかったときは、そこに残った列を後ろへ送る
+                ' （後ろの列はこの後の行で並べる）
+                If olGrid.Columns(oDataTable(i).ColumnObjectName).DisplayIndex <> oDataTable(i).Sort - 1 Then
+                    Dim iSort As Integer = oDataTable(i).Sort
+                    olGrid.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DisplayIndex = iSort - 1).DisplayIndex = iSort + 1
+                End If
                 olGrid.Columns(oDataTable(i).ColumnObjectName).Visible = oDataTable(i).Visible
                 olGrid.Columns(oDataTable(i).ColumnObjectName).Width = oDataTable(i).Width
             Next
