@@ -102,7 +102,7 @@ Partial Public Class FrmEstimateReg
         editableCustomerInf(False)
         txtContactFor.Text = ""
         cboHonorific.Text = "様"
-        txtTaxRate.Text = getPropertyValue("TaxRate")
+        txtTaxRate.Text = CDbl(getPropertyValue("TaxRate")).ToString("0.000")
         txtDeliveryDate.Text = "別途御打合わせによる"
         txtDeliveryPlace.Text = "別途御打合わせによる"
         txtPaymentWay.Text = "別途御打合わせによる"

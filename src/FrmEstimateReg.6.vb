@@ -14,6 +14,10 @@ Partial Public Class FrmEstimateReg
         Dim adapMstCustomer As New DsMstCustomerTableAdapters.Mst_CustomerTableAdapter   ' 得意先マスタアダプタ
         Dim dtMstCustomer As New DsMstCustomer.Mst_CustomerDataTable                     ' 得意先マスタデータテーブル
 
+        ' 変更のない見積書では得意先CDを確かめ直さない。得意先情報の書き直しや新規得意先への切替えで
+        ' 変更ありとなり、閉じるだけで登録を聞いてしまう（Mono は閉じるときに全入力欄を検証する）
+        If Not bChgFlg Then Exit Sub
+
         If txtCustomerCD.Text.Trim.Length > 0 Then
             If isInt32(txtCustomerCD.Text) Then
 

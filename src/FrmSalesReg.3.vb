@@ -133,7 +133,7 @@ Partial Public Class FrmSalesReg
         cboHonorific.Text = "様"
 
         '消費税
-        txtTaxRate.Text = getPropertyValue("TaxRate")
+        txtTaxRate.Text = CDbl(getPropertyValue("TaxRate")).ToString("0.000")
 
         '担当者
         cboStaff.SelectedIndex = 0

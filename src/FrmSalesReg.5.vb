@@ -596,6 +596,10 @@ Partial Public Class FrmSalesReg
         Dim tblCustomer As New DsMstCustomer.Mst_CustomerDataTable
         Dim adapCustomer As New DsMstCustomerTableAdapters.Mst_CustomerTableAdapter
 
+        ' 変更のない伝票では得意先CDを確かめ直さない。得意先情報の書き直しや新規得意先への切替えで
+        ' 変更ありとなり、閉じるだけで登録を聞いてしまう（Mono は閉じるときに全入力欄を検証する）
+        If Not bChgFlg Then Exit Sub
+
         If txtCustomerCD.Text.Trim.Length > 0 Then
 
             ' isInt32 is checked before CInt, so non-numeric or overflowing codes give a message

@@ -101,7 +101,7 @@ Public Class EstimateJobTests
         Dim frm As New FrmEstimateReg
         Try
             frm.Show()
-            Assert.Equal("0.08", frm.txtTaxRate.Text)
+            Assert.Equal("0.080", frm.txtTaxRate.Text)
             JobDialogs.Answer(Sub() frm.btnSearchCustomer.PerformClick(), Function(f)
                                                                                Dim guide = TryCast(f, FrmCustomerGuide)
                                                                                If guide Is Nothing Then Return False

@@ -50,13 +50,13 @@ Public Class SettingsJobTests
 
         Using est As New FrmEstimateReg
             est.Show()
-            Assert.Equal("0.08", est.txtTaxRate.Text)
+            Assert.Equal("0.080", est.txtTaxRate.Text)
             Dim sEstimateNo = CStr(GetType(FrmEstimateReg).GetField("sEstimateNo", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(est))
             Assert.StartsWith("MT", sEstimateNo)
         End Using
         Using sales As New FrmSalesReg
             sales.Show()
-            Assert.Equal("0.08", sales.txtTaxRate.Text)
+            Assert.Equal("0.080", sales.txtTaxRate.Text)
         End Using
     End Sub
 

@@ -60,4 +60,58 @@ Public Class SlipScreenTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' A new sales slip, and an estimate and a sales slip cleared by 登録 and opened again saved,
+    ''' close without the save question; after a change they ask it.
+    ''' </summary>
+    <Fact>
+    Public Sub UnchangedSlipClosesWithoutAskingAndAChangedOneAsks()
+        db.CreateDatabase("SlipClose").Dispose()
+        db.UseForProgram("SlipClose")
+        Dim iStaffCD As Integer = RegTestData.AddStaff("閉じる担当")
+        Dim iCustomerCD As Integer = RegTestData.AddCustomer("閉じるテスト商事")
+        Dim closing = Function(frm As Form) JobDialogs.Answer(Sub() frm.Close(), reply:=DialogResult.No)
+
+        Dim est As New FrmEstimateReg
+        est.Show()
+        est.txtCustomerCD.Text = CStr(iCustomerCD)
+        RegTestData.PressEnter(est.txtCustomerCD)
+        est.txtSubject.Text = "見積"
+        est.cboStaff.SelectedValue = iStaffCD
+        RegTestData.EnterLine(est.grdEstimate, est.DsEstimate.Tbl_EstimateDetail, "机", "1", "1000")
+        JobDialogs.Answer(Sub() est.btnRegist.PerformClick())
+        Assert.Equal("", est.txtSubject.Text)
+        Assert.Empty(closing(est))
+        Dim sEstimateNo As String = CStr(RegTestData.Rows("SELECT MAX(EstimateNo) FROM Tbl_Estimate").Rows(0)(0))
+        est = New FrmEstimateReg(sEstimateNo)
+        est.Show()
+        Assert.Empty(closing(est))
+        est = New FrmEstimateReg(sEstimateNo)
+        est.Show()
+        est.txtSubject.Text = "見積変更"
+        Assert.Equal({"見積書登録"}, closing(est))
+
+        Dim sales As New FrmSalesReg
+        sales.Show()
+        Assert.Empty(closing(sales))
+        sales = New FrmSalesReg
+        sales.Show()
+        sales.txtCustomerCD.Text = CStr(iCustomerCD)
+        RegTestData.PressEnter(sales.txtCustomerCD)
+        sales.txtSubject.Text = "売上"
+        sales.cboStaff.SelectedValue = iStaffCD
+        RegTestData.EnterLine(sales.grdSales, sales.DsSales.Tbl_SalesDetail, "机", "1", "1000")
+        JobDialogs.Answer(Sub() sales.btnRegist.PerformClick())
+        Assert.Equal("", sales.txtSalesNo.Text)
+        Assert.Empty(closing(sales))
+        Dim sSalesNo As String = CStr(RegTestData.Rows("SELECT MAX(SalesNo) FROM Tbl_Sales").Rows(0)(0))
+        sales = New FrmSalesReg(sSalesNo)
+        sales.Show()
+        Assert.Empty(closing(sales))
+        sales = New FrmSalesReg(sSalesNo)
+        sales.Show()
+        sales.txtSubject.Text = "売上変更"
+        Assert.Equal({"売上伝票登録"}, closing(sales))
+    End Sub
+
 End Class
