@@ -37,6 +37,8 @@ Public Class ClsDataGridView
     Private intCommitState As Integer
     ''' <summary>CellValidated を終えたときのセルの値</summary>
     Private objValidatedValue As Object
+    ''' <summary>セルの確定に失敗した（Mono の EndEdit が続けて行を確定しないよう、次の一度は表を渡さない）</summary>
+    Private bCommitFailed As Boolean
 
     Private Property NewRowEditing() As Boolean
         Get
@@ -51,6 +53,20 @@ Public Class ClsDataGridView
         Get
             Return fldEditingRow.GetValue(Me) IsNot Nothing
         End Get
+    End Property
+
+    Public Overrides Property BindingContext() As BindingContext
+        Get
+            If bCommitFailed Then
+                ' Mono の EndEdit は確定に失敗すると行を確定（EndCurrentEdit）するが、.NETと同じく行は編集中のままにする
+                bCommitFailed = False
+                Return Nothing
+            End If
+            Return MyBase.BindingContext
+        End Get
+        Set(ByVal value As BindingContext)
+            MyBase.BindingContext = value
+        End Set
     End Property
 
     Private ReadOnly Property Manager() As CurrencyManager
@@ -120,8 +136,8 @@ Public Class ClsDataGridView
             Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
         End If
 
-        If OnPendingRow() Then
-            ' 新規行の中のセル移動では行を取り消さない
+        If OnPendingRow() AndAlso columnIndex <> CurrentCellAddress.X Then
+            ' 新規行の中のセル移動では行を取り消さない（同じセルのクリックは編集を始めて行を確定させる）
             NewRowEditing = False
             Try
                 Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
@@ -220,12 +236,41 @@ Public Class ClsDataGridView
     Protected Overrides Sub OnCellValidating(ByVal e As DataGridViewCellValidatingEventArgs)
         intCommitState = 0
         MyBase.OnCellValidating(e)
+        bCommitFailed = bMono AndAlso e.Cancel AndAlso IsCurrentCellInEditMode
         ' Mono は CellValidated の後で値を書くので、.NETと同じくここで値を書く（Mono の FormattedValue は解析済みの値）
         If bMono AndAlso Not e.Cancel AndAlso IsCurrentCellInEditMode AndAlso CurrentCellAddress = New Point(e.ColumnIndex, e.RowIndex) Then
             CurrentCell.Value = e.FormattedValue
             intCommitState = 1
         End If
     End Sub
+
+    Protected Overrides Sub OnDataError(ByVal displayErrorDialogIfNoHandler As Boolean, ByVal e As DataGridViewDataErrorEventArgs)
+        MyBase.OnDataError(displayErrorDialogIfNoHandler, e)
+        bCommitFailed = bMono AndAlso e.Context = DataGridViewDataErrorContexts.Commit AndAlso IsCurrentCellInEditMode AndAlso Not e.ThrowException
+    End Sub
+
+    Protected Overrides Function ProcessDataGridViewKey(ByVal e As KeyEventArgs) As Boolean
+        If Not bMono OrElse e.KeyData <> Keys.Escape Then Return MyBase.ProcessDataGridViewKey(e)
+        If IsCurrentCellInEditMode Then
+            ' Mono はセルの編集を取り消すと編集ボックスとともにフォーカスを失うので、.NETと同じくグリッドに残す
+            MyBase.ProcessDataGridViewKey(e)
+            Focus()
+            Return True
+        End If
+        ' .NETと同じく、セルを編集していないときの Esc で、まだ確定していない追加行を取り消す
+        Dim cm As CurrencyManager = Manager
+        If cm Is Nothing OrElse CurrentCellAddress.Y < 0 OrElse OnPendingRow() OrElse Not (TypeOf cm.Current Is DataRowView AndAlso DirectCast(cm.Current, DataRowView).IsNew) Then Return MyBase.ProcessDataGridViewKey(e)
+        Dim col As Integer = CurrentCellAddress.X
+        intQuiet += 1
+        Try
+            DropCurrentCell()
+            cm.CancelCurrentEdit()
+        Finally
+            intQuiet -= 1
+        End Try
+        CurrentCell = Item(col, NewRowIndex)
+        Return True
+    End Function
 
     Protected Overrides Sub OnCellValidated(ByVal e As DataGridViewCellEventArgs)
         MyBase.OnCellValidated(e)

@@ -568,7 +568,7 @@ Partial Public Class FrmEstimateReg
 
         If tabEstimate.SelectedTab.Equals(Me.tbpCost) Then
             If Not IsNothing(Me.grdCost.CurrentCell) Then
-                If Me.grdCost.RowCount > 1 Then
+                If Me.grdCost.CurrentCell.RowIndex < Me.grdCost.RowCount - 1 Then
                     ' Stepping down a row and back re-sets the current cell. This raises
                     ' CurrentCellChanged, so the input mode for the column is set again after the
                     ' tab switch.
@@ -578,7 +578,7 @@ Partial Public Class FrmEstimateReg
             End If
         Else
             If Not IsNothing(Me.grdEstimate.CurrentCell) Then
-                If Me.grdEstimate.RowCount > 1 Then
+                If Me.grdEstimate.CurrentCell.RowIndex < Me.grdEstimate.RowCount - 1 Then
                     Me.grdEstimate.CurrentCell = Me.grdEstimate(Me.grdEstimate.CurrentCell.ColumnIndex, Me.grdEstimate.CurrentCell.RowIndex + 1)
                     Me.grdEstimate.CurrentCell = Me.grdEstimate(Me.grdEstimate.CurrentCell.ColumnIndex, Me.grdEstimate.CurrentCell.RowIndex - 1)
                 End If

@@ -643,16 +643,18 @@ Partial Public Class FrmEstimateReg
         '--------------------------------------------
         '  原価金額算出
         '--------------------------------------------
+        '-- 入力中の新しい行は入力しているグリッドにしかないので、行の多い方のグリッドで算出する
+        Dim grd As DataGridView = If(grdEstimate.RowCount > grdCost.RowCount, grdEstimate, grdCost)
         '-- 数量、単価が両方存在するときのみ
-        If IsDBNull(grdCost.Item(grdCost_Suu.Index, iRowIndex).Value) = False AndAlso _
-           IsNothing(grdCost.Item(grdCost_Suu.Index, iRowIndex).Value) = False AndAlso _
-           IsDBNull(grdCost.Item(grdCost_UnitCostPrice.Index, iRowIndex).Value) = False AndAlso _
-           IsNothing(grdCost.Item(grdCost_UnitCostPrice.Index, iRowIndex).Value) = False Then
+        If IsDBNull(grd.Item(grd.Name & "_Suu", iRowIndex).Value) = False AndAlso _
+           IsNothing(grd.Item(grd.Name & "_Suu", iRowIndex).Value) = False AndAlso _
+           IsDBNull(grd.Item(grd.Name & "_UnitCostPrice", iRowIndex).Value) = False AndAlso _
+           IsNothing(grd.Item(grd.Name & "_UnitCostPrice", iRowIndex).Value) = False Then
 
             ' Cost amount = quantity × unit cost, rounded by the Fraction setting. For example, 3
             ' × 1,250 = 3,750. The amount is left untouched when either input is empty, so a typed
             ' amount survives.
-            grdCost.Item(grdCost_CostPrice.Index, iRowIndex).Value = getFraction(grdCost.Item(grdCost_Suu.Index, iRowIndex).Value * grdCost.Item(grdCost_UnitCostPrice.Index, iRowIndex).Value, fraction)
+            grd.Item(grd.Name & "_CostPrice", iRowIndex).Value = getFraction(grd.Item(grd.Name & "_Suu", iRowIndex).Value * grd.Item(grd.Name & "_UnitCostPrice", iRowIndex).Value, fraction)
         End If
 
         '--------------------------------------------
@@ -721,9 +723,11 @@ Partial Public Class FrmEstimateReg
         '  原価合計 計算
         '--------------------
         lCostPrice = 0
-        For iRow = 0 To grdCost.RowCount - 2
-            If IsDBNull(grdCost.Item(grdCost_CostPrice.Index, iRow).Value) = False Then
-                lCostPrice = lCostPrice + grdCost.Item(grdCost_CostPrice.Index, iRow).Value
+        '-- 入力中の新しい行は入力しているグリッドにしかないので、行の多い方のグリッドで合計する
+        Dim grd As DataGridView = If(grdEstimate.RowCount > grdCost.RowCount, grdEstimate, grdCost)
+        For iRow = 0 To grd.RowCount - 2
+            If IsDBNull(grd.Item(grd.Name & "_CostPrice", iRow).Value) = False Then
+                lCostPrice = lCostPrice + grd.Item(grd.Name & "_CostPrice", iRow).Value
             End If
         Next
         txtCost.Text = getInCommaNumber(lCostPrice)

@@ -706,10 +706,9 @@ Partial Public Class FrmSalesReg
         '再計算発生
         '修正中のセルがある場合
         If DirectCast(tabSales, System.Windows.Forms.TabControl).SelectedTab.Equals(tbpCost) Then
-            ' The step-down-and-back move below needs a current cell and at least one row besides
-            ' the placeholder.
+            ' The step-down-and-back move below needs a current cell with a row below it.
             If Not IsNothing(grdCost.CurrentCell) Then
-                If grdCost.RowCount > 1 Then
+                If grdCost.CurrentCell.RowIndex < grdCost.RowCount - 1 Then
                     '選択中のセルへ再度移動することはできないため
                     '一旦移動してから本来のセルへ移動する
                     grdCost.CurrentCell = grdCost.Item(grdCost.CurrentCell.ColumnIndex, grdCost.CurrentCell.RowIndex + 1)
@@ -720,7 +719,7 @@ Partial Public Class FrmSalesReg
             End If
         Else
             If Not IsNothing(grdSales.CurrentCell) Then
-                If grdSales.RowCount > 1 Then
+                If grdSales.CurrentCell.RowIndex < grdSales.RowCount - 1 Then
                     '選択中のセルへ再度移動することはできないため
                     '一旦移動してから本来のセルへ移動する
                     grdSales.CurrentCell = grdSales.Item(grdSales.CurrentCell.ColumnIndex, grdSales.CurrentCell.RowIndex + 1)

@@ -425,14 +425,15 @@ Partial Public Class FrmSalesReg
 
         sFraction = ModProperty.getPropertyValue("Fraction")
 
-        '原価
-        If Not IsDBNull(grdCost.Item(grdCost_Suu.Index, iRowIndex).Value) AndAlso _
-            Not IsNothing(grdCost.Item(grdCost_Suu.Index, iRowIndex).Value) AndAlso _
-            Not IsDBNull(grdCost.Item(grdCost_UnitCostPrice.Index, iRowIndex).Value) AndAlso _
-            Not IsNothing(grdCost.Item(grdCost_UnitCostPrice.Index, iRowIndex).Value) Then
-            grdCost.Item(grdCost_CostPrice.Index, iRowIndex).Value = _
-                modCalcTools.getFraction(grdCost.Item(grdCost_Suu.Index, iRowIndex).Value * _
-                grdCost.Item(grdCost_UnitCostPrice.Index, iRowIndex).Value, sFraction)
+        '原価（入力中の新しい行は入力しているグリッドにしかないので、行の多い方のグリッドで算出する）
+        Dim grd As DataGridView = If(grdSales.RowCount > grdCost.RowCount, grdSales, grdCost)
+        If Not IsDBNull(grd.Item(grd.Name & "_Suu", iRowIndex).Value) AndAlso _
+            Not IsNothing(grd.Item(grd.Name & "_Suu", iRowIndex).Value) AndAlso _
+            Not IsDBNull(grd.Item(grd.Name & "_UnitCostPrice", iRowIndex).Value) AndAlso _
+            Not IsNothing(grd.Item(grd.Name & "_UnitCostPrice", iRowIndex).Value) Then
+            grd.Item(grd.Name & "_CostPrice", iRowIndex).Value = _
+                modCalcTools.getFraction(grd.Item(grd.Name & "_Suu", iRowIndex).Value * _
+                grd.Item(grd.Name & "_UnitCostPrice", iRowIndex).Value, sFraction)
         End If
 
         '金額
@@ -484,9 +485,11 @@ Partial Public Class FrmSalesReg
         '原価
         Dim lCost As Long = 0
 
-        For i As Integer = 0 To grdCost.RowCount - 2
-            If Not IsDBNull(grdCost.Item(grdCost_CostPrice.Index, i).Value) Then
-                lCost = lCost + grdCost.Item(grdCost_CostPrice.Index, i).Value
+        '入力中の新しい行は入力しているグリッドにしかないので、行の多い方のグリッドで合計する
+        Dim grd As DataGridView = If(grdSales.RowCount > grdCost.RowCount, grdSales, grdCost)
+        For i As Integer = 0 To grd.RowCount - 2
+            If Not IsDBNull(grd.Item(grd.Name & "_CostPrice", i).Value) Then
+                lCost = lCost + grd.Item(grd.Name & "_CostPrice", i).Value
             End If
         Next
 

@@ -19,7 +19,7 @@ Public Class EstimateJobTests
     End Sub
 
     ''' <summary>A new estimate for one customer with two typed lines, saved with 登録.</summary>
-    Private Shared Function registEstimate(ByVal iCustomerCD As Integer, ByVal iStaffCD As Integer) As String
+    Friend Shared Function registEstimate(ByVal iCustomerCD As Integer, ByVal iStaffCD As Integer) As String
         Dim frm As New FrmEstimateReg
         Try
             frm.Show()
