@@ -855,6 +855,10 @@ Public Class FrmReceiptReg
         dtCustomer = New DsMstCustomer.Mst_CustomerDataTable
         customerTA = New solnetor.DsMstCustomerTableAdapters.Mst_CustomerTableAdapter
 
+        ' 変更のない伝票では得意先CDを確かめ直さない。得意先情報の表示し直しで変更ありとなり、
+        ' 閉じるだけで登録を聞いてしまう（Mono は閉じるときに全入力欄を検証する）
+        If Not bChgFlg Then Exit Sub
+
         ' An empty code passes here, and isReg requires it at registration.
         If txtCustomerCD.Text.Trim.Length > 0 Then
             If isInt32(txtCustomerCD.Text) Then

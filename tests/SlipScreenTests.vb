@@ -62,7 +62,7 @@ Public Class SlipScreenTests
 
     ''' <summary>
     ''' A new sales slip, and an estimate and a sales slip cleared by 登録 and opened again saved,
-    ''' close without the save question; after a change they ask it.
+    ''' and a saved receipt, close without the save question; after a change they ask it.
     ''' </summary>
     <Fact>
     Public Sub UnchangedSlipClosesWithoutAskingAndAChangedOneAsks()
@@ -112,6 +112,16 @@ Public Class SlipScreenTests
         sales.Show()
         sales.txtSubject.Text = "売上変更"
         Assert.Equal({"売上伝票登録"}, closing(sales))
+
+        ReceiptTestData.Register(#12/1/2026#, iCustomerCD, New Object() {1, "5000"})
+        Dim iReceiptNo As Integer = CInt(RegTestData.Rows("SELECT MAX(ReceiptNo) FROM Tbl_Receipt").Rows(0)(0))
+        Dim receipt As New FrmReceiptReg(iReceiptNo)
+        receipt.Show()
+        Assert.Empty(closing(receipt))
+        receipt = New FrmReceiptReg(iReceiptNo)
+        receipt.Show()
+        receipt.txtReceiptDate.Text = "2026/12/02"
+        Assert.Equal({"入金伝票登録"}, closing(receipt))
     End Sub
 
 End Class
