@@ -51,7 +51,7 @@ Partial Public Class FrmEstimateReg
         ' The text box and the date picker both show the estimate date and are set from the same
         ' value.
         txtEstimateDate.Text = Me.DsEstimate.Tbl_Estimate(0).EstimateDate.ToString("yyyy/MM/dd")
-        dtpEstimateDate.Value = Me.DsEstimate.Tbl_Estimate(0).EstimateDate
+        dtpEstimateDate.Value = Me.DsEstimate.Tbl_Estimate(0).EstimateDate.Date
         txtEstimateNo.Text = Me.DsEstimate.Tbl_Estimate(0).EstimateNo
         txtSubject.Text = Me.DsEstimate.Tbl_Estimate(0).Subject
         txtContactFor.Text = Me.DsEstimate.Tbl_Estimate(0).ContactFor

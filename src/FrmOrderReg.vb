@@ -119,7 +119,7 @@ Public Class FrmOrderReg
         End If
 
         txtOrderDate.Text = DsOrder.Tbl_Order.Item(0).OrderDate.ToString("yyyy/MM/dd")
-        dtpOrderDate.Value = DsOrder.Tbl_Order.Item(0).OrderDate
+        dtpOrderDate.Value = DsOrder.Tbl_Order.Item(0).OrderDate.Date
         txtOrderNo.Text = DsOrder.Tbl_Order.Item(0).OrderNo
         txtSubject.Text = DsOrder.Tbl_Order.Item(0).Subject
         txtContactFor.Text = DsOrder.Tbl_Order.Item(0).ContactFor

@@ -202,7 +202,7 @@ Public Class FrmReceiptReg
         txtReceiptDate.Text = DsReceipt.Tbl_Receipt(0).ReceiptDate.ToString("yyyy/MM/dd")
 
         ' This raises ValueChanged, which writes the same yyyy/MM/dd text back.
-        dtpReceiptDate.Value = DsReceipt.Tbl_Receipt(0).ReceiptDate
+        dtpReceiptDate.Value = DsReceipt.Tbl_Receipt(0).ReceiptDate.Date
 
         DsReceipt.Tbl_ReceiptDetail.Clear()
         dad.FillByReceiptNo(DsReceipt.Tbl_ReceiptDetail, iReceiptNo)

@@ -58,7 +58,7 @@ Partial Public Class FrmSalesReg
         End If
         '========================================================
         txtSalesDate.Text = DsSales.Tbl_Sales(0).SalesDate.ToString("yyyy/MM/dd")
-        dtpSalesDate.Value = DsSales.Tbl_Sales(0).SalesDate
+        dtpSalesDate.Value = DsSales.Tbl_Sales(0).SalesDate.Date
         txtSalesNo.Text = DsSales.Tbl_Sales(0).SalesNo
         txtSubject.Text = DsSales.Tbl_Sales(0).Subject
         txtContactFor.Text = DsSales.Tbl_Sales(0).ContactFor

@@ -62,7 +62,8 @@ Public Class SlipScreenTests
 
     ''' <summary>
     ''' A new sales slip, and an estimate and a sales slip cleared by 登録 and opened again saved,
-    ''' and a saved receipt, close without the save question; after a change they ask it.
+    ''' a saved receipt and an order, each dated with a time of day as slips inserted with SQL are,
+    ''' close without the save question; after a change they ask it.
     ''' </summary>
     <Fact>
     Public Sub UnchangedSlipClosesWithoutAskingAndAChangedOneAsks()
@@ -83,6 +84,7 @@ Public Class SlipScreenTests
         Assert.Equal("", est.txtSubject.Text)
         Assert.Empty(closing(est))
         Dim sEstimateNo As String = CStr(RegTestData.Rows("SELECT MAX(EstimateNo) FROM Tbl_Estimate").Rows(0)(0))
+        RegTestData.Rows("UPDATE Tbl_Estimate SET EstimateDate = GETDATE()")
         est = New FrmEstimateReg(sEstimateNo)
         est.Show()
         Assert.Empty(closing(est))
@@ -105,6 +107,7 @@ Public Class SlipScreenTests
         Assert.Equal("", sales.txtSalesNo.Text)
         Assert.Empty(closing(sales))
         Dim sSalesNo As String = CStr(RegTestData.Rows("SELECT MAX(SalesNo) FROM Tbl_Sales").Rows(0)(0))
+        RegTestData.Rows("UPDATE Tbl_Sales SET SalesDate = GETDATE()")
         sales = New FrmSalesReg(sSalesNo)
         sales.Show()
         Assert.Empty(closing(sales))
@@ -115,6 +118,7 @@ Public Class SlipScreenTests
 
         ReceiptTestData.Register(#12/1/2026#, iCustomerCD, New Object() {1, "5000"})
         Dim iReceiptNo As Integer = CInt(RegTestData.Rows("SELECT MAX(ReceiptNo) FROM Tbl_Receipt").Rows(0)(0))
+        RegTestData.Rows("UPDATE Tbl_Receipt SET ReceiptDate = GETDATE()")
         Dim receipt As New FrmReceiptReg(iReceiptNo)
         receipt.Show()
         Assert.Empty(closing(receipt))
@@ -122,6 +126,16 @@ Public Class SlipScreenTests
         receipt.Show()
         receipt.txtReceiptDate.Text = "2026/12/02"
         Assert.Equal({"入金伝票登録"}, closing(receipt))
+
+        RegTestData.Rows("INSERT INTO Tbl_Order (OrderNo, OrderDate, Subject, SupplierCD, ContactFor, Honorific, DeliveryDate, DeliveryPlace, PaymentWay, Other, StaffCD, Note, Price, Tax, TotalPrice, EstimateNo, TaxRate, RegDate, RegMachine) " &
+                         "VALUES ('26A0001', GETDATE(), '注文', " & iCustomerCD & ", '', '様', '', '', '', '', " & iStaffCD & ", '', 0, 0, 0, '', 0.08, GETDATE(), 'test')")
+        Dim order As New FrmOrderReg("26A0001")
+        order.Show()
+        Assert.Empty(closing(order))
+        order = New FrmOrderReg("26A0001")
+        order.Show()
+        order.txtSubject.Text = "注文変更"
+        Assert.Equal({"注文書登録"}, closing(order))
     End Sub
 
 End Class
