@@ -106,9 +106,9 @@ Partial Public Class FrmEstimateReg
     '''-----------------------------------------------------------------------------
     Private Sub txtTaxRate_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtTaxRate.TextChanged
         bChgFlg = True
-        ' An empty rate skips the price calculation. Validating accepts an empty rate, and isReg
-        ' rejects it at save.
-        If txtTaxRate.Text.Length > 0 Then
+        ' An empty or partly typed rate skips the price calculation. Validating accepts an empty
+        ' rate, and isReg rejects it at save.
+        If txtTaxRate.Text.Length > 0 AndAlso isDbl(txtTaxRate.Text) Then
             calcPrice()
         End If
     End Sub

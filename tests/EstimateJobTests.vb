@@ -127,6 +127,9 @@ Public Class EstimateJobTests
                                   Return True
                               End Function)
 
+            ' the rate typed again as a user does, through a lone "."
+            frm.txtTaxRate.Text = "."
+            frm.txtTaxRate.Text = ".08"
             Dim lines = frm.DsEstimate.Tbl_EstimateDetail
             Assert.Equal("事務椅子", lines(0).ProductName)
             Assert.Equal(7000D, lines(0).UnitPrice)
