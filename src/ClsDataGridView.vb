@@ -406,6 +406,12 @@ Public Class ClsDataGridView
                 If col >= 0 Then CurrentCell = Item(col, objManager.Position)
             End If
         End If
+        If NewRowEditing AndAlso CurrentCellAddress.Y >= 0 AndAlso CurrentCellAddress.Y <> NewRowIndex Then
+            ' 未確定の新規行の上に表の行が足された：.NETと同じく、下へずれた新規行に現在のセルを置く
+            Dim col As Integer = CurrentCellAddress.X
+            fldCurrentCell.SetValue(Me, Item(col, NewRowIndex))
+            fldCurrentCellAddress.SetValue(Me, New Point(col, NewRowIndex))
+        End If
         ' .NETと同じく、表に足された行にも RowsAdded を起こす
         OnRowsAdded(New DataGridViewRowsAddedEventArgs(e.NewIndex, 1))
     End Sub

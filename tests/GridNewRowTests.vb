@@ -148,8 +148,9 @@ Public Class GridNewRowTests
     End Sub
 
     ''' <summary>
-    ''' 見積作成 and 売上入力: 参照 copies a past estimate's two lines; a product code typed into the
-    ''' new row, clicked twice as the guide leaves the focus elsewhere, is saved with them.
+    ''' 見積作成 and 売上入力: 参照, pressed with the new row clicked, copies a past estimate's two lines
+    ''' above it; the new row, still current, clicked again as the guide leaves the focus elsewhere,
+    ''' takes a product code and is saved with them without an error.
     ''' </summary>
     <Theory>
     <InlineData(False)>
@@ -160,6 +161,9 @@ Public Class GridNewRowTests
         EstimateJobTests.registEstimate(RegTestData.AddCustomer("履歴元商事"), RegTestData.AddStaff("履歴元担当"))
         Dim frm As Form = openSlip(bSales)
         Try
+            Dim grd As DataGridView = lineGrid(frm)
+            frm.ActiveControl = grd
+            click(grd, "ProductCD", grd.NewRowIndex)
             JobDialogs.Answer(Sub() ctl(Of Button)(frm, "btnReference").PerformClick(), Function(f)
                                                                                            Dim guide = TryCast(f, FrmHistoryGuide)
                                                                                            If guide Is Nothing Then Return False
@@ -167,11 +171,9 @@ Public Class GridNewRowTests
                                                                                            guide.BeginInvoke(New Action(Sub() guide.selectData(0)))
                                                                                            Return True
                                                                                        End Function)
-            Dim grd As DataGridView = lineGrid(frm)
-            frm.ActiveControl = grd
-            click(grd, "ProductCD", grd.NewRowIndex)
-            click(grd, "ProductCD", grd.NewRowIndex)
             Assert.Empty(JobDialogs.Answer(Sub()
+                                               frm.ActiveControl = grd
+                                               click(grd, "ProductCD", grd.NewRowIndex)
                                                type(grd, CStr(iProductCD))
                                                press(grd, Keys.Tab)
                                            End Sub))
