@@ -381,6 +381,15 @@ Public Class ClsDataGridView
     End Sub
 
     Private Sub Manager_ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+        If objManager IsNot Nothing AndAlso e.ListChangedType = ListChangedType.ItemMoved Then
+            ' Mono の CurrencyManager は項目が並べ替えで移っても位置を変えないので、.NETと同じく現在の項目の
+            ' 移った先へ位置を移し、現在の行をその項目に付いて行かせる
+            If e.OldIndex = objManager.Position Then
+                objManager.Position = e.NewIndex
+            ElseIf e.NewIndex = objManager.Position Then
+                objManager.Position = e.OldIndex
+            End If
+        End If
         If objManager Is Nothing OrElse e.ListChangedType <> ListChangedType.ItemAdded Then Exit Sub
         Dim intRows As Integer = Rows.Count - If(HasPlaceholder, 1, 0)
         If intRows > objManager.Count Then

@@ -266,14 +266,14 @@ Partial Class FrmCustomerGuide
         'grdCustomer_CustomerGrpCD
         '
         Me.grdCustomer_CustomerGrpCD.DataPropertyName = "CustomerGrpCD"
-        Me.grdCustomer_CustomerGrpCD.DataSource = Me.DsMstCustomerGrp
-        Me.grdCustomer_CustomerGrpCD.DisplayMember = "CustomerGrp_Select.CustomerGrpName"
+        Me.grdCustomer_CustomerGrpCD.DataSource = Me.DsMstCustomerGrp.CustomerGrp_Select
+        Me.grdCustomer_CustomerGrpCD.DisplayMember = "CustomerGrpName"
         Me.grdCustomer_CustomerGrpCD.HeaderText = "得意先区分"
         Me.grdCustomer_CustomerGrpCD.Name = "grdCustomer_CustomerGrpCD"
         Me.grdCustomer_CustomerGrpCD.ReadOnly = True
         Me.grdCustomer_CustomerGrpCD.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
         Me.grdCustomer_CustomerGrpCD.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
-        Me.grdCustomer_CustomerGrpCD.ValueMember = "CustomerGrp_Select.CustomerGrpCD"
+        Me.grdCustomer_CustomerGrpCD.ValueMember = "CustomerGrpCD"
         Me.grdCustomer_CustomerGrpCD.Width = 90
         '
         'grdCustomer_RegDate

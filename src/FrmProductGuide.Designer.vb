@@ -261,26 +261,26 @@ Partial Class FrmProductGuide
         'grdProduct_ProductCategoryCD
         '
         Me.grdProduct_ProductCategoryCD.DataPropertyName = "ProductCategoryCD"
-        Me.grdProduct_ProductCategoryCD.DataSource = Me.DsMstProductCategory
-        Me.grdProduct_ProductCategoryCD.DisplayMember = "SelectProductCategory.ProductCategoryName"
+        Me.grdProduct_ProductCategoryCD.DataSource = Me.DsMstProductCategory.SelectProductCategory
+        Me.grdProduct_ProductCategoryCD.DisplayMember = "ProductCategoryName"
         Me.grdProduct_ProductCategoryCD.HeaderText = "商品区分"
         Me.grdProduct_ProductCategoryCD.Name = "grdProduct_ProductCategoryCD"
         Me.grdProduct_ProductCategoryCD.ReadOnly = True
         Me.grdProduct_ProductCategoryCD.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
         Me.grdProduct_ProductCategoryCD.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
-        Me.grdProduct_ProductCategoryCD.ValueMember = "SelectProductCategory.ProductCategoryCD"
+        Me.grdProduct_ProductCategoryCD.ValueMember = "ProductCategoryCD"
         '
         'grdProduct_MakerCD
         '
         Me.grdProduct_MakerCD.DataPropertyName = "MakerCD"
-        Me.grdProduct_MakerCD.DataSource = Me.DsMstMaker
-        Me.grdProduct_MakerCD.DisplayMember = "SelectMaker.MakerName"
+        Me.grdProduct_MakerCD.DataSource = Me.DsMstMaker.SelectMaker
+        Me.grdProduct_MakerCD.DisplayMember = "MakerName"
         Me.grdProduct_MakerCD.HeaderText = "メーカー"
         Me.grdProduct_MakerCD.Name = "grdProduct_MakerCD"
         Me.grdProduct_MakerCD.ReadOnly = True
         Me.grdProduct_MakerCD.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
         Me.grdProduct_MakerCD.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
-        Me.grdProduct_MakerCD.ValueMember = "SelectMaker.MakerCD"
+        Me.grdProduct_MakerCD.ValueMember = "MakerCD"
         '
         'grdProduct_Unit
         '

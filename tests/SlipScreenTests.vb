@@ -60,6 +60,37 @@ Public Class SlipScreenTests
         End Using
     End Sub
 
+    ''' <summary>売上入力 → 表項目カスタマイズ: ↑ three times moves 数量 up three places, ↓ twice down two, and the slip shows that order.</summary>
+    <Fact>
+    Public Sub UpAndDownKeepMovingTheSelectedColumn()
+        db.CreateDatabase("SlipColumnMoves").Dispose()
+        db.UseForProgram("SlipColumnMoves")
+        Dim shown = Function(grd As DataGridView) grd.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).Select(Function(c) c.Name).Take(8).ToArray()
+        Dim expected = {"grdSales_ProductCD", "grdSales_ProductGuide", "grdSales_ProductName", "grdSales_Type", "grdSales_ProductCategoryCD", "grdSales_Suu", "grdSales_MakerCD", "grdSales_Unit"}
+
+        Using owner As New FrmSalesReg
+            owner.Show()
+            Using f As New FrmGridColumnCustomize(owner, owner.grdSales, "売上")
+                f.Show()
+                Dim g = f.grdColumnCustomize
+                Dim listed = Function() g.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("grdColumnCustomize_ColumnObjectName").Value)).Take(8).ToArray()
+                g.CurrentCell = g(g.Columns("grdColumnCustomize_ColumnName").Index, Array.IndexOf(listed(), "grdSales_Suu"))
+                For i As Integer = 1 To 3
+                    f.btnUp.PerformClick()
+                Next
+                Assert.Equal({"grdSales_ProductCD", "grdSales_ProductGuide", "grdSales_ProductName", "grdSales_Suu", "grdSales_Type", "grdSales_ProductCategoryCD", "grdSales_MakerCD", "grdSales_Unit"}, listed())
+                f.btnDown.PerformClick()
+                f.btnDown.PerformClick()
+                Assert.Equal(expected, listed())
+                Assert.Equal({"登録", "登録終了"}, Dialogs.CloseDialogsDuring(Sub() f.btnRegist.PerformClick()))
+            End Using
+        End Using
+        Using reopened As New FrmSalesReg
+            reopened.Show()
+            Assert.Equal(expected, shown(reopened.grdSales))
+        End Using
+    End Sub
+
     ''' <summary>
     ''' A new sales slip, and an estimate and a sales slip cleared by 登録 and opened again saved,
     ''' a saved receipt and an order, each dated with a time of day as slips inserted with SQL are,
