@@ -265,6 +265,42 @@ Public Class ClsDataGridView
         End Sub
     End Class
 
+    Private Shared ReadOnly fldCurrentCellDirty As FieldInfo = GetType(DataGridView).GetField("isCurrentCellDirty", FLAGS)
+
+    ''' <summary>
+    ''' Mono の NotifyCurrentCellDirty は IsCurrentCellDirty を変えず CurrentCellDirtyStateChanged も起こさないので、
+    ''' .NETと同じく変更の有無が変わるたびに記録してイベントを起こす
+    ''' </summary>
+    Public Overrides Sub NotifyCurrentCellDirty(ByVal dirty As Boolean)
+        MyBase.NotifyCurrentCellDirty(dirty)
+        If bMono AndAlso dirty <> IsCurrentCellDirty Then
+            fldCurrentCellDirty.SetValue(Me, dirty)
+            OnCurrentCellDirtyStateChanged(EventArgs.Empty)
+        End If
+    End Sub
+
+    Protected Overrides Sub OnEditingControlShowing(ByVal e As DataGridViewEditingControlShowingEventArgs)
+        MyBase.OnEditingControlShowing(e)
+        ' Mono の編集ボックスは入力や選択をグリッドに知らせないので、.NETと同じくセルを変更ありにする。
+        ' Mono は編集のたびに編集ボックスを作り、編集を確定または取り消すと破棄するので、そこで変更なしに戻す
+        If Not bMono Then Exit Sub
+        If TypeOf e.Control Is ComboBox Then
+            AddHandler DirectCast(e.Control, ComboBox).SelectedIndexChanged, AddressOf EditingControl_ValueChanged
+        Else
+            AddHandler e.Control.TextChanged, AddressOf EditingControl_ValueChanged
+        End If
+        AddHandler e.Control.Disposed, AddressOf EditingControl_Disposed
+    End Sub
+
+    Private Sub EditingControl_ValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+        If IsCurrentCellInEditMode Then NotifyCurrentCellDirty(True)
+    End Sub
+
+    Private Sub EditingControl_Disposed(ByVal sender As Object, ByVal e As EventArgs)
+        ' グリッドとともに破棄されるときは.NETと同じく何も起こさない
+        If Not Disposing Then NotifyCurrentCellDirty(False)
+    End Sub
+
     Protected Overrides Sub OnUserAddedRow(ByVal e As DataGridViewRowEventArgs)
         ' Mono では新規行の追加をこのクラスで行う
         If Not bMono Then MyBase.OnUserAddedRow(e)

@@ -64,4 +64,34 @@ Public Class SalesRegTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' 売上入力: a saved slip's 数量 typed over in the grid's editing box, then 閉じる: the slip is
+    ''' marked changed and asks to be saved; No leaves the saved quantity.
+    ''' </summary>
+    <Fact>
+    Public Sub QuantityTypedInTheGridAsksToSaveOnClosing()
+        db.CreateDatabase("SalesGridEdit").Dispose()
+        db.UseForProgram("SalesGridEdit")
+        Dim iStaffCD As Integer = RegTestData.AddStaff("数量担当")
+        Dim iCustomerCD As Integer = RegTestData.AddCustomer("数量テスト商事")
+        Using frm As New FrmSalesReg
+            frm.Show()
+            frm.txtCustomerCD.Text = CStr(iCustomerCD)
+            RegTestData.PressEnter(frm.txtCustomerCD)
+            frm.cboStaff.SelectedValue = iStaffCD
+            RegTestData.EnterLine(frm.grdSales, frm.DsSales.Tbl_SalesDetail, "机", "4", "1000")
+            JobDialogs.Answer(Sub() frm.btnRegist.PerformClick())
+        End Using
+        Dim sSalesNo As String = CStr(RegTestData.Rows("SELECT MAX(SalesNo) FROM Tbl_Sales").Rows(0)(0))
+
+        Using frm As New FrmSalesReg(sSalesNo)
+            frm.Show()
+            frm.grdSales.CurrentCell = frm.grdSales(frm.grdSales_Suu.Index, 0)
+            frm.grdSales.BeginEdit(True)
+            frm.grdSales.EditingControl.Text = "5"
+            Assert.Equal({"売上伝票登録"}, JobDialogs.Answer(Sub() frm.Close(), reply:=DialogResult.No))
+        End Using
+        Assert.Equal(4D, CDec(RegTestData.Rows("SELECT Suu FROM Tbl_SalesDetail").Rows(0)(0)))
+    End Sub
+
 End Class
