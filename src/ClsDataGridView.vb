@@ -293,9 +293,29 @@ Public Class ClsDataGridView
     End Sub
 
     Protected Overrides Sub OnDataError(ByVal displayErrorDialogIfNoHandler As Boolean, ByVal e As DataGridViewDataErrorEventArgs)
+        If bMono AndAlso e.Context = DataGridViewDataErrorContexts.Commit AndAlso IsCurrentCellInEditMode AndAlso Not CanParseEditedValue() Then
+            ' Mono は入力した文字を列の型に解析してから CellValidating を起こし、解析できないとすぐ DataError にするので、
+            ' .NETと同じく先に入力した文字で CellValidating を起こし、取り消されたら DataError は起こさない
+            Dim args As DataGridViewCellValidatingEventArgs = CType(Activator.CreateInstance(GetType(DataGridViewCellValidatingEventArgs), FLAGS, Nothing, New Object() {e.ColumnIndex, e.RowIndex, CurrentCell.EditedFormattedValue}, Nothing), DataGridViewCellValidatingEventArgs)
+            MyBase.OnCellValidating(args)
+            If args.Cancel Then
+                bCommitFailed = True
+                Exit Sub
+            End If
+        End If
         MyBase.OnDataError(displayErrorDialogIfNoHandler, e)
         bCommitFailed = bMono AndAlso e.Context = DataGridViewDataErrorContexts.Commit AndAlso IsCurrentCellInEditMode AndAlso Not e.ThrowException
     End Sub
+
+    ''' <summary>編集中のセルに入力した文字を列の型に解析できるか</summary>
+    Private Function CanParseEditedValue() As Boolean
+        Try
+            CurrentCell.ParseFormattedValue(CurrentCell.EditedFormattedValue, CurrentCell.InheritedStyle, Nothing, Nothing)
+            Return True
+        Catch
+            Return False
+        End Try
+    End Function
 
     Protected Overrides Function ProcessDataGridViewKey(ByVal e As KeyEventArgs) As Boolean
         If Not bMono OrElse e.KeyData <> Keys.Escape Then Return MyBase.ProcessDataGridViewKey(e)

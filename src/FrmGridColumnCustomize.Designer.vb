@@ -28,7 +28,7 @@ Partial Class FrmGridColumnCustomize
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmGridColumnCustomize))
         Me.lblGridName = New System.Windows.Forms.Label
         Me.lblFormName = New System.Windows.Forms.Label
-        Me.grdColumnCustomize = New System.Windows.Forms.DataGridView
+        Me.grdColumnCustomize = New solnetor.ClsDataGridView()
         Me.MstGridColumnCustomizeBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.DsGridColumnCustomize = New solnetor.DsGridColumnCustomize
         Me.btnRegist = New System.Windows.Forms.Button

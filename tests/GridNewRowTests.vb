@@ -148,6 +148,33 @@ Public Class GridNewRowTests
     End Sub
 
     ''' <summary>
+    ''' 売上入力: "xy" typed into a new line's 商品CD gets the screen's own message and the cell stays to
+    ''' be corrected; the product's code then fills the line.
+    ''' </summary>
+    <Fact>
+    Public Sub LettersInTheProductCodeGetTheScreensMessage()
+        useNewDatabase("GridCodeLetters")
+        Dim iProductCD As Integer = JobDialogs.AddProduct("脇机", 3000D, 5000D)
+        Dim frm As Form = openSlip(True)
+        Try
+            Dim grd As DataGridView = lineGrid(frm)
+            frm.ActiveControl = grd
+            click(grd, "ProductCD", grd.NewRowIndex)
+            Assert.Equal({"商品CD"}, Dialogs.CloseDialogsDuring(Sub()
+                                                                    type(grd, "xy")
+                                                                    press(grd, Keys.Tab)
+                                                                End Sub))
+            Assert.True(grd.IsCurrentCellInEditMode)
+            Assert.Equal("xy", grd.CurrentCell.EditedFormattedValue)
+            type(grd, CStr(iProductCD))
+            press(grd, Keys.Tab)
+            Assert.Equal("脇机", grd(grd.Columns("grdSales_ProductName").Index, 0).Value)
+        Finally
+            JobDialogs.Answer(Sub() frm.Dispose(), reply:=DialogResult.No)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' 見積作成 and 売上入力: 参照, pressed with the new row clicked, copies a past estimate's two lines
     ''' above it; the new row, still current, clicked again as the guide leaves the focus elsewhere,
     ''' takes a product code and is saved with them without an error.
