@@ -15,7 +15,10 @@ Public Class FrmMenu
             If cmdArgs(1) = "restore" Then
                 Dim frmRestore As New FrmRestore
 
+                ' 閉じた画面は破棄する（Monoでは破棄しなかった画面を終了時のファイナライザが破棄し、画面が表示した
+                ' メッセージボックスとの所有関係を外すときに、先に解放されたフォントで画面をレイアウトして異常終了する）
                 frmRestore.ShowDialog()
+                frmRestore.Dispose()
                 Me.Close()
                 Me.Dispose()
                 Return
@@ -106,6 +109,8 @@ Public Class FrmMenu
             ''' 2. 試用期間であるか　
             ''' 3. 期限30日前
             Dim dlgResult As DialogResult = frmLicenseMng.ShowDialog()
+            ' ライセンスの確認は画面の部品を使わないため、破棄した後も呼べる
+            frmLicenseMng.Dispose()
 
             Dim dayOfTrial As Integer = frmLicenseMng.getTrialRemainingDays()
             If licenseDate = Nothing OrElse licenseDate < Now.Date Then
@@ -197,6 +202,7 @@ Public Class FrmMenu
         Dim EstimateView As New FrmEstimateView
 
         EstimateView.ShowDialog()
+        EstimateView.Dispose()
         Me.Visible = True
 
     End Sub
@@ -206,6 +212,7 @@ Public Class FrmMenu
         Dim EstimateReg As New FrmEstimateReg
 
         EstimateReg.ShowDialog()
+        EstimateReg.Dispose()
         Me.Visible = True
 
     End Sub
@@ -215,6 +222,7 @@ Public Class FrmMenu
 
         Me.Visible = False
         frm.ShowDialog()
+        frm.Dispose()
         Me.Visible = True
     End Sub
 
@@ -223,6 +231,7 @@ Public Class FrmMenu
 
         Me.Visible = False
         frm.ShowDialog()
+        frm.Dispose()
         Me.Visible = True
     End Sub
 
@@ -231,6 +240,7 @@ Public Class FrmMenu
 
         Me.Visible = False
         frm.ShowDialog()
+        frm.Dispose()
         Me.Visible = True
     End Sub
 
@@ -239,6 +249,7 @@ Public Class FrmMenu
 
         Me.Visible = False
         frm.ShowDialog()
+        frm.Dispose()
         Me.Visible = True
     End Sub
 
@@ -248,6 +259,7 @@ Public Class FrmMenu
 
         Me.Visible = False
         frm.ShowDialog()
+        frm.Dispose()
         Me.Visible = True
     End Sub
 
@@ -256,6 +268,7 @@ Public Class FrmMenu
 
         Me.Visible = False
         frm.ShowDialog()
+        frm.Dispose()
         Me.Visible = True
     End Sub
 
@@ -264,6 +277,7 @@ Public Class FrmMenu
 
         Me.Visible = False
         MakeDemand.ShowDialog()
+        MakeDemand.Dispose()
         Me.Visible = True
 
     End Sub
@@ -273,6 +287,7 @@ Public Class FrmMenu
 
         Me.Visible = False
         DemandView.ShowDialog()
+        DemandView.Dispose()
         Me.Visible = True
     End Sub
 
@@ -281,6 +296,7 @@ Public Class FrmMenu
 
         Me.Visible = False
         Customer.ShowDialog()
+        Customer.Dispose()
         Me.Visible = True
     End Sub
 
@@ -289,6 +305,7 @@ Public Class FrmMenu
 
         Me.Visible = False
         CustomerGrp.ShowDialog()
+        CustomerGrp.Dispose()
         Me.Visible = True
     End Sub
 
@@ -297,6 +314,7 @@ Public Class FrmMenu
 
         Me.Visible = False
         Product.ShowDialog()
+        Product.Dispose()
         Me.Visible = True
     End Sub
 
@@ -305,6 +323,7 @@ Public Class FrmMenu
 
         Me.Visible = False
         ProductCategory.ShowDialog()
+        ProductCategory.Dispose()
         Me.Visible = True
     End Sub
 
@@ -313,6 +332,7 @@ Public Class FrmMenu
 
         Me.Visible = False
         Staff.ShowDialog()
+        Staff.Dispose()
         Me.Visible = True
     End Sub
 
@@ -321,6 +341,7 @@ Public Class FrmMenu
 
         Me.Visible = False
         Maker.ShowDialog()
+        Maker.Dispose()
         Me.Visible = True
     End Sub
 
@@ -329,6 +350,7 @@ Public Class FrmMenu
 
         Me.Visible = False
         ReceiptCategory.ShowDialog()
+        ReceiptCategory.Dispose()
         Me.Visible = True
     End Sub
 
@@ -337,6 +359,7 @@ Public Class FrmMenu
 
         Me.Visible = False
         Bank.ShowDialog()
+        Bank.Dispose()
         Me.Visible = True
     End Sub
 
@@ -345,6 +368,7 @@ Public Class FrmMenu
 
         Me.Visible = False
         SalesHistory.ShowDialog()
+        SalesHistory.Dispose()
         Me.Visible = True
     End Sub
 
@@ -353,6 +377,7 @@ Public Class FrmMenu
 
         Me.Visible = False
         TotalAcProducts.ShowDialog()
+        TotalAcProducts.Dispose()
         Me.Visible = True
     End Sub
 
@@ -361,6 +386,7 @@ Public Class FrmMenu
 
         Me.Visible = False
         TotalAcCustomer.ShowDialog()
+        TotalAcCustomer.Dispose()
         Me.Visible = True
     End Sub
 
@@ -369,6 +395,7 @@ Public Class FrmMenu
 
         Me.Visible = False
         TotalAcMonth.ShowDialog()
+        TotalAcMonth.Dispose()
         Me.Visible = True
     End Sub
     Private Sub btnReceivableList_Click(sender As System.Object, e As System.EventArgs) Handles btnReceivableList.Click
@@ -376,6 +403,7 @@ Public Class FrmMenu
 
         Me.Visible = False
         ReceivableList.ShowDialog()
+        ReceivableList.Dispose()
         Me.Visible = True
     End Sub
     Private Sub btnCorporationInf_Click(sender As System.Object, e As System.EventArgs) Handles btnCorporationInf.Click
@@ -383,6 +411,7 @@ Public Class FrmMenu
         Dim Corporation As New FrmCorporationInf
 
         Corporation.ShowDialog()
+        Corporation.Dispose()
         Me.Visible = True
 
     End Sub
@@ -392,6 +421,7 @@ Public Class FrmMenu
         Dim Environment As New FrmEnvironment
 
         Environment.ShowDialog()
+        Environment.Dispose()
         Me.Visible = True
 
     End Sub
@@ -401,6 +431,7 @@ Public Class FrmMenu
 
         Me.Visible = False
         Backup.ShowDialog()
+        Backup.Dispose()
         Me.Visible = True
 
     End Sub

@@ -105,6 +105,43 @@ Public Class StartJobTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The licence screen of the start, once it has shown a message, can be finalized after its font
+    ''' is gone, as Mono's exit finalizes every object in no set order.
+    ''' </summary>
+    <Fact>
+    Public Sub LicenceScreenOfTheStartOutlivesItsFontAtTheExit()
+        setFirstStartDate(Now.AddDays(-1))
+        solnetor.My.Settings.ConnectionString = ""
+
+        Dim menu As New FrmMenu
+        Dim licence As FrmLicenseMng = Nothing
+        Try
+            Dim captions = JobDialogs.Answer(Sub() menu.Show(),
+                                             Function(f)
+                                                 If Not TypeOf f Is FrmLicenseMng Then Return False
+                                                 licence = CType(f, FrmLicenseMng)
+                                                 ' 登録 with no key, then キャンセル
+                                                 licence.BeginInvoke(New Action(Sub()
+                                                                                    licence.btnReg.PerformClick()
+                                                                                    licence.btnCancel.PerformClick()
+                                                                                End Sub))
+                                                 Return True
+                                             End Function)
+            Assert.Equal({"DB接続エラー", "ライセンス情報", "ライセンス登録"}, captions)
+
+            ' a font of its own, released as the exit may release the shared default font first
+            Dim font As New Drawing.Font(licence.Font, Drawing.FontStyle.Regular)
+            licence.Font = font
+            font.Dispose()
+            Dim finalize = GetType(ComponentModel.Component).GetMethod("Finalize", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            Assert.Null(Record.Exception(Sub() finalize.Invoke(licence, Nothing)))
+        Finally
+            releaseInstance(menu)
+            menu.Dispose()
+        End Try
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Using key As RegistryKey = Registry.LocalMachine.CreateSubKey(SALES_UP_REGISTRY_SUB_KEY)
             If savedValue Is Nothing Then
