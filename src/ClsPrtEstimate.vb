@@ -77,6 +77,7 @@ Public Class ClsPrtEstimate
             frm.setMargin(iArMargin(MARGIN_TOP), iArMargin(MARGIN_LEFT), iArMargin(MARGIN_RIGHT), iArMargin(MARGIN_BOTTOM))
         End If
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub makeData(ByVal tblEstimate As DsEstimate.Tbl_EstimateDataTable, ByVal tblEstimateDetail As DsEstimate.Tbl_EstimateDetailDataTable)

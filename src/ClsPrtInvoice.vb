@@ -57,6 +57,7 @@ Public Class ClsPrtInvoice
             frm.setMargin(iArMargin(MARGIN_TOP), iArMargin(MARGIN_LEFT), iArMargin(MARGIN_RIGHT), iArMargin(MARGIN_BOTTOM))
         End If
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub makeData(ByVal tblSales As DsSales.Tbl_SalesDataTable, ByVal tblSalesDetail As DsSales.Tbl_SalesDetailDataTable)

@@ -57,6 +57,7 @@ Public Class ClsPrtOrder
             frm.setMargin(iArMargin(MARGIN_TOP), iArMargin(MARGIN_LEFT), iArMargin(MARGIN_RIGHT), iArMargin(MARGIN_BOTTOM))
         End If
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub makeData(ByVal tblOrder As DsOrder.Tbl_OrderDataTable, ByVal tblOrderDetail As DsOrder.Tbl_OrderDetailDataTable)

@@ -205,6 +205,7 @@ Public Class FrmCustomer
         frmPrev = New FrmPreview("得意先一覧", dsRpt)
         Me.Visible = False
         frmPrev.ShowDialog()
+        frmPrev.Dispose()
         Me.Visible = True
     End Sub
 #End Region

@@ -178,6 +178,7 @@ Public Class FrmDemandDetail
         frmPrev = New FrmPreview("請求書", DsTmp, "(仮)")
 
         frmPrev.ShowDialog()
+        frmPrev.Dispose()
 
     End Sub
 

@@ -137,6 +137,7 @@ Public Class FrmDemandView
                                              CInt(Me.grdDemand.Item(Me.grdDemand_CustomerCD.Index, iRowIndex).Value))
         Me.Visible = False
         frmDetail.ShowDialog()
+        frmDetail.Dispose()
         Me.Visible = True
         loadData()
     End Sub
@@ -178,6 +179,7 @@ Public Class FrmDemandView
 
         Dim frmPrev As New FrmPreview("請求書", makeDemandData(), "")
         frmPrev.ShowDialog()
+        frmPrev.Dispose()
     End Sub
 
     ''' <summary>
@@ -186,6 +188,7 @@ Public Class FrmDemandView
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         Dim frmPrev As New FrmPreview("請求一覧", Me.DsDemand, sPrintComment)
         frmPrev.ShowDialog()
+        frmPrev.Dispose()
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click

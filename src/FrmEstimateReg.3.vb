@@ -224,6 +224,7 @@ Partial Public Class FrmEstimateReg
         ' This form is hidden while the dialog is open and shown again when the dialog closes.
         Me.Visible = False
         frm.ShowDialog()
+        frm.Dispose()
         Me.Visible = True
 
     End Sub
@@ -241,6 +242,7 @@ Partial Public Class FrmEstimateReg
 
         Me.Visible = False
         frm.ShowDialog()
+        frm.Dispose()
         Me.Visible = True
 
         ' The list is reloaded after maintenance so that category edits made in the dialog show up
@@ -263,6 +265,7 @@ Partial Public Class FrmEstimateReg
 
         Me.Visible = False
         frm.ShowDialog()
+        frm.Dispose()
         Me.Visible = True
 
         ' The list is reloaded after maintenance so that maker edits made in the dialog show up in
@@ -283,6 +286,7 @@ Partial Public Class FrmEstimateReg
         frm = New FrmGridColumnCustomize(Me, Me.grdEstimate, Me.tbpEstimate.Text)
         Me.Visible = False
         frm.ShowDialog()
+        frm.Dispose()
         Me.Visible = True
 
     End Sub
@@ -297,6 +301,7 @@ Partial Public Class FrmEstimateReg
         frm = New FrmGridColumnCustomize(Me, Me.grdCost, Me.tbpCost.Text)
         Me.Visible = False
         frm.ShowDialog()
+        frm.Dispose()
         Me.Visible = True
 
     End Sub
@@ -360,6 +365,7 @@ Partial Public Class FrmEstimateReg
             showCustomerInfo(frm.sSelectedValue)
             bChgFlg = True
         End If
+        frm.Dispose()
 
     End Sub
 
@@ -562,6 +568,7 @@ Partial Public Class FrmEstimateReg
             bChgFlg = True
 
         End If
+        frm.Dispose()
 
     End Sub
 
@@ -743,6 +750,7 @@ Partial Public Class FrmEstimateReg
                     ' Moving back to the guide cell ends the edit on the name cell.
                     Me.grdCost.CurrentCell = Me.grdCost(e.ColumnIndex, e.RowIndex)
                 End If
+                frm.Dispose()
             End If
         End If
 

@@ -497,6 +497,7 @@ Partial Public Class FrmEstimateReg
                         .CurrentCell = .Item(e.ColumnIndex, e.RowIndex)
                     End With
                 End If
+                fPG.Dispose()
             End If
         End If
     End Sub

@@ -213,6 +213,7 @@ Public Class FrmEstimateView
             ' closes.
             Me.Visible = False
             dg.ShowDialog()
+            dg.Dispose()
 
             Me.Visible = True
 
@@ -233,6 +234,7 @@ Public Class FrmEstimateView
 
                 Me.Visible = False
                 dg.ShowDialog()
+                dg.Dispose()
 
                 Me.Visible = True
 
@@ -299,6 +301,7 @@ Public Class FrmEstimateView
 
         Me.Visible = False
         dg.ShowDialog()
+        dg.Dispose()
         Me.Visible = True
 
     End Sub
@@ -316,6 +319,7 @@ Public Class FrmEstimateView
             dg.setEstimateNo(Me.grdEstimate.Item(Me.grdEstimate_EstimateNo.Index, Me.grdEstimate.CurrentRow.Index).Value)
 
             dg.ShowDialog()
+            dg.Dispose()
 
             Me.Visible = True
         End If
@@ -336,6 +340,7 @@ Public Class FrmEstimateView
             dg.EstimateNo = Me.grdEstimate.Item(Me.grdEstimate_EstimateNo.Index, Me.grdEstimate.CurrentRow.Index).Value
 
             dg.ShowDialog()
+            dg.Dispose()
 
             Me.Visible = True
         End If

@@ -232,6 +232,7 @@ Public Class FrmOrderReg
 
         Me.Visible = False
         frmCustomer.ShowDialog(Me)
+        frmCustomer.Dispose()
         Me.Visible = True
 
     End Sub
@@ -241,6 +242,7 @@ Public Class FrmOrderReg
 
         Me.Visible = False
         frmProduct.ShowDialog()
+        frmProduct.Dispose()
         Me.Visible = True
     End Sub
 
@@ -250,6 +252,7 @@ Public Class FrmOrderReg
 
         Me.Visible = False
         frmProductCategory.ShowDialog()
+        frmProductCategory.Dispose()
         Me.Visible = True
 
         ' The category list is reloaded afterwards so the grid's combo column shows changes made
@@ -265,6 +268,7 @@ Public Class FrmOrderReg
 
         Me.Visible = False
         frmMaker.ShowDialog()
+        frmMaker.Dispose()
         Me.Visible = True
 
         ' The maker list is reloaded for the same reason.
@@ -365,6 +369,7 @@ Public Class FrmOrderReg
             showSupplierInfo(frmGuid.sSelectedValue)
             bChgFlg = True
         End If
+        frmGuid.Dispose()
     End Sub
     ''' <summary>
     ''' With no match, both boxes are left unchanged.
@@ -554,6 +559,7 @@ Public Class FrmOrderReg
                 ' Moving back to the guide button cell ends the edit on the name cell.
                 grdDetail.CurrentCell = grdDetail(e.ColumnIndex, e.RowIndex)
             End If
+            frmGuide.Dispose()
 
         End If
 

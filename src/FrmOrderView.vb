@@ -208,6 +208,7 @@ Public Class FrmOrderView
             Dim f As FrmOrderReg = New FrmOrderReg(CType(grdOrder.Item(grdOrder_OrderNo.Index, e.RowIndex).Value, String))
             Me.Visible = False
             f.ShowDialog()
+            f.Dispose()
             Me.Visible = True
         End If
     End Sub
@@ -222,6 +223,7 @@ Public Class FrmOrderView
             Dim f As FrmOrderReg = New FrmOrderReg(CType(grdOrder.Item(grdOrder_OrderNo.Index, e.RowIndex).Value, String))
             Me.Visible = False
             f.ShowDialog()
+            f.Dispose()
             Me.Visible = True
         End If
     End Sub
@@ -286,6 +288,7 @@ Public Class FrmOrderView
         Dim f As FrmOrderReg = New FrmOrderReg()
         Me.Visible = False
         f.ShowDialog(Me)
+        f.Dispose()
         Me.Visible = True
     End Sub
 

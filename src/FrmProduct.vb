@@ -206,6 +206,7 @@ Public Class FrmProduct
                                   grdProduct.Item(grdProduct_UnitPrice.Index, iRow).FormattedValue)
         Me.Visible = False
         frm.ShowDialog()
+        frm.Dispose()
         Me.Visible = True
     End Sub
 #End Region

@@ -165,6 +165,7 @@ Public Class FrmReceiptReg
         ' combo column shows categories changed there.
         Me.Visible = False
         dlg.ShowDialog()
+        dlg.Dispose()
         Me.Visible = True
 
         DsMstReceiptCategory.SelectReceiptCategory.Clear()
@@ -238,6 +239,7 @@ Public Class FrmReceiptReg
             Call showCustomerInfo(dlg.sSelectedValue)
             bChgFlg = True
         End If
+        dlg.Dispose()
 
     End Sub
 

@@ -173,6 +173,7 @@ Public Class FrmReceiptView
                 Dim frmReg As FrmReceiptReg = New FrmReceiptReg(CInt(Me.grdReceipt.Item(Me.grdReceipt_ReceiptNo.Index, e.RowIndex).Value))
                 Me.Visible = False
                 frmReg.ShowDialog()
+                frmReg.Dispose()
                 Me.Visible = True
             End If
         End If
@@ -186,6 +187,7 @@ Public Class FrmReceiptView
                 Dim frmReg As FrmReceiptReg = New FrmReceiptReg(CInt(Me.grdReceipt.Item(Me.grdReceipt_ReceiptNo.Index, e.RowIndex).Value))
                 Me.Visible = False
                 frmReg.ShowDialog()
+                frmReg.Dispose()
                 Me.Visible = True
             End If
         End If
@@ -244,6 +246,7 @@ Public Class FrmReceiptView
         Dim frmReg As FrmReceiptReg = New FrmReceiptReg
         Me.Visible = False
         frmReg.ShowDialog()
+        frmReg.Dispose()
         Me.Visible = True
     End Sub
 

@@ -300,6 +300,7 @@ Public Class FrmReceivableList
         ' This prints whatever DsReceivableList holds now, together with the comment from the last
         ' search. Before any search the comment is Nothing.
         frmPrint.ShowDialog()
+        frmPrint.Dispose()
 
     End Sub
 

@@ -487,6 +487,7 @@ Public Class FrmSalesHistory
             Dim f As New FrmSalesReg(CStr(Me.grdSalesHistory(Me.grdSalesHistory_SalesNo.Index, e.RowIndex).Value))
             Me.Visible = False
             f.ShowDialog()
+            f.Dispose()
 
             Me.Visible = True
 
@@ -541,6 +542,7 @@ Public Class FrmSalesHistory
         ' caption is Nothing.
         Dim f As New FrmPreview("販売履歴", Me.DsSalesHistory, sPrintComment)
         f.ShowDialog()
+        f.Dispose()
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click

@@ -314,6 +314,7 @@ Partial Public Class FrmSalesReg
         ' The form is hidden while the modal dialog is open and shown again when it closes.
         Me.Visible = False
         pfrm.ShowDialog()
+        pfrm.Dispose()
         Me.Visible = True
     End Sub
 
@@ -330,6 +331,7 @@ Partial Public Class FrmSalesReg
 
         Me.Visible = False
         pfrm.ShowDialog()
+        pfrm.Dispose()
         Me.Visible = True
 
         ' The category list is reloaded after maintenance so that edits made in the dialog are
@@ -351,6 +353,7 @@ Partial Public Class FrmSalesReg
 
         Me.Visible = False
         pfrm.ShowDialog()
+        pfrm.Dispose()
         Me.Visible = True
 
         ' The maker list is reloaded after maintenance for the same reason.
@@ -370,6 +373,7 @@ Partial Public Class FrmSalesReg
         Dim pfrm As New FrmGridColumnCustomize(Me, grdSales, tbpSales.Text)
         Me.Visible = False
         pfrm.ShowDialog()
+        pfrm.Dispose()
         Me.Visible = True
     End Sub
 
@@ -385,6 +389,7 @@ Partial Public Class FrmSalesReg
         Dim pfrm As New FrmGridColumnCustomize(Me, grdCost, tbpCost.Text)
         Me.Visible = False
         pfrm.ShowDialog()
+        pfrm.Dispose()
         Me.Visible = True
     End Sub
 
@@ -483,6 +488,7 @@ Partial Public Class FrmSalesReg
             showCustomerInfo(pfrm.sSelectedValue)
             bChgFlg = True
         End If
+        pfrm.Dispose()
     End Sub
 
     ''' <summary>
@@ -694,6 +700,7 @@ Partial Public Class FrmSalesReg
             '変更フラグをTRUE
             bChgFlg = True
         End If
+        pfrm.Dispose()
 
     End Sub
 
@@ -927,6 +934,7 @@ Partial Public Class FrmSalesReg
                 ' focus to where the user clicked.
                 grdCost.CurrentCell = grdCost.Item(e.ColumnIndex, wRowIndex)
             End If
+            pfrm.Dispose()
         End If
     End Sub
 #End Region

@@ -336,6 +336,7 @@ Partial Public Class FrmSalesReg
                 ' above on the product name cell.
                 grdSales.CurrentCell = grdSales.Item(e.ColumnIndex, e.RowIndex)
             End If
+            frmSearch.Dispose()
         End If
     End Sub
 

@@ -372,6 +372,7 @@ Partial Public Class FrmSalesReg
 
         Dim prtFrm As New FrmPreview("請求書", DsPrtDemand, "")
         prtFrm.ShowDialog()
+        prtFrm.Dispose()
 
     End Sub
 

@@ -228,6 +228,7 @@ Public Class FrmSalesView
             ' changes show only after the next search.
             Me.Visible = False
             frmSalesReg.ShowDialog()
+            frmSalesReg.Dispose()
             Me.Visible = True
         End If
     End Sub
@@ -243,6 +244,7 @@ Public Class FrmSalesView
 
                 Me.Visible = False
                 frmSalesReg.ShowDialog()
+                frmSalesReg.Dispose()
                 Me.Visible = True
             End If
         End If
@@ -289,6 +291,7 @@ Public Class FrmSalesView
         frmSalesReg = New FrmSalesReg()
         Me.Visible = False
         frmSalesReg.ShowDialog()
+        frmSalesReg.Dispose()
         Me.Visible = True
     End Sub
     
@@ -299,6 +302,7 @@ Public Class FrmSalesView
         frmPrevew = New FrmPreview("売上一覧", Me.DsSales, Me.sComment)
         Me.Visible = False
         frmPrevew.ShowDialog()
+        frmPrevew.Dispose()
         Me.Visible = True
     End Sub
 

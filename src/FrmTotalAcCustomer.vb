@@ -460,6 +460,7 @@ Public Class FrmTotalAcCustomer
             ' The form is hidden while the child is shown modally and reappears when it closes.
             Me.Visible = False
             fChild.ShowDialog()
+            fChild.Dispose()
             Me.Visible = True
         ElseIf e.ColumnIndex = grdTotal_TotalAcProducts.Index Then
             ' 売上商品別集計 
@@ -467,6 +468,7 @@ Public Class FrmTotalAcCustomer
                                             sProductCD, sProductName, sProductName_Like, sProductCategoryCD)
             Me.Visible = False
             fChild.ShowDialog()
+            fChild.Dispose()
             Me.Visible = True
 
         End If
@@ -503,6 +505,7 @@ Public Class FrmTotalAcCustomer
         ' The report is built from the rows of the last search and its search comment.
         Dim prt_label1 As New FrmPreview("得意先別売上集計表", Me.DsTotalAcCustomer, sPrintComment)
         prt_label1.ShowDialog()
+        prt_label1.Dispose()
 
     End Sub
 

@@ -190,6 +190,7 @@ Public Class FrmTotalAcMonth
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         Dim prt_label1 As New FrmPreview("得意先月別売上集計表", Me.DsTotalAcMonth, sPrintComment)
         prt_label1.ShowDialog()
+        prt_label1.Dispose()
 
     End Sub
 

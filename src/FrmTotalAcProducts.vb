@@ -511,12 +511,14 @@ Public Class FrmTotalAcProducts
             ' time.
             Me.Visible = False
             frmnew.ShowDialog()
+            frmnew.Dispose()
             Me.Visible = True
             '                                                                   ↓得意先別集計
         ElseIf e.ColumnIndex = grdTotal_TotalAcCustomer.Index Then
             frmnew = New FrmTotalAcCustomer(sSalesDateFrom, sSalesDateTo, sCustomerCD, sCustomerName, sCustomerName_Like, sCustomerGrpCD, sProductCD, sProductName, sProductName_Like, sCategoryCD)
             Me.Visible = False
             frmnew.ShowDialog()
+            frmnew.Dispose()
             Me.Visible = True
         End If
 
@@ -577,6 +579,7 @@ Public Class FrmTotalAcProducts
         Dim fPreview As New FrmPreview("商品別売上集計表", DsTotalAcProducts, sPrintComment)
 
         fPreview.ShowDialog()
+        fPreview.Dispose()
 
     End Sub
 
