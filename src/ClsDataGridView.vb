@@ -149,6 +149,12 @@ Public Class ClsDataGridView
         Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
     End Function
 
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' Mono は破棄するときに列と行を消して現在のセルを外し、行を確定する。.NETと同じく、破棄では行を確定しない
+        If bMono AndAlso disposing Then DropCurrentCell()
+        MyBase.Dispose(disposing)
+    End Sub
+
     Private Function EndRowEdit(ByVal cm As CurrencyManager) As Boolean
         Try
             cm.EndCurrentEdit()

@@ -266,4 +266,22 @@ Public Class GridNewRowTests
         Assert.Equal(18000D, CDec(line("Cost")))
     End Sub
 
+    ''' <summary>商品区分 shown and disposed as the menu does, closed after a click into the new row: no message.</summary>
+    <Fact>
+    Public Sub ScreenClosedOnItsNewRowShowsNoMessage()
+        useNewDatabase("GridCloseOnNewRow")
+        Dim frm As New FrmProductCategory
+        Dim captions = JobDialogs.Answer(Sub()
+                                             frm.ShowDialog()
+                                             frm.Dispose()
+                                         End Sub, Function(f)
+                                                      If f IsNot frm Then Return False
+                                                      frm.ActiveControl = frm.grdProductCategory
+                                                      click(frm.grdProductCategory, "ProductCategoryName", frm.grdProductCategory.NewRowIndex)
+                                                      frm.btnClose.PerformClick()
+                                                      Return True
+                                                  End Function)
+        Assert.Single(captions)
+    End Sub
+
 End Class
