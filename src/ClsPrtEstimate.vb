@@ -152,12 +152,12 @@ Public Class ClsPrtEstimate
         Next
 
         '　最大行数より数が少ない場合、空白明細を追加
-        If tblEstimateDetail.Count <= iMaxRow Then
+        If oEstimateData.Tbl_EstimateDetail.Count <= iMaxRow Then
             Dim iCnt As Integer
             ' Padding fills the page to iMaxRow rows. The Fix term is 1 only when the count is a
             ' multiple of iMaxRow, which turns the divisor into iMaxRow + 1. With iMaxRow 15, a
             ' count of 4 adds 11 blank rows, 15 adds none and 0 adds 15.
-            For iCnt = 0 To iMaxRow - (tblEstimateDetail.Count Mod (iMaxRow + Fix((iMaxRow - tblEstimateDetail.Count Mod iMaxRow) / iMaxRow))) - 1
+            For iCnt = 0 To iMaxRow - (oEstimateData.Tbl_EstimateDetail.Count Mod (iMaxRow + Fix((iMaxRow - oEstimateData.Tbl_EstimateDetail.Count Mod iMaxRow) / iMaxRow))) - 1
                 rowEstimateDetail = oEstimateData.Tbl_EstimateDetail.NewRow
                 rowEstimateDetail.EstimateNo = tblEstimate.Item(0).EstimateNo
                 ' After the loop lRowCnt equals the detail count, so blank rows are numbered on
