@@ -135,11 +135,11 @@ Namespace DsReceivableListTableAdapters
                 "                                             AS Tax, NULL AS SalesPrice" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                       FROM             Tbl_Demand" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                       WHERE           (DemandYearMonth = @LastMonth)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
-                "                       UNION" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
+                "                       UNION ALL" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                       SELECT          Tbl_Sales.CustomerCD, Tbl_Sales.TotalPrice AS LastCharge, NULL " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                                             AS ReceiptAmount, NULL AS SalesPriceNonTax, NULL " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                                             AS Tax, NULL AS SalesPrice" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
-                "                       FROM            Tbl_Sales INNER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
+                "                       FROM            Tbl_Sales LEFT OUTER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                                                 (SELECT          CustomerCD, DemandDateTo" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                                                    FROM             Tbl_Demand AS Tbl_Demand_1" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                                                    WHERE            (DemandYearMonth = @LastMonth)) " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
@@ -156,7 +156,7 @@ Namespace DsReceivableListTableAdapters
                 "                                             (RIGHT(YEAR(Tbl_Sales.SalesDate), 4) " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                                             + '/' + RIGHT(REPLACE(STR(MONTH(Tbl_Sales.SalesDate)), ' ', " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                                             '0'), 2) = @LastMonth)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
-                "                       UNION" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
+                "                       UNION ALL" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                       SELECT          Tbl_Receipt.CustomerCD, - (1 * Tbl_Receipt.Amount) " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                                             AS LastCharge, NULL AS ReceiptAmount, NULL " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                                             AS SalesPriceNonTax, NULL AS Tax, NULL AS SalesPrice" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
@@ -177,14 +177,14 @@ Namespace DsReceivableListTableAdapters
                 "                                             (RIGHT(YEAR(Tbl_Receipt.ReceiptDate), 4) " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                                             + '/' + RIGHT(REPLACE(STR(MONTH(Tbl_Receipt.ReceiptDate)), ' ', " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                                             '0'), 2) = @LastMonth)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
-                "                       UNION" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
+                "                       UNION ALL" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                       SELECT          CustomerCD, NULL AS LastCharge, NULL AS ReceiptAmount, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                                             Price AS SalesPriceNonTax, Tax, TotalPrice AS SalesPrice" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                       FROM            Tbl_Sales AS Tbl_Sales_1" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                       WHERE           (RIGHT(YEAR(SalesDate), 4) " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                                             + '/' + RIGHT(REPLACE(STR(MONTH(SalesDate)), ' ', '0'), 2) " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                                             = @ThisMonth) AND (DelDate IS NULL)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
-                "                       UNION" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
+                "                       UNION ALL" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                       SELECT          CustomerCD, NULL AS LastCharge, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                                             Amount AS ReceiptAmount, NULL AS SalesPriceNonTax, NULL " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                                             AS Tax, NULL AS SalesPrice" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
