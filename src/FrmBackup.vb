@@ -49,8 +49,8 @@ Public Class FrmBackup
         dlSaveFile.FileName = ""
 
         '初期表示するディレクトリ
-        If txtFileName.Text.Length > 0 Then
-            dlSaveFile.InitialDirectory = txtFileName.Text
+        If txtFileName.Text.Trim.Length > 0 AndAlso txtFileName.Text.IndexOfAny(System.IO.Path.GetInvalidPathChars) < 0 Then
+            dlSaveFile.InitialDirectory = System.IO.Path.GetDirectoryName(txtFileName.Text)
         Else
             dlSaveFile.InitialDirectory = "C:\SalesUp"
         End If
@@ -128,6 +128,9 @@ Public Class FrmBackup
 
         Catch ex As Exception
             MsgBox("DBバックアップに失敗しました。" & vbCrLf & vbCrLf & ex.ToString, MsgBoxStyle.OkOnly, "DBバックアップ")
+        Finally
+            Command.Dispose()
+            Connection.Dispose()
         End Try
 
     End Sub
