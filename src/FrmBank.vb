@@ -34,19 +34,31 @@ Public Class FrmBank
     '-------------------------------------------------------------------------------
     Private Sub chkSearchDel_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkSearchDel.CheckedChanged
         ' Answering No falls through to the reload, which throws the edits away. After Cancel or a
-        ' failed save, the grid is not reloaded.
+        ' failed save, the grid is not reloaded and the box is set back.
         If bIsEdit Then
             Select Case MsgBox("データが変更されています。" + ControlChars.CrLf + _
                                 "登録しますか？", MsgBoxStyle.YesNoCancel, "登録")
                 Case MsgBoxResult.Yes
                     If Not regData() Then
+                        revertSearchDel()
                         Exit Sub
                     End If
                 Case MsgBoxResult.Cancel
+                    revertSearchDel()
                     Exit Sub
             End Select
         End If
         loadData()
+    End Sub
+
+    '-------------------------------------------------------------------------------
+    '   削除済みを含むチェックボックスを戻す
+    '-------------------------------------------------------------------------------
+    Private Sub revertSearchDel()
+        ' The handler is detached meanwhile, so setting the box back neither prompts nor reloads.
+        RemoveHandler chkSearchDel.CheckedChanged, AddressOf chkSearchDel_CheckedChanged
+        chkSearchDel.Checked = Not chkSearchDel.Checked
+        AddHandler chkSearchDel.CheckedChanged, AddressOf chkSearchDel_CheckedChanged
     End Sub
 #End Region
 
