@@ -34,15 +34,26 @@ Public Class FrmCustomerGrp
             Select Case MsgBox("データが変更されています。" & vbCrLf & "登録しますか？", MsgBoxStyle.YesNoCancel, "登録")
                 Case MsgBoxResult.Yes
                     ' On a failed save the reload is skipped so the unsaved edits stay in the
-                    ' grid.
-                    If regData() = False Then Exit Sub
+                    ' grid, and the box is set back.
+                    If regData() = False Then
+                        revertSearchDel()
+                        Exit Sub
+                    End If
                 Case MsgBoxResult.Cancel
+                    revertSearchDel()
                     Exit Sub
             End Select
         End If
 
         ' データ取得
         loadData()
+    End Sub
+
+    Private Sub revertSearchDel()
+        ' The handler is detached meanwhile, so setting the box back neither prompts nor reloads.
+        RemoveHandler chkSearchDel.CheckedChanged, AddressOf chkSearchDel_CheckedChanged
+        chkSearchDel.Checked = Not chkSearchDel.Checked
+        AddHandler chkSearchDel.CheckedChanged, AddressOf chkSearchDel_CheckedChanged
     End Sub
 
     Private Sub grdCustomerGrp_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) _
