@@ -147,9 +147,11 @@ Public Class FrmDemandDetail
         End If
 
         ' The note is overwritten with the unsaved text so the preview shows what is on screen.
-        ' Only row 0 gets it; a copy row keeps the note from the database.
+        ' Every row gets it, including a copy row.
         DsTmp.Tbl_Demand.NoteColumn.ReadOnly = False
-        DsTmp.Tbl_Demand(0).Note = txtNote.Text
+        For i As Integer = 0 To DsTmp.Tbl_Demand.Count - 1
+            DsTmp.Tbl_Demand(i).Note = txtNote.Text
+        Next
 
 
         ' 請求明細情報を取得 
