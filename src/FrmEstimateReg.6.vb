@@ -365,6 +365,10 @@ Partial Public Class FrmEstimateReg
         adapTran.AddTableAdapter(adapEstimate)
         adapTran.AddTableAdapter(adapEstimateDetail)
 
+        ' An Update that fails part way has already accepted the rows it wrote, so the dataset is
+        ' kept as it is now and put back on rollback, and a retry sends every row again.
+        Dim dsEstimateKeep As DataSet = DsEstimate.Copy()                                  ' 登録前データセット
+
         Try
             adapTran.BeginTransaction()
 
@@ -474,6 +478,8 @@ Partial Public Class FrmEstimateReg
         Catch ex As Exception
 
             adapTran.Rollback()
+            DsEstimate.Clear()
+            DsEstimate.Merge(dsEstimateKeep)
             MsgBox("登録に失敗しました。" & vbCrLf & vbCrLf & ex.ToString, MsgBoxStyle.OkOnly, "登録")
             Return False
 
@@ -558,30 +564,33 @@ Partial Public Class FrmEstimateReg
         Dim sonand As Data.SqlClient.SqlCommand
         Dim sonection As New Data.SqlClient.SqlConnection(My.Settings.DBConnectionString)
         sonection.Open()
-        Dim ReadData As Data.SqlClient.SqlDataReader
+        Dim ReadData As Data.SqlClient.SqlDataReader = Nothing
+        Try
 
-        ' MAX on the number text works because every number has the same head, a two-digit year
-        ' and a four-digit zero-padded sequence. The LIKE filter keeps only this year's numbers.
-        ' When a new year starts, no row matches and numbering restarts at 0001.
-        sSql = "SELECT MAX(EstimateNo) MAX_EstimateNo FROM Tbl_Estimate WHERE EstimateNo LIKE @EstimateNoHead + '%'"
-        sonand = New Data.SqlClient.SqlCommand(sSql, sonection)
-        sonand.Parameters.AddWithValue("@EstimateNoHead", sEstimateNoHead)
-        ReadData = sonand.ExecuteReader
+            ' MAX on the number text works because every number has the same head, a two-digit year
+            ' and a four-digit zero-padded sequence. The LIKE filter keeps only this year's numbers.
+            ' When a new year starts, no row matches and numbering restarts at 0001.
+            sSql = "SELECT MAX(EstimateNo) MAX_EstimateNo FROM Tbl_Estimate WHERE EstimateNo LIKE @EstimateNoHead + '%'"
+            sonand = New Data.SqlClient.SqlCommand(sSql, sonection)
+            sonand.Parameters.AddWithValue("@EstimateNoHead", sEstimateNoHead)
+            ReadData = sonand.ExecuteReader
 
-        If ReadData.Read = True Then
-            If IsDBNull(ReadData("MAX_EstimateNo")) = False Then
-                ' Skip the configured head and the two year digits and parse the rest as the
-                ' sequence. For example, a head of length 2 and the value "xx240123" gives 123.
-                iEstimateNoMax = CInt(ReadData("MAX_EstimateNo").ToString.Substring(sEstimateNoHeadStr.Length + 2))
+            If ReadData.Read = True Then
+                If IsDBNull(ReadData("MAX_EstimateNo")) = False Then
+                    ' Skip the configured head and the two year digits and parse the rest as the
+                    ' sequence. For example, a head of length 2 and the value "xx240123" gives 123.
+                    iEstimateNoMax = CInt(ReadData("MAX_EstimateNo").ToString.Substring(sEstimateNoHeadStr.Length + 2))
+                Else
+                    iEstimateNoMax = 0
+                End If
             Else
                 iEstimateNoMax = 0
             End If
-        Else
-            iEstimateNoMax = 0
-        End If
 
-        ReadData.Close()
-        sonection.Close()
+        Finally
+            If ReadData IsNot Nothing Then ReadData.Close()
+            sonection.Close()
+        End Try
 
         ' Stop at 9999, because the next number would need five digits and lose the fixed width
         ' that keeps the text MAX in numeric order. Inside regData's Try, this exception rolls
