@@ -205,7 +205,7 @@ Public Class FrmEstimateView
     Private Sub grdEstimate_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grdEstimate.CellContentClick
         ' Only the Edit button column opens the editor. The hidden EstimateNo column supplies the
         ' key.
-        If e.ColumnIndex = Me.grdEstimate_Edit.Index Then
+        If e.ColumnIndex = Me.grdEstimate_Edit.Index AndAlso e.RowIndex >= 0 Then
 
             Dim dg As FrmEstimateReg = New FrmEstimateReg(Me.grdEstimate.Item(Me.grdEstimate_EstimateNo.Index, e.RowIndex).Value)
 
