@@ -38,6 +38,7 @@ Public Class FrmGridColumnCustomize
             Me.DsGridColumnCustomize.Mst_GridColumnCustomize(i).Visible = Me.DsGridColumnCustomize.Mst_GridColumnCustomize(i).DefaultVisible
             Me.DsGridColumnCustomize.Mst_GridColumnCustomize(i).Width = Me.DsGridColumnCustomize.Mst_GridColumnCustomize(i).DefaultWidth
         Next
+        bIsChange = True
     End Sub
 
     Private Sub btnUp_Click(sender As System.Object, e As System.EventArgs) Handles btnUp.Click
@@ -60,6 +61,7 @@ Public Class FrmGridColumnCustomize
                 Me.DsGridColumnCustomize.Mst_GridColumnCustomize(i).Sort = Me.DsGridColumnCustomize.Mst_GridColumnCustomize(i).Sort + 1
             End If
         Next
+        bIsChange = True
 
     End Sub
 
@@ -81,6 +83,7 @@ Public Class FrmGridColumnCustomize
                 Me.DsGridColumnCustomize.Mst_GridColumnCustomize(i).Sort = Me.DsGridColumnCustomize.Mst_GridColumnCustomize(i).Sort + 1
             End If
         Next
+        bIsChange = True
     End Sub
 
     Private Sub grdColumnCustomize_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles grdColumnCustomize.CellBeginEdit
