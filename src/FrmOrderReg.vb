@@ -833,7 +833,7 @@ Public Class FrmOrderReg
     End Sub
 
     Private Sub btnInsertRow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInsertRow.Click
-        If IsNothing(grdDetail.CurrentRow) Then
+        If IsNothing(grdDetail.CurrentRow) OrElse grdDetail.CurrentRow.IsNewRow Then
             Exit Sub
         End If
 
@@ -973,7 +973,7 @@ Public Class FrmOrderReg
     ''' save.
     ''' </summary>
     Private Sub btnDelRow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelRow.Click
-        If IsNothing(grdDetail.CurrentRow) Then
+        If IsNothing(grdDetail.CurrentRow) OrElse grdDetail.CurrentRow.IsNewRow Then
             Exit Sub
         End If
 
@@ -1236,11 +1236,11 @@ Public Class FrmOrderReg
         'データ設定.
         Dim iNewDetailNo As Integer = 0
         ' Renumbers DetailNo as 1, 2, 3… in table order, skipping deleted rows, which closes the
-        ' gaps left by row deletion. OrderNo is written to details only for a new order; existing
-        ' details keep theirs.
+        ' gaps left by row deletion. OrderNo is written to every detail that does not already
+        ' carry this order's number.
         For Each rowDetail As DsOrder.Tbl_OrderDetailRow In DsOrder.Tbl_OrderDetail.Rows
             If Not rowDetail.RowState = DataRowState.Deleted Then
-                If txtOrderNo.Text.Length = 0 Then
+                If txtOrderNo.Text.Length = 0 OrElse Not rowOrder.OrderNo.Equals(rowDetail("OrderNo")) Then
                     rowDetail.OrderNo = rowOrder.OrderNo
                 End If
 
@@ -1271,28 +1271,31 @@ Public Class FrmOrderReg
         Dim rd As SqlClient.SqlDataReader
 
         cn = New SqlConnection(My.Settings.DBConnectionString)
-        cn.Open()
+        Try
+            cn.Open()
 
-        ' The LIKE prefix limits the search to this year's numbers, so each year starts again at
-        ' A0001. MAX compares strings, which matches numeric order only because every number has
-        ' the same fixed width.
-        sql = "SELECT MAX(OrderNo) MAX_OrderNo FROM Tbl_Order WHERE OrderNo LIKE @OrderNoPrefix"
-        cmd = New SqlCommand(sql, cn)
-        cmd.Parameters.AddWithValue("@OrderNoPrefix", sYear & "%")
-        rd = cmd.ExecuteReader
-        ' No row, or a NULL maximum, means there is no order yet this year. A0000 then makes the
-        ' first number A0001.
-        If rd.Read Then
-            If Not IsDBNull(rd.Item("MAX_OrderNo")) Then
-                sNextNoSeq = rd.Item("MAX_OrderNo")
+            ' The LIKE prefix limits the search to this year's numbers, so each year starts again at
+            ' A0001. MAX compares strings, which matches numeric order only because every number has
+            ' the same fixed width.
+            sql = "SELECT MAX(OrderNo) MAX_OrderNo FROM Tbl_Order WHERE OrderNo LIKE @OrderNoPrefix"
+            cmd = New SqlCommand(sql, cn)
+            cmd.Parameters.AddWithValue("@OrderNoPrefix", sYear & "%")
+            rd = cmd.ExecuteReader
+            ' No row, or a NULL maximum, means there is no order yet this year. A0000 then makes the
+            ' first number A0001.
+            If rd.Read Then
+                If Not IsDBNull(rd.Item("MAX_OrderNo")) Then
+                    sNextNoSeq = rd.Item("MAX_OrderNo")
+                Else
+                    sNextNoSeq = sYear & "A0000"
+                End If
             Else
                 sNextNoSeq = sYear & "A0000"
             End If
-        Else
-            sNextNoSeq = sYear & "A0000"
-        End If
-        rd.Close()
-        cn.Close()
+            rd.Close()
+        Finally
+            cn.Close()
+        End Try
 
         '次の番号を採番.
         sNoSeq = sNextNoSeq.Substring(sYear.Length, 5)
