@@ -116,7 +116,8 @@ Public Class FrmProductPrice
 
         ' A row that already exists may not have its customer left unset.
         If e.ColumnIndex = grdProductPrice_CustomerCD.Index Then
-            If IsDBNull(grdProductPrice.Item(e.ColumnIndex, e.RowIndex).EditedFormattedValue) Then
+            If IsDBNull(grdProductPrice.Item(e.ColumnIndex, e.RowIndex).EditedFormattedValue) _
+                OrElse "".Equals(grdProductPrice.Item(e.ColumnIndex, e.RowIndex).EditedFormattedValue) Then
                 MsgBox("得意先の指定は必須です。", MsgBoxStyle.OkOnly, "得意先")
                 e.Cancel = True
             End If
