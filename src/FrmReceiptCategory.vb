@@ -24,20 +24,31 @@ Public Class FrmReceiptCategory
 
     Private Sub chkSearchDel_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkSearchDel.CheckedChanged
 
-        ' Yes saves first and stays put if the save fails. Cancel keeps the current rows. No
-        ' reloads and drops the edits.
+        ' Yes saves first and stays put if the save fails. Cancel keeps the current rows. Both set
+        ' the box back. No reloads and drops the edits.
         If bIsChg = True Then
             Dim ret As MsgBoxResult
             ret = MsgBox("内容を変更しています。" & vbCrLf & vbCrLf & "表示変更前に変更内容を登録しますか？", MsgBoxStyle.YesNoCancel, "登録")
             If ret = MsgBoxResult.Yes Then
                 If regData() = False Then
+                    revertSearchDel()
                     Exit Sub
                 End If
             ElseIf ret = MsgBoxResult.Cancel Then
+                revertSearchDel()
                 Exit Sub
             End If
         End If
         loadData()
+
+    End Sub
+
+    Private Sub revertSearchDel()
+
+        ' The handler is detached meanwhile, so setting the box back neither prompts nor reloads.
+        RemoveHandler chkSearchDel.CheckedChanged, AddressOf chkSearchDel_CheckedChanged
+        chkSearchDel.Checked = Not chkSearchDel.Checked
+        AddHandler chkSearchDel.CheckedChanged, AddressOf chkSearchDel_CheckedChanged
 
     End Sub
 
@@ -81,6 +92,7 @@ Public Class FrmReceiptCategory
         ' the code, the edit is cancelled so the box cannot stay ticked, and the delete stamps are
         ' cleared. Unticking always clears them.
         If e.ColumnIndex = grdReceiptCategory_DelFlg.Index Then
+            If grdReceiptCategory(e.ColumnIndex, e.RowIndex).EditedFormattedValue.Equals(grdReceiptCategory(e.ColumnIndex, e.RowIndex).FormattedValue) Then Exit Sub
             If grdReceiptCategory(e.ColumnIndex, e.RowIndex).EditedFormattedValue = True Then
 
                 Dim checkResult As Integer = receiptAdaptotr.getCountReceiptCategoryCD(grdReceiptCategory(grdReceiptCategory_ReceiptCategoryCD.Index, e.RowIndex).Value)
