@@ -179,7 +179,7 @@ Public Class FrmReceivableList
         whereRecevable = whereRecevable & "                        SELECT          Tbl_Sales.CustomerCD, Tbl_Sales.TotalPrice AS LastCharge, NULL " & vbNewLine
         whereRecevable = whereRecevable & "                                              AS ReceiptAmount, NULL AS SalesPriceNonTax, NULL " & vbNewLine
         whereRecevable = whereRecevable & "                                              AS Tax, NULL AS SalesPrice" & vbNewLine
-        whereRecevable = whereRecevable & "                        FROM            Tbl_Sales INNER JOIN" & vbNewLine
+        whereRecevable = whereRecevable & "                        FROM            Tbl_Sales LEFT OUTER JOIN" & vbNewLine
         whereRecevable = whereRecevable & "                                                  (SELECT          CustomerCD, DemandDateTo" & vbNewLine
         whereRecevable = whereRecevable & "                                                     FROM             Tbl_Demand AS Tbl_Demand_1" & vbNewLine
         whereRecevable = whereRecevable & "                                                     WHERE            (DemandYearMonth = '" _
