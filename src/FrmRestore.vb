@@ -64,8 +64,8 @@ Public Class FrmRestore
                                                                My.Settings.ConnectionString, ENCRYPTION_PASS)
 
                 ' The decrypted string is read by position: field 0 is the server, 1 the database,
-                ' 2 the user and 3 the password. Each field keeps the text after its last "=", so
-                ' "Data Source=SV01" gives "SV01".
+                ' 2 the user and 3 the password. Each field keeps the text after its last "=" (the
+                ' password after its first "="), so "Data Source=SV01" gives "SV01".
                 sTempConnString = ClsCommonKeyCryptosystem.DecryptString( _
                                                                My.Settings.ConnectionString, ENCRYPTION_PASS)
 
@@ -82,7 +82,7 @@ Public Class FrmRestore
                 txtUserName.Text = aConnStringSplited(2).Substring(aConnStringSplited(2).LastIndexOf("=") + 1)
 
                 ' パスワードをセットする
-                txtPassword.Text = aConnStringSplited(3).Substring(aConnStringSplited(3).LastIndexOf("=") + 1)
+                txtPassword.Text = aConnStringSplited(3).Substring(aConnStringSplited(3).IndexOf("=") + 1)
             End If
         End If
 
@@ -233,8 +233,8 @@ Public Class FrmRestore
         Dim OpenFileDialog1 As New OpenFileDialog()
 
         OpenFileDialog1.FileName = ""
-        If txtFileName.Text.Length > 0 Then
-            OpenFileDialog1.InitialDirectory = txtFileName.Text
+        If txtFileName.Text.Trim.Length > 0 AndAlso txtFileName.Text.IndexOfAny(System.IO.Path.GetInvalidPathChars) < 0 Then
+            OpenFileDialog1.InitialDirectory = System.IO.Path.GetDirectoryName(txtFileName.Text)
         Else
             OpenFileDialog1.InitialDirectory = "C:\SalesUp"
         End If
@@ -292,6 +292,9 @@ Public Class FrmRestore
             MsgBox("DB復元が終了しました。", MsgBoxStyle.OkOnly, "DB復元")
         Catch ex As Exception
             MsgBox("DB復元に失敗しました。" & vbCrLf & vbCrLf & ex.ToString, MsgBoxStyle.OkOnly, "DB復元")
+        Finally
+            cmDBAccess.Dispose()
+            Connection.Dispose()
         End Try
 
     End Sub
