@@ -208,7 +208,8 @@ Partial Public Class FrmSalesReg
         Dim iCurrentColumn As Integer
 
         If tabSales.SelectedTab.Text = "原価情報" AndAlso _
-            Not IsNothing(grdCost.CurrentRow) Then
+            Not IsNothing(grdCost.CurrentRow) AndAlso _
+            Not grdCost.CurrentRow.IsNewRow Then
             '原価情報タブから選択
 
             iCurrentRow = grdCost.CurrentRow.Index
@@ -221,7 +222,8 @@ Partial Public Class FrmSalesReg
             grdCost.CurrentCell = grdCost.Item(iCurrentColumn, iCurrentRow + 1)
 
         ElseIf tabSales.SelectedTab.Text = "売上情報" AndAlso _
-            Not IsNothing(grdSales.CurrentRow) Then
+            Not IsNothing(grdSales.CurrentRow) AndAlso _
+            Not grdSales.CurrentRow.IsNewRow Then
             '売上情報タブから選択
 
             iCurrentRow = grdSales.CurrentRow.Index
@@ -471,8 +473,8 @@ Partial Public Class FrmSalesReg
 
         sFraction = ModProperty.getPropertyValue("Fraction")
 
-        ' CDbl needs txtTaxRate to hold a number when calcPrice runs.
-        dTaxRate = CDbl(txtTaxRate.Text)
+        ' A tax rate that is empty or not a number counts as 0.
+        If isDbl(txtTaxRate.Text) Then dTaxRate = CDbl(txtTaxRate.Text)
 
         ' Tax is worked out once on the total, not per line, so rounding happens only once. For
         ' example, 12,345 × 0.080 = 987.6, which is then rounded by the Fraction setting.
@@ -678,8 +680,8 @@ Partial Public Class FrmSalesReg
 
         bChgFlg = True
 
-        ' calcPrice runs only when the text is numeric, because its CDbl would throw on partial or
-        ' empty input.
+        ' calcPrice runs only when the text is numeric, so partial or empty input does not
+        ' recompute the totals.
         If txtTaxRate.Text.Length > 0 AndAlso isDbl(txtTaxRate.Text) Then
             calcPrice()
         End If
