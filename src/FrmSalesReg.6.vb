@@ -37,6 +37,10 @@ Partial Public Class FrmSalesReg
         DTAdaptor.AddTableAdapter(OdAdp)
         DTAdaptor.AddTableAdapter(DetailAdp)
 
+        ' A failed save puts this copy back, so rows that Update already accepted are sent again on
+        ' the next try.
+        Dim DsBackup As DataSet = Me.DsSales.Copy()
+
         Try
             DTAdaptor.BeginTransaction()
 
@@ -137,6 +141,8 @@ Partial Public Class FrmSalesReg
 
         Catch ex As Exception
             DTAdaptor.Rollback()
+            Me.DsSales.Clear()
+            Me.DsSales.Merge(DsBackup)
             MsgBox("登録に失敗しました。" & vbCrLf & vbCrLf & ex.ToString, MsgBoxStyle.OkOnly, "登録")
 
             regData = False
@@ -204,45 +210,46 @@ Partial Public Class FrmSalesReg
         Dim sYear As String = (Year(Now) Mod 100).ToString.PadLeft(2, "0"c)
 
         ' This query opens its own connection, separate from the adapters enlisted in DTAdaptor.
-        Dim sqlConnection1 As New SqlConnection(My.Settings.DBConnectionString)
+        Using sqlConnection1 As New SqlConnection(My.Settings.DBConnectionString)
 
-        sqlConnection1.Open()
+            sqlConnection1.Open()
 
-        Dim sqlCmd As SqlCommand
-        Dim SqlDr As SqlDataReader
+            Dim sqlCmd As SqlCommand
+            Dim SqlDr As SqlDataReader
 
-        Dim sSQL As String = _
-            "SELECT MAX(SalesNo) MAX_SalesNo " _
-            & "FROM Tbl_Sales " _
-            & "WHERE SalesNo LIKE @SalesNoPrefix"
+            Dim sSQL As String = _
+                "SELECT MAX(SalesNo) MAX_SalesNo " _
+                & "FROM Tbl_Sales " _
+                & "WHERE SalesNo LIKE @SalesNoPrefix"
 
-        sqlCmd = New SqlCommand(sSQL, sqlConnection1)
-        sqlCmd.Parameters.AddWithValue("@SalesNoPrefix", sYear & "%")
-        SqlDr = sqlCmd.ExecuteReader()
+            sqlCmd = New SqlCommand(sSQL, sqlConnection1)
+            sqlCmd.Parameters.AddWithValue("@SalesNoPrefix", sYear & "%")
+            SqlDr = sqlCmd.ExecuteReader()
 
-        Dim iMax As Integer
-        If SqlDr.Read Then
-            '既にデータがある場合
-            If IsDBNull(SqlDr("MAX_SalesNo")) = False Then
-                iMax = CInt(SqlDr("MAX_SalesNo").ToString.Substring(2))
+            Dim iMax As Integer
+            If SqlDr.Read Then
+                '既にデータがある場合
+                If IsDBNull(SqlDr("MAX_SalesNo")) = False Then
+                    iMax = CInt(SqlDr("MAX_SalesNo").ToString.Substring(2))
+                Else
+                    iMax = 0
+                End If
             Else
+                '１件もデータがない場合
                 iMax = 0
             End If
-        Else
-            '１件もデータがない場合
-            iMax = 0
-        End If
 
-        SqlDr.Close()
-        sqlConnection1.Close()
+            SqlDr.Close()
+            sqlConnection1.Close()
 
-        ' Only four digits exist per year, so after "xx9999" numbering stops. The exception is
-        ' thrown inside regData's Try, so the registration is rolled back.
-        If iMax = 9999 Then
-            Throw New Exception("売上番号が上限に達しています。")
-        End If
+            ' Only four digits exist per year, so after "xx9999" numbering stops. The exception is
+            ' thrown inside regData's Try, so the registration is rolled back.
+            If iMax = 9999 Then
+                Throw New Exception("売上番号が上限に達しています。")
+            End If
 
-        getNextSalesNo = sYear & (iMax + 1).ToString.PadLeft(4, "0"c)
+            getNextSalesNo = sYear & (iMax + 1).ToString.PadLeft(4, "0"c)
+        End Using
 
     End Function
 
