@@ -220,7 +220,7 @@ Public Class FrmSalesView
                          ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grdSales.CellContentClick
         Dim frmSalesReg As FrmSalesReg
 
-        If e.ColumnIndex = Me.grdSales_Edit.Index Then
+        If e.ColumnIndex = Me.grdSales_Edit.Index AndAlso e.RowIndex >= 0 Then
             ' The sale number comes from the hidden SalesNo column.
             frmSalesReg = New FrmSalesReg(CStr(Me.grdSales.Item(Me.grdSales_SalesNo.Index, e.RowIndex).Value))
 
@@ -343,37 +343,40 @@ Public Class FrmSalesView
             fs = System.IO.File.OpenWrite(filePath)
             ' Written as Shift-JIS.
             wrt = New System.IO.StreamWriter(fs, System.Text.Encoding.GetEncoding("Shift-JIS"))
+            Try
 
-            ' 見出しを出力
-            sLine = "売上日,"
-            sLine += "得意先名,"
-            sLine += "要件,"
-            sLine += "原価,"
-            sLine += "売上,"
-            sLine += "消費税,"
-            sLine += "合計金額,"
-            sLine += "担当者"
+                ' 見出しを出力
+                sLine = "売上日,"
+                sLine += "得意先名,"
+                sLine += "要件,"
+                sLine += "原価,"
+                sLine += "売上,"
+                sLine += "消費税,"
+                sLine += "合計金額,"
+                sLine += "担当者"
 
-            wrt.WriteLine(sLine)
-
-            For i = 0 To Me.grdSales.RowCount - 1
-                ' 売上日
-                sLine = Me.grdSales.Item(Me.grdSales_SalesDate.Index, i).Value & ","
-                ' Only the free-text columns pass through getCsvCellString. Dates and amounts are
-                ' written as they are.
-                sLine += modFileOperation.getCsvCellString(Me.grdSales.Item(Me.grdSales_CustomerName.Index, i).Value) & ","
-                sLine += modFileOperation.getCsvCellString(Me.grdSales.Item(Me.grdSales_Subject.Index, i).Value) & ","
-                sLine += Me.grdSales.Item(Me.grdSales_Cost.Index, i).Value & ","
-                sLine += Me.grdSales.Item(Me.grdSales_Price.Index, i).Value & ","
-                sLine += Me.grdSales.Item(Me.grdSales_Tax.Index, i).Value & ","
-                sLine += Me.grdSales.Item(Me.grdSales_TotalPrice.Index, i).Value & ","
-                sLine += modFileOperation.getCsvCellString(Me.grdSales.Item(Me.grdSales_StaffName.Index, i).Value)
                 wrt.WriteLine(sLine)
-            Next
 
-            wrt.Flush()
-            wrt.Close()
-            fs.Close()
+                For i = 0 To Me.grdSales.RowCount - 1
+                    ' 売上日
+                    sLine = Me.grdSales.Item(Me.grdSales_SalesDate.Index, i).Value & ","
+                    ' Only the free-text columns pass through getCsvCellString. Dates and amounts are
+                    ' written as they are.
+                    sLine += modFileOperation.getCsvCellString(Me.grdSales.Item(Me.grdSales_CustomerName.Index, i).Value) & ","
+                    sLine += modFileOperation.getCsvCellString(Me.grdSales.Item(Me.grdSales_Subject.Index, i).Value) & ","
+                    sLine += Me.grdSales.Item(Me.grdSales_Cost.Index, i).Value & ","
+                    sLine += Me.grdSales.Item(Me.grdSales_Price.Index, i).Value & ","
+                    sLine += Me.grdSales.Item(Me.grdSales_Tax.Index, i).Value & ","
+                    sLine += Me.grdSales.Item(Me.grdSales_TotalPrice.Index, i).Value & ","
+                    sLine += modFileOperation.getCsvCellString(Me.grdSales.Item(Me.grdSales_StaffName.Index, i).Value)
+                    wrt.WriteLine(sLine)
+                Next
+
+                wrt.Flush()
+            Finally
+                wrt.Close()
+                fs.Close()
+            End Try
 
             MsgBox("CSV出力が完了しました。", MsgBoxStyle.OkOnly, "CSV出力")
         Catch ex As Exception
