@@ -404,9 +404,9 @@ Public Class FrmTotalAcProducts
                     sWhere = sWhere & " AND"
                 End If
                 sWhere = sWhere & " Tbl_SalesDetail.ProductCategoryCD = @ProductCategoryCD" & vbCrLf
-                ' This reads the combo box, not sProductCategoryCD, so the combo must already hold
-                ' the preset category. Load sets it before it calls loadData.
-                lstSqlParams.Add(New SqlParameter("@ProductCategoryCD", cboProductCategory.SelectedValue))
+                ' The value comes from sProductCategoryCD, so a category without a master row still
+                ' filters. Load sets the combo before it calls loadData for the printed name.
+                lstSqlParams.Add(New SqlParameter("@ProductCategoryCD", sProductCategoryCD))
                 sPrintComment = sPrintComment & "商品区分：" & cboProductCategory.Text & ", "
             End If
         End If
