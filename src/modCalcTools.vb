@@ -214,9 +214,8 @@ Module modCalcTools
     ''' </summary>
     Friend Function getRoundingOffDoubleToLong(ByVal dValue As Double) As Long
 
-        ' The variable is Integer, not Long, so values beyond Integer range throw
-        ' OverflowException here.
-        Dim iResult As Integer = Fix(dValue)
+        ' Values beyond the Long range throw OverflowException here.
+        Dim iResult As Long = Fix(dValue)
         Dim dResult As Double = dValue - iResult
         If dResult > 0 Then
             If dResult >= 0.5 Then
