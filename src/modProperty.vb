@@ -48,6 +48,9 @@ Module ModProperty
             sqlComm.ExecuteNonQuery()
         Catch ex As Exception
             Throw ex
+        Finally
+            sqlComm.Dispose()
+            sqlConn.Dispose()
         End Try
 
     End Sub
