@@ -263,7 +263,7 @@ Public Class FrmEnvironment
                 txtUserName.Text = split(2).Substring(split(2).LastIndexOf("=") + 1)
 
                 'パスワード
-                txtPassword.Text = split(3).Substring(split(3).LastIndexOf("=") + 1)
+                txtPassword.Text = split(3).Substring(split(3).IndexOf("=") + 1)
 
             Else
                 txtServerName.Text = "localhost\SQLEXPRESS"
