@@ -204,4 +204,35 @@ Public Class SettingsJobTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub RoundingOffTakesALineAboveTwoBillionOnTheSalesScreen()
+        db.CreateDatabase("RoundCheck").Dispose()
+        db.UseForProgram("RoundCheck")
+        ' 会社情報 saves 端数処理 this way
+        ModProperty.setPropertyValue("Fraction", "四捨五入")
+
+        Using sales As New FrmSalesReg
+            sales.Show()
+            RegTestData.EnterLine(sales.grdSales, sales.DsSales.Tbl_SalesDetail, "倉庫", "3", "800000000")
+            Assert.Equal("2,400,000,000", sales.txtPrice.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SavedPasswordHoldingAnEqualsSignIsReadBackWhole()
+        db.CreateDatabase("PassCheck").Dispose()
+        db.UseForProgram("PassCheck")
+        solnetor.My.Settings.DBAuthMode = "SQL"
+        solnetor.My.Settings.ConnectionString = ClsCommonKeyCryptosystem.EncryptString(getSQLConnSqlAuthConnStr(db.ServerName, "PassCheck", TestDb.User, "pa=ss"), ENCRYPTION_PASS)
+
+        Using f As New FrmEnvironment
+            f.Show()
+            Assert.Equal("pa=ss", f.txtPassword.Text)
+        End Using
+        Using f As New FrmRestore
+            f.Show()
+            Assert.Equal("pa=ss", f.txtPassword.Text)
+        End Using
+    End Sub
+
 End Class
