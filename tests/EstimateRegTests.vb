@@ -69,6 +69,41 @@ Public Class EstimateRegTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' 見積作成: a save that fails on the second line (a standard price beyond what the database
+    ''' holds) is rolled back; once the price is put right, 登録 again saves the estimate whole.
+    ''' </summary>
+    <Fact>
+    Public Sub RegistAgainAfterAFailedSaveSavesTheHeaderAndEveryLine()
+        db.CreateDatabase("EstimateRetry").Dispose()
+        db.UseForProgram("EstimateRetry")
+        Dim iStaffCD As Integer = RegTestData.AddStaff("再登録担当")
+        Dim iCustomerCD As Integer = RegTestData.AddCustomer("再登録商事")
+
+        Dim frm As New FrmEstimateReg
+        Try
+            frm.Show()
+            frm.txtCustomerCD.Text = CStr(iCustomerCD)
+            RegTestData.PressEnter(frm.txtCustomerCD)
+            frm.txtSubject.Text = "再登録"
+            frm.cboStaff.SelectedValue = iStaffCD
+            RegTestData.EnterLine(frm.grdEstimate, frm.DsEstimate.Tbl_EstimateDetail, "机", "2", "15000")
+            RegTestData.EnterLine(frm.grdEstimate, frm.DsEstimate.Tbl_EstimateDetail, "椅子", "4", "8000")
+            JobDialogs.TypeCell(frm.grdEstimate, frm.grdEstimate_StandardPrice.Index, 1, "10000000000000000")
+            JobDialogs.Answer(Sub() frm.btnRegist.PerformClick())
+            Assert.Equal(0, RegTestData.Rows("SELECT EstimateNo FROM Tbl_Estimate").Rows.Count)
+
+            JobDialogs.TypeCell(frm.grdEstimate, frm.grdEstimate_StandardPrice.Index, 1, "9000")
+            JobDialogs.Answer(Sub() frm.btnRegist.PerformClick())
+        Finally
+            JobDialogs.Answer(Sub() frm.Dispose(), reply:=DialogResult.No)
+        End Try
+
+        Assert.Equal(1, RegTestData.Rows("SELECT EstimateNo FROM Tbl_Estimate").Rows.Count)
+        Dim lines = RegTestData.Rows("SELECT ProductName FROM Tbl_EstimateDetail ORDER BY DetailNo")
+        Assert.Equal({"机", "椅子"}, lines.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
+    End Sub
+
 End Class
 
 ''' <summary>

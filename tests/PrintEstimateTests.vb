@@ -132,4 +132,33 @@ Public Class PrintEstimateTests
         Assert.Equal("150-0002", data.CorporateInf(0).ZipCD)
     End Sub
 
+    ''' <summary>
+    ''' 見積作成 on a saved two-line estimate: a line taken out with 行削除 and 見積書作成 pressed
+    ''' before 登録. The preview's one line is followed by blank lines to the full 15.
+    ''' </summary>
+    <Fact>
+    Public Sub PreviewAfterALineIsDeletedStillFillsThePage()
+        db.CreateDatabase("PrintEstimatePad").Dispose()
+        db.UseForProgram("PrintEstimatePad")
+        Dim sEstimateNo As String = EstimateJobTests.registEstimate(RegTestData.AddCustomer("行削除商事"), RegTestData.AddStaff("行削除担当"))
+
+        Dim printed As DsPrtEstimate = Nothing
+        Dim frm As New FrmEstimateReg(sEstimateNo)
+        Try
+            frm.Show()
+            frm.grdEstimate.CurrentCell = frm.grdEstimate(frm.grdEstimate_ProductName.Index, 1)
+            frm.btnDelRow.PerformClick()
+            JobDialogs.Answer(Sub() frm.btnShowImage.PerformClick(), Function(f)
+                                                                          If TypeOf f Is FrmPreview Then printed = GetType(FrmPreview).GetField("dsDataSet", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f)
+                                                                          Return False
+                                                                      End Function)
+        Finally
+            JobDialogs.Answer(Sub() frm.Dispose(), reply:=DialogResult.No)
+        End Try
+
+        Assert.Equal(15, printed.Tbl_EstimateDetail.Count)
+        Assert.Equal("会議机", printed.Tbl_EstimateDetail(0).ProductName)
+        Assert.Equal("", printed.Tbl_EstimateDetail(1).ProductName)
+    End Sub
+
 End Class
