@@ -1146,8 +1146,9 @@ Public Class FrmOrderReg
 
     ''' <summary>
     ''' Saves the header and then the details inside one ClsTableAdapterTransactor transaction. Any
-    ''' exception rolls back, shows the error and returns False, and callers then stop. For a new
-    ''' order, txtOrderNo is not filled in here.
+    ''' exception rolls back, puts DsOrder back as it was before the save (so a retry sends every
+    ''' row again), shows the error and returns False, and callers then stop. For a new order,
+    ''' txtOrderNo is not filled in here.
     ''' </summary>
     Private Function regData() As Boolean
         Dim tranTbl As New ClsTableAdapterTransactor
@@ -1157,6 +1158,7 @@ Public Class FrmOrderReg
 
         tranTbl.AddTableAdapter(adapterOrder)
         tranTbl.AddTableAdapter(adapterOrderDtl)
+        Dim dsBackup As DataSet = DsOrder.Copy()
         Try
             tranTbl.BeginTransaction()
 
@@ -1200,6 +1202,8 @@ Public Class FrmOrderReg
 
         Catch ex As Exception
             tranTbl.Rollback()
+            DsOrder.Clear()
+            DsOrder.Merge(dsBackup)
 
             MsgBox("登録に失敗しました。" & System.Environment.NewLine & System.Environment.NewLine & ex.ToString, MsgBoxStyle.OkOnly, "登録")
 
