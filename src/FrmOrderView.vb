@@ -202,7 +202,7 @@ Public Class FrmOrderView
     ' 編集ボタンが押された時
     '----------------------------------
     Private Sub grdOrder_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grdOrder.CellContentClick
-        If e.ColumnIndex = grdOrder_Edit.Index Then
+        If e.ColumnIndex = grdOrder_Edit.Index AndAlso e.RowIndex >= 0 Then
             ' The order number comes from the hidden OrderNo column, so that column must stay in
             ' the grid.
             Dim f As FrmOrderReg = New FrmOrderReg(CType(grdOrder.Item(grdOrder_OrderNo.Index, e.RowIndex).Value, String))
