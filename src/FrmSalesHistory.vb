@@ -480,7 +480,7 @@ Public Class FrmSalesHistory
 
     Private Sub grdSalesHistory_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grdSalesHistory.CellContentClick
 
-        If IsNothing(Me.grdSalesHistory.CurrentCell) Then Exit Sub
+        If IsNothing(Me.grdSalesHistory.CurrentCell) OrElse e.RowIndex < 0 Then Exit Sub
         If e.ColumnIndex = Me.grdSalesHistory_Edit.Index Then
             ' SalesNo comes from the hidden column, so that column must stay in the grid. The form
             ' is hidden while the slip dialog is open.
