@@ -152,4 +152,36 @@ Public Class OrderJobTests
         Assert.Equal(0, RegTestData.Rows("SELECT OrderNo FROM Tbl_Order").Rows.Count)
     End Sub
 
+    ''' <summary>A line added in the grid to a saved order is saved under that order's number.</summary>
+    <Fact>
+    Public Sub LineAddedToASavedOrderIsSavedUnderItsNumber()
+        db.CreateDatabase("OrderAddLine").Dispose()
+        db.UseForProgram("OrderAddLine")
+        Dim iStaffCD As Integer = RegTestData.AddStaff("追加担当")
+        Dim iSupplierCD As Integer = RegTestData.AddCustomer("追加先工業")
+        Dim frm As New FrmOrderReg
+        Try
+            frm.Show()
+            frm.txtSupplierCD.Text = CStr(iSupplierCD)
+            RegTestData.PressEnter(frm.txtSupplierCD)
+            frm.txtSubject.Text = "部品発注"
+            frm.cboStaff.SelectedValue = iStaffCD
+            RegTestData.EnterLine(frm.grdDetail, frm.DsOrder.Tbl_OrderDetail, "ボルト", "100", "30")
+            JobDialogs.Answer(Sub() frm.btnRegist.PerformClick())
+        Finally
+            frm.Dispose()
+        End Try
+        Dim sOrderNo As String = CStr(RegTestData.Rows("SELECT OrderNo FROM Tbl_Order").Rows(0)(0))
+
+        frm = New FrmOrderReg(sOrderNo)
+        Try
+            frm.Show()
+            RegTestData.EnterLine(frm.grdDetail, frm.DsOrder.Tbl_OrderDetail, "ナット", "100", "10")
+            JobDialogs.Answer(Sub() frm.btnRegist.PerformClick())
+        Finally
+            frm.Dispose()
+        End Try
+        Assert.Equal({"ボルト", "ナット"}, RegTestData.Rows("SELECT ProductName FROM Tbl_OrderDetail WHERE OrderNo = @Name ORDER BY DetailNo", sOrderNo).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))).ToArray())
+    End Sub
+
 End Class
