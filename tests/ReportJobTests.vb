@@ -278,6 +278,23 @@ Public Class ReportJobTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' 売掛残高一覧表 for 2024/07: no June demand, so June's sales less June's receipt are carried.
+    ''' 緑町 16,800; 青葉 9,450 - 30,000 = -20,550.
+    ''' </summary>
+    <Fact>
+    Public Sub ReceivableListCarriesLastMonthsSalesWhenThereWasNoDemand()
+        Dim frm As New FrmReceivableList
+        Try
+            frm.Show()
+            frm.txtYearMonth.Text = "2024/07"
+            frm.btnSearch.PerformClick()
+            Assert.Equal({"緑町工業:16800", "青葉商事:-20550"}, frm.DsReceivableList.Receivable.Select(Function(r) r.CustomerName & ":" & CInt(r("Sum_LastCharge"))).ToArray())
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
     ''' <summary>売掛残高一覧表 searches nothing without a year and month.</summary>
     <Fact>
     Public Sub ReceivableListAsksForTheYearMonth()
