@@ -94,4 +94,23 @@ Public Class SalesRegTests
         Assert.Equal(4D, CDec(RegTestData.Rows("SELECT Suu FROM Tbl_SalesDetail").Rows(0)(0)))
     End Sub
 
+    ''' <summary>
+    ''' 売上入力: 行挿入 with the empty last row current, on either tab, leaves the slip as it is.
+    ''' </summary>
+    <Fact>
+    Public Sub InsertRowOnTheEmptyLastRowLeavesTheSlip()
+        db.CreateDatabase("SalesInsertRow").Dispose()
+        db.UseForProgram("SalesInsertRow")
+        Using frm As New FrmSalesReg
+            frm.Show()
+            RegTestData.EnterLine(frm.grdSales, frm.DsSales.Tbl_SalesDetail, "机", "1", "1000")
+            frm.grdSales.CurrentCell = frm.grdSales(frm.grdSales_ProductName.Index, frm.grdSales.NewRowIndex)
+            frm.btnInsertRow.PerformClick()
+            frm.tabSales.SelectedTab = frm.tbpCost
+            frm.grdCost.CurrentCell = frm.grdCost(frm.grdCost_ProductName.Index, frm.grdCost.NewRowIndex)
+            frm.btnInsertRow.PerformClick()
+            Assert.Equal({"机"}, frm.DsSales.Tbl_SalesDetail.Select(Function(r) r.ProductName).ToArray())
+        End Using
+    End Sub
+
 End Class
