@@ -43,13 +43,23 @@ Public Class FrmStaff
             Select Case MsgBox("データが変更されています。" & vbCrLf & "登録しますか？", MsgBoxStyle.YesNoCancel, "登録")
                 Case MsgBoxResult.Yes
                     If Not regData() Then
+                        revertSearchDel()
                         Exit Sub
                     End If
                 Case MsgBoxResult.Cancel
+                    revertSearchDel()
                     Exit Sub
             End Select
         End If
         loadData()
+    End Sub
+
+    '<summary>削除の表示有無を元に戻す</summary>
+    Private Sub revertSearchDel()
+        ' The handler is detached meanwhile, so setting the box back neither prompts nor reloads.
+        RemoveHandler chkSearchDel.CheckedChanged, AddressOf chkSearchDel_CheckedChanged
+        chkSearchDel.Checked = Not chkSearchDel.Checked
+        AddHandler chkSearchDel.CheckedChanged, AddressOf chkSearchDel_CheckedChanged
     End Sub
 
     '<summary> 行が追加された時 </summary>
