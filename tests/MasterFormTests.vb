@@ -407,4 +407,22 @@ Public Class MasterFormTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' 担当者 with a row typed in and unsaved: 削除済 answered Cancel is set back without a second
+    ''' prompt, and the next tick asks again.
+    ''' </summary>
+    <Fact>
+    Public Sub StaffIncludeDeletedAnsweredCancelIsSetBack()
+        useNewDatabase("MasterStaffCancel")
+        Using frm As New FrmStaff
+            frm.Show()
+            JobDialogs.TypeCell(frm.grdStaff, frm.grdStaff_StaffName.Index, frm.grdStaff.NewRowIndex, "山田")
+            Assert.Equal({"登録"}, Dialogs.CloseDialogsDuring(Sub() frm.chkSearchDel.Checked = True, DialogResult.Cancel))
+            Assert.False(frm.chkSearchDel.Checked)
+            Assert.Equal("山田", frm.grdStaff(frm.grdStaff_StaffName.Index, 0).Value)
+            Assert.Equal({"登録"}, Dialogs.CloseDialogsDuring(Sub() frm.chkSearchDel.Checked = True, DialogResult.No))
+            Assert.True(frm.chkSearchDel.Checked)
+        End Using
+    End Sub
+
 End Class
