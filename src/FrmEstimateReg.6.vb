@@ -561,9 +561,9 @@ Partial Public Class FrmEstimateReg
         ' gives "07".
         sEstimateNoHead = sEstimateNoHeadStr & (Year(System.DateTime.Now) Mod 100).ToString.PadLeft(2, "0"c)
 
-        Dim sonand As Data.SqlClient.SqlCommand
-        Dim sonection As New Data.SqlClient.SqlConnection(My.Settings.DBConnectionString)
-        sonection.Open()
+        Dim cmd As Data.SqlClient.SqlCommand
+        Dim cn As New Data.SqlClient.SqlConnection(My.Settings.DBConnectionString)
+        cn.Open()
         Dim ReadData As Data.SqlClient.SqlDataReader = Nothing
         Try
 
@@ -571,9 +571,9 @@ Partial Public Class FrmEstimateReg
             ' and a four-digit zero-padded sequence. The LIKE filter keeps only this year's numbers.
             ' When a new year starts, no row matches and numbering restarts at 0001.
             sSql = "SELECT MAX(EstimateNo) MAX_EstimateNo FROM Tbl_Estimate WHERE EstimateNo LIKE @EstimateNoHead + '%'"
-            sonand = New Data.SqlClient.SqlCommand(sSql, sonection)
-            sonand.Parameters.AddWithValue("@EstimateNoHead", sEstimateNoHead)
-            ReadData = sonand.ExecuteReader
+            cmd = New Data.SqlClient.SqlCommand(sSql, cn)
+            cmd.Parameters.AddWithValue("@EstimateNoHead", sEstimateNoHead)
+            ReadData = cmd.ExecuteReader
 
             If ReadData.Read = True Then
                 If IsDBNull(ReadData("MAX_EstimateNo")) = False Then
@@ -589,7 +589,7 @@ Partial Public Class FrmEstimateReg
 
         Finally
             If ReadData IsNot Nothing Then ReadData.Close()
-            sonection.Close()
+            cn.Close()
         End Try
 
         ' Stop at 9999, because the next number would need five digits and lose the fixed width
