@@ -514,10 +514,10 @@ Public Class FrmDataBaseMng
 
         'DB作成スクリプト用変数
         Dim sAppPath As String = System.IO.Path.GetDirectoryName(Assembly.GetExecutingAssembly().Location)
-        Dim sResouse As String
+        Dim sResource As String
 
         'DBリソースファイルフォルダ設定
-        sResouse = sAppPath & "\Data\"
+        sResource = sAppPath & "\Data\"
 
         'テーブル作成SQL
         Dim sScript As String = " USE [" & txtNewDbName.Text.Trim() & "]" & vbCrLf

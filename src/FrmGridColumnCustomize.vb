@@ -49,7 +49,7 @@ Public Class FrmGridColumnCustomize
         Dim iRowIndex As Integer = grdColumnCustomize.CurrentCell.RowIndex
         Dim i As Integer
         Dim sUpColumnObjectName As String = grdColumnCustomize(grdColumnCustomize_ColumnObjectName.Index, iRowIndex).Value
-        Dim sDowmColumnObjectName As String = grdColumnCustomize(grdColumnCustomize_ColumnObjectName.Index, iRowIndex - 1).Value
+        Dim sDownColumnObjectName As String = grdColumnCustomize(grdColumnCustomize_ColumnObjectName.Index, iRowIndex - 1).Value
         For i = 0 To Me.DsGridColumnCustomize.Mst_GridColumnCustomize.Count - 1
             If Me.DsGridColumnCustomize.Mst_GridColumnCustomize(i).ColumnObjectName = sUpColumnObjectName Then
                 ' Swaps the current row with the one above by moving Sort by one each, e.g. 4 and
@@ -57,7 +57,7 @@ Public Class FrmGridColumnCustomize
                 ' matched by ColumnObjectName because grid row order follows the "Sort" view, not
                 ' the table order.
                 Me.DsGridColumnCustomize.Mst_GridColumnCustomize(i).Sort = Me.DsGridColumnCustomize.Mst_GridColumnCustomize(i).Sort - 1
-            ElseIf Me.DsGridColumnCustomize.Mst_GridColumnCustomize(i).ColumnObjectName = sDowmColumnObjectName Then
+            ElseIf Me.DsGridColumnCustomize.Mst_GridColumnCustomize(i).ColumnObjectName = sDownColumnObjectName Then
                 Me.DsGridColumnCustomize.Mst_GridColumnCustomize(i).Sort = Me.DsGridColumnCustomize.Mst_GridColumnCustomize(i).Sort + 1
             End If
         Next

@@ -81,7 +81,7 @@ Public Class FrmReceiptCategory
 
     Private Sub grdReceiptCategory_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles grdReceiptCategory.CellValidating
 
-        Dim receiptAdaptotr As New DsReceiptTableAdapters.ReceiptQueryAdapter()
+        Dim receiptAdapter As New DsReceiptTableAdapters.ReceiptQueryAdapter()
 
         ' The new-row placeholder is skipped because it has no category code to look up yet.
         If e.RowIndex = grdReceiptCategory.NewRowIndex Then
@@ -95,7 +95,7 @@ Public Class FrmReceiptCategory
             If grdReceiptCategory(e.ColumnIndex, e.RowIndex).EditedFormattedValue.Equals(grdReceiptCategory(e.ColumnIndex, e.RowIndex).FormattedValue) Then Exit Sub
             If grdReceiptCategory(e.ColumnIndex, e.RowIndex).EditedFormattedValue = True Then
 
-                Dim checkResult As Integer = receiptAdaptotr.getCountReceiptCategoryCD(grdReceiptCategory(grdReceiptCategory_ReceiptCategoryCD.Index, e.RowIndex).Value)
+                Dim checkResult As Integer = receiptAdapter.getCountReceiptCategoryCD(grdReceiptCategory(grdReceiptCategory_ReceiptCategoryCD.Index, e.RowIndex).Value)
 
                 If checkResult > 0 Then
                     MsgBox("入金区分 : 「" & grdReceiptCategory(grdReceiptCategory_ReceiptCategoryName.Index, e.RowIndex).Value & "」は入金情報で使われているため" _

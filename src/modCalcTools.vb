@@ -137,11 +137,11 @@ Module modCalcTools
         Dim currentPoint As Date = CDate(Year(Now()) & "/" & iMonth & "/" & iDay)
         ' For 2/29, moving one year lands on 2/28.
         Dim lastYear As Date = DateAdd(DateInterval.Year, -1, currentPoint)
-        Dim neXtYear As Date = DateAdd(DateInterval.Year, 1, currentPoint)
+        Dim nextYear As Date = DateAdd(DateInterval.Year, 1, currentPoint)
 
         Dim lastYearDif As Long = Math.Abs(DateDiff(DateInterval.Day, Now, lastYear))
         Dim currentPointDif As Long = Math.Abs(DateDiff(DateInterval.Day, Now, currentPoint))
-        Dim neXtYearDif As Long = Math.Abs(DateDiff(DateInterval.Day, Now, neXtYear))
+        Dim nextYearDif As Long = Math.Abs(DateDiff(DateInterval.Day, Now, nextYear))
 
         Dim datePoint As Long
         Dim nearDate As Date
@@ -155,8 +155,8 @@ Module modCalcTools
             nearDate = currentPoint
         End If
 
-        If neXtYearDif < datePoint Then
-            nearDate = neXtYear
+        If nextYearDif < datePoint Then
+            nearDate = nextYear
         End If
 
         getNearDate = Year(nearDate) & "/" & Month(nearDate).ToString.PadLeft(2, "0") & "/" & DateAndTime.Day(nearDate).ToString.PadLeft(2, "0")
