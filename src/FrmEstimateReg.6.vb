@@ -367,7 +367,7 @@ Partial Public Class FrmEstimateReg
 
         ' An Update that fails part way has already accepted the rows it wrote, so the dataset is
         ' kept as it is now and put back on rollback, and a retry sends every row again.
-        Dim dsEstimateKeep As DataSet = DsEstimate.Copy()                                  ' 登録前データセット
+        Dim dsBackup As DataSet = DsEstimate.Copy()                                        ' 登録前データセット
 
         Try
             adapTran.BeginTransaction()
@@ -479,7 +479,7 @@ Partial Public Class FrmEstimateReg
 
             adapTran.Rollback()
             DsEstimate.Clear()
-            DsEstimate.Merge(dsEstimateKeep)
+            DsEstimate.Merge(dsBackup)
             MsgBox("登録に失敗しました。" & vbCrLf & vbCrLf & ex.ToString, MsgBoxStyle.OkOnly, "登録")
             Return False
 

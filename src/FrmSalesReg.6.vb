@@ -39,7 +39,7 @@ Partial Public Class FrmSalesReg
 
         ' A failed save puts this copy back, so rows that Update already accepted are sent again on
         ' the next try.
-        Dim DsBackup As DataSet = Me.DsSales.Copy()
+        Dim dsBackup As DataSet = Me.DsSales.Copy()
 
         Try
             DTAdaptor.BeginTransaction()
@@ -142,7 +142,7 @@ Partial Public Class FrmSalesReg
         Catch ex As Exception
             DTAdaptor.Rollback()
             Me.DsSales.Clear()
-            Me.DsSales.Merge(DsBackup)
+            Me.DsSales.Merge(dsBackup)
             MsgBox("登録に失敗しました。" & vbCrLf & vbCrLf & ex.ToString, MsgBoxStyle.OkOnly, "登録")
 
             regData = False
