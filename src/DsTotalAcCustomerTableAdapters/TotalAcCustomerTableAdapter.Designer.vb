@@ -135,8 +135,8 @@ Namespace DsTotalAcCustomerTableAdapters
                 "                      Mst_CustomerGrp ON " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
                 "                      Mst_Customer.CustomerGrpCD = Mst_CustomerGrp.CustomerGrpCD" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
                 "WHERE           (Tbl_SalesDetail.ProductCategoryCD = @ProductCategoryCD) AND " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-                "                      (Tbl_SalesDetail.ProductName LIKE N'%@ProductName%') AND " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-                "                      (Mst_Customer.CustomerName LIKE N'%@CustomerName%') AND " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+                "                      (Tbl_SalesDetail.ProductName LIKE N'%' + @ProductName + N'%') AND " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+                "                      (Mst_Customer.CustomerName LIKE N'%' + @CustomerName + N'%') AND " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
                 "                      (Tbl_Sales.SalesDate = @SalesDate)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
                 "GROUP BY     Tbl_Sales.CustomerCD, Mst_Customer.CustomerName, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
                 "                      Mst_CustomerGrp.CustomerGrpName, Mst_CustomerGrp.Sort, " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
@@ -145,13 +145,15 @@ Namespace DsTotalAcCustomerTableAdapters
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ProductCategoryCD", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "ProductCategoryCD", Global.System.Data.DataRowVersion.Current, False, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@SalesDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "SalesDate", Global.System.Data.DataRowVersion.Current, False, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ProductName", Global.System.Data.SqlDbType.NVarChar, 128, Global.System.Data.ParameterDirection.Input, 0, 0, "ProductName", Global.System.Data.DataRowVersion.Current, False, Nothing, "", "", ""))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CustomerName", Global.System.Data.SqlDbType.NVarChar, 128, Global.System.Data.ParameterDirection.Input, 0, 0, "CustomerName", Global.System.Data.DataRowVersion.Current, False, Nothing, "", "", ""))
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"), _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"), _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, True)> _
-        Public Overloads Overridable Function Fill(ByVal dataTable As DsTotalAcCustomer.TotalAcCustomerDataTable, ByVal ProductCategoryCD As Global.System.Nullable(Of Integer), ByVal SalesDate As Date) As Integer
+        Public Overloads Overridable Function Fill(ByVal dataTable As DsTotalAcCustomer.TotalAcCustomerDataTable, ByVal ProductCategoryCD As Global.System.Nullable(Of Integer), ByVal SalesDate As Date, ByVal ProductName As String, ByVal CustomerName As String) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             If (ProductCategoryCD.HasValue = True) Then
                 Me.Adapter.SelectCommand.Parameters(0).Value = CType(ProductCategoryCD.Value, Integer)
@@ -159,6 +161,16 @@ Namespace DsTotalAcCustomerTableAdapters
                 Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
             End If
             Me.Adapter.SelectCommand.Parameters(1).Value = CType(SalesDate, Date)
+            If (ProductName Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("ProductName")
+            Else
+                Me.Adapter.SelectCommand.Parameters(2).Value = CType(ProductName, String)
+            End If
+            If (CustomerName Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("CustomerName")
+            Else
+                Me.Adapter.SelectCommand.Parameters(3).Value = CType(CustomerName, String)
+            End If
             If (Me.ClearBeforeFill = True) Then
                 dataTable.Clear()
             End If
