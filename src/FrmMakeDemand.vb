@@ -470,7 +470,7 @@ Public Class FrmMakeDemand
         dtpToDateRelEndDay = Date.Parse(Me.dtpToDate.Value.ToShortDateString & " 23:59:59")
 
         ' 売上データ 計算
-        adpSalesTotal.FillByTotal_CustomerCD(dtCalcTotalSales, Me.dtpFromDate.Value.Date, dtpToDateRelEndDay, iCustomerCD)
+        adpSalesTotal.FillByTotal_CustomerCD(dtCalcTotalSales, Me.dtpFromDate.Value.Date, dtpToDateRelEndDay, Me.txtYearMonth.Text, iCustomerCD)
 
         ' 入金データ 計算（入金、調整）
         adpReceiptTotal.FillByMonthTotal_CustomerCD(dtClacTotalReceipt, Me.dtpFromDate.Value.Date, dtpToDateRelEndDay, Me.txtYearMonth.Text, iCustomerCD)

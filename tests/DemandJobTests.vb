@@ -18,9 +18,10 @@ Public Class DemandJobTests
 
     ''' <summary>
     ''' 請求データ作成 as a user runs it: the year-month typed, the closing day as loaded, one
-    ''' customer or the blank entry for all, 作成.
+    ''' customer or the blank entry for all, the period as set for them or a custom one to the end
+    ''' day given, 作成.
     ''' </summary>
-    Private Shared Sub makeDemand(ByVal sYearMonth As String, ByVal customerCD As Object)
+    Private Shared Sub makeDemand(ByVal sYearMonth As String, ByVal customerCD As Object, Optional ByVal dtTo As Date = Nothing)
         Dim frm As New FrmMakeDemand
         Try
             frm.Show()
@@ -31,6 +32,10 @@ Public Class DemandJobTests
                 frm.cboCustomer.SelectedIndex = 0
             Else
                 frm.cboCustomer.SelectedValue = customerCD
+            End If
+            If dtTo <> Nothing Then
+                frm.rdbCustom.Checked = True
+                frm.dtpToDate.Value = dtTo
             End If
             Assert.Equal({"請求データ作成"}, Dialogs.CloseDialogsDuring(Sub() frm.btnCreateData.PerformClick()))
         Finally
@@ -73,6 +78,31 @@ Public Class DemandJobTests
         Assert.Equal({3150D, 0D, 0D, 3150D, 0D, 0D, 3150D}, demandOf("2024/05", iOtsu))
         Assert.Equal(0, RegTestData.Rows("SELECT SalesNo FROM Tbl_Sales WHERE DemandYearMonth IS NULL").Rows.Count)
         Assert.Equal("2024/05", RegTestData.Rows("SELECT DemandYearMonth FROM Tbl_Receipt").Rows(0)(0))
+    End Sub
+
+    ''' <summary>
+    ''' May's sale and receipt already stamped with April by an April demand whose custom period ran
+    ''' to the end of May. May's demand, for the customer and for all customers, totals the sale as
+    ''' it totals the receipt.
+    ''' </summary>
+    <Fact>
+    Public Sub MonthDemandTotalsSalesStampedWithAnotherMonthAsItDoesReceipts()
+        useNewDatabase("DemandRestamp")
+        Dim iStaffCD As Integer = RegTestData.AddStaff("請求担当")
+        Dim iKou As Integer = RegTestData.AddCustomer("甲商事")
+        SalesTestData.SaveSale("240001", #5/15/2024#, iKou, iStaffCD, 2, 10000)
+        ReceiptTestData.Register(#5/20/2024#, iKou, New Object() {1, "8000"})
+
+        For Each customerCD In New Object() {iKou, Nothing}
+            makeDemand("2024/04", iKou, #5/31/2024#)
+            Assert.Equal("2024/04", RegTestData.Rows("SELECT DemandYearMonth FROM Tbl_Sales").Rows(0)(0))
+            Assert.Equal("2024/04", RegTestData.Rows("SELECT DemandYearMonth FROM Tbl_Receipt").Rows(0)(0))
+
+            makeDemand("2024/05", customerCD)
+            Dim demand As Decimal() = demandOf("2024/05", iKou)
+            ' deposit, sales and tax
+            Assert.Equal({8000D, 20000D, 1000D}, {demand(1), demand(4), demand(5)})
+        Next
     End Sub
 
     ''' <summary>

@@ -65,7 +65,7 @@ Public Class ReportJobTests
         Dim dtDemand As New DsDemand.Tbl_DemandDataTable
         For Each iCustomerCD In {iAoba, iMidori}
             Dim dtTotal As New DsSales.SalesMonthTotalDataTable
-            adpTotal.FillByTotal_CustomerCD(dtTotal, #5/1/2024#, #5/31/2024 11:59:59 PM#, iCustomerCD)
+            adpTotal.FillByTotal_CustomerCD(dtTotal, #5/1/2024#, #5/31/2024 11:59:59 PM#, "2024/05", iCustomerCD)
             Dim row As DsDemand.Tbl_DemandRow = dtDemand.NewRow()
             row.DemandYearMonth = "2024/05" : row.CustomerCD = iCustomerCD
             row.DemandDate = #5/31/2024# : row.DemandDateFrom = #5/1/2024# : row.DemandDateTo = #5/31/2024#
