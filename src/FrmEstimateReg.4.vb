@@ -147,7 +147,7 @@ Partial Public Class FrmEstimateReg
         Dim dtProductPrice As New DsMstProductPrice.Mst_ProductPriceDataTable
         Dim dtbProductPrice As New DsMstProductPriceTableAdapters.Mst_ProductPriceTableAdapter
         If Me.txtCustomerCD.Text.Length > 0 Then
-            dtbProductPrice.FillByProductCustomer(dtProductPrice, grdCost.Item(grdCost_ProductCD.Index, e.RowIndex).Value, Me.txtCustomerCD.Text)
+            dtbProductPrice.FillByProductCustomer(dtProductPrice, tblProduct.Item(0).ProductCD, Me.txtCustomerCD.Text)
         End If
         If dtProductPrice.Count > 0 Then
             If Not dtProductPrice.Item(0).IsUnitCostPriceNull Then

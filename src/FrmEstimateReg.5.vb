@@ -76,9 +76,8 @@ Partial Public Class FrmEstimateReg
         Dim tableAdapterProductPrice As New DsMstProductPriceTableAdapters.Mst_ProductPriceTableAdapter
 
         If Me.txtCustomerCD.Text.Length > 0 Then
-            ' The key is the product code currently in the row, read before it is overwritten
-            ' further down.
-            tableAdapterProductPrice.FillByProductCustomer(tblProductPrice, grdEstimate.Item(grdEstimate_ProductCD.Index, e.RowIndex).Value, Me.txtCustomerCD.Text)
+            ' The key is the code of the product being filled, not the code the row still holds.
+            tableAdapterProductPrice.FillByProductCustomer(tblProductPrice, tblProduct(0).ProductCD, Me.txtCustomerCD.Text)
         End If
 
         If tblProductPrice.Count > 0 Then

@@ -150,6 +150,38 @@ Public Class EstimateJobTests
         Assert.Equal(0.08R, CDbl(head(4)))
     End Sub
 
+    ''' <summary>
+    ''' With the customer set, a model number typed on a line that has no product code yet fills
+    ''' the line with that product at the customer's own price.
+    ''' </summary>
+    <Fact>
+    Public Sub TypedModelNumberFillsTheLineAtTheCustomersPrice()
+        useNewDatabase("EstimateTypePrice")
+        Dim iCustomerCD As Integer = RegTestData.AddCustomer("型式テスト商会")
+        Call New DsMstProductTableAdapters.Mst_ProductTableAdapter().Insert("事務椅子", "事務椅子", "C-200", Nothing, Nothing, "脚", 5000D, 8000D, Nothing, False, Now, "test", Nothing, Nothing, Nothing, Nothing)
+        Dim iChairCD As Integer = CInt(RegTestData.Rows("SELECT ProductCD FROM Mst_Product WHERE ProductName = @Name", "事務椅子").Rows(0)(0))
+        Call New DsMstProductPriceTableAdapters.Mst_ProductPriceTableAdapter().Insert(iChairCD, iCustomerCD, 4000D, 7000D, Now, "test", Nothing, Nothing)
+
+        Dim frm As New FrmEstimateReg
+        Try
+            frm.Show()
+            frm.txtCustomerCD.Text = CStr(iCustomerCD)
+            RegTestData.PressEnter(frm.txtCustomerCD)
+            RegTestData.EnterLine(frm.grdEstimate, frm.DsEstimate.Tbl_EstimateDetail, "", "3", "1")
+            Dim captions = JobDialogs.Answer(Sub() JobDialogs.TypeCell(frm.grdEstimate, frm.grdEstimate_Type.Index, 0, "C-200"))
+
+            Dim line = frm.DsEstimate.Tbl_EstimateDetail(0)
+            Assert.Equal(iChairCD, line.ProductCD)
+            Assert.Equal("事務椅子", line.ProductName)
+            Assert.Equal(7000D, line.UnitPrice)
+            Assert.Equal(4000D, line.UnitCostPrice)
+            Assert.Equal("21,000", frm.txtPrice.Text)
+            Assert.Empty(captions)
+        Finally
+            JobDialogs.Answer(Sub() frm.Dispose(), reply:=DialogResult.No)
+        End Try
+    End Sub
+
     ''' <summary>FrmHistoryGuide hands back one past line and FrmEstimateReg adds it to the new estimate.</summary>
     <Fact>
     Public Sub HistoryGuideHandsBackAPastLineAndTheEstimateTakesIt()
