@@ -592,7 +592,7 @@ Partial Public Class FrmEstimateReg
         If tabEstimate.SelectedTab.Text = "原価情報" Then
             ' 原価のグリッドが選択されているとき
 
-            If IsNothing(grdCost.CurrentRow) Then
+            If IsNothing(grdCost.CurrentRow) OrElse grdCost.CurrentRow.IsNewRow Then
                 Exit Sub
             End If
 
@@ -610,7 +610,7 @@ Partial Public Class FrmEstimateReg
         Else
             ' 見積のグリッドが選択されているとき
 
-            If IsNothing(grdEstimate.CurrentRow) Then
+            If IsNothing(grdEstimate.CurrentRow) OrElse grdEstimate.CurrentRow.IsNewRow Then
                 Exit Sub
             End If
 

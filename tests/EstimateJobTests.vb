@@ -293,6 +293,31 @@ Public Class EstimateJobTests
         End Try
     End Sub
 
+    ''' <summary>行削除 with the cursor on the blank new row, on either tab, leaves the lines as they are.</summary>
+    <Fact>
+    Public Sub DelRowOnTheBlankNewRowLeavesTheLines()
+        useNewDatabase("EstimateDelNewRow")
+        Dim frm As New FrmEstimateReg
+        Try
+            frm.Show()
+            RegTestData.EnterLine(frm.grdEstimate, frm.DsEstimate.Tbl_EstimateDetail, "会議机", "2", "15000")
+            Dim names = Function() frm.DsEstimate.Tbl_EstimateDetail.Select("", "DetailNo", DataViewRowState.CurrentRows).Select(Function(r) CStr(r("ProductName"))).ToArray()
+
+            frm.grdEstimate.CurrentCell = frm.grdEstimate(frm.grdEstimate_ProductName.Index, frm.grdEstimate.NewRowIndex)
+            frm.btnDelRow.PerformClick()
+            Assert.Equal({"会議机"}, names())
+
+            frm.tabEstimate.SelectedTab = frm.tbpCost
+            frm.grdCost.CurrentCell = frm.grdCost(frm.grdCost_ProductName.Index, frm.grdCost.NewRowIndex)
+            frm.btnDelRow.PerformClick()
+            Assert.Equal({"会議机"}, names())
+            Assert.Equal(frm.grdEstimate.RowCount, frm.grdCost.RowCount)
+            Assert.Equal("30,000", frm.txtPrice.Text)
+        Finally
+            JobDialogs.Answer(Sub() frm.Dispose(), reply:=DialogResult.No)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub RegistWithoutCustomerIsRefused()
         useNewDatabase("EstimateNoCustomer")
