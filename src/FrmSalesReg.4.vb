@@ -72,9 +72,9 @@ Partial Public Class FrmSalesReg
         Dim tadProductPrice As New DsMstProductPriceTableAdapters.Mst_ProductPriceTableAdapter
 
         If txtCustomerCD.Text.Length > 0 Then
-            ' The customer price lookup reads the product code currently in the grid cell. That
-            ' cell is overwritten from the master only further down in this method.
-            tadProductPrice.FillByProductCustomer(tblProductPrice, grdCost(grdCost_ProductCD.Index, e.RowIndex).Value, CInt(txtCustomerCD.Text))
+            ' The customer price lookup uses the code of the product being filled in, not the code
+            ' the grid cell still holds: that cell is overwritten from the master only further down.
+            tadProductPrice.FillByProductCustomer(tblProductPrice, tblProduct(0).ProductCD, CInt(txtCustomerCD.Text))
         End If
 
         ' A customer-specific price takes precedence over the product master price. The master

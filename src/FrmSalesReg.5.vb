@@ -21,9 +21,9 @@ Partial Public Class FrmSalesReg
 
         '得意先コードがある場合、売上原価単価・単価を取得する
         If txtCustomerCD.Text.Length > 0 Then
-            ' The product code is read from the grid cell here, before it is overwritten from the
-            ' product master further down. txtCustomerCD must hold an integer for CInt.
-            adapProductPrice.FillByProductCustomer(tblProductPrice, CInt(grdSales.Item(grdSales_ProductCD.Index, e.RowIndex).Value), CInt(txtCustomerCD.Text))
+            ' The code of the product being filled in is used, not the one still in the grid cell.
+            ' txtCustomerCD must hold an integer for CInt.
+            adapProductPrice.FillByProductCustomer(tblProductPrice, tblProduct(0).ProductCD, CInt(txtCustomerCD.Text))
         End If
 
         If tblProductPrice.Count > 0 Then

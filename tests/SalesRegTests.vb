@@ -113,4 +113,42 @@ Public Class SalesRegTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' 売上入力 with a customer: a model number typed on the new line fills it with that product at
+    ''' the customer's own price; typed over with another product's model number (the product code
+    ''' not filling lines by itself, as 環境設定 allows), the line takes the other product's price.
+    ''' </summary>
+    <Fact>
+    Public Sub ModelNumberTypedWithACustomerTakesThatProductsCustomerPrice()
+        db.CreateDatabase("SalesTypePrice").Dispose()
+        db.UseForProgram("SalesTypePrice")
+        Dim iCustomerCD As Integer = RegTestData.AddCustomer("型式価格商事")
+        Dim products As New DsMstProductTableAdapters.Mst_ProductTableAdapter
+        Dim prices As New DsMstProductPriceTableAdapters.Mst_ProductPriceTableAdapter
+        products.Insert("書庫", "しょこ", "SK-1", Nothing, Nothing, "台", 6000D, 10000D, Nothing, False, Now, "test", Nothing, Nothing, Nothing, Nothing)
+        products.Insert("台車", "だいしゃ", "DS-2", Nothing, Nothing, "台", 12000D, 20000D, Nothing, False, Now, "test", Nothing, Nothing, Nothing, Nothing)
+        Dim iShelfCD As Integer = CInt(RegTestData.Rows("SELECT ProductCD FROM Mst_Product WHERE ProductName = @Name", "書庫").Rows(0)(0))
+        Dim iCartCD As Integer = CInt(RegTestData.Rows("SELECT ProductCD FROM Mst_Product WHERE ProductName = @Name", "台車").Rows(0)(0))
+        prices.Insert(iShelfCD, iCustomerCD, 5500D, 9000D, Now, "test", Nothing, Nothing)
+        prices.Insert(iCartCD, iCustomerCD, 11000D, 15000D, Now, "test", Nothing, Nothing)
+
+        Using frm As New FrmSalesReg
+            frm.Show()
+            frm.txtCustomerCD.Text = CStr(iCustomerCD)
+            RegTestData.PressEnter(frm.txtCustomerCD)
+            Dim captions = JobDialogs.Answer(Sub() JobDialogs.TypeCell(frm.grdSales, frm.grdSales_Type.Index, frm.grdSales.NewRowIndex, "SK-1"))
+            Assert.Empty(captions)
+            Assert.Equal(iShelfCD, CInt(frm.grdSales(frm.grdSales_ProductCD.Index, 0).Value))
+            Assert.Equal("書庫", frm.grdSales(frm.grdSales_ProductName.Index, 0).Value)
+            Assert.Equal(9000D, CDec(frm.grdSales(frm.grdSales_UnitPrice.Index, 0).Value))
+
+            ModProperty.setPropertyValue("AutoSetProductInf_ProductCD", "False")
+            JobDialogs.TypeCell(frm.grdSales, frm.grdSales_Type.Index, 0, "DS-2")
+            Assert.Equal(iCartCD, CInt(frm.grdSales(frm.grdSales_ProductCD.Index, 0).Value))
+            Assert.Equal("台車", frm.grdSales(frm.grdSales_ProductName.Index, 0).Value)
+            Assert.Equal(11000D, CDec(frm.grdSales(frm.grdSales_UnitCostPrice.Index, 0).Value))
+            Assert.Equal(15000D, CDec(frm.grdSales(frm.grdSales_UnitPrice.Index, 0).Value))
+        End Using
+    End Sub
+
 End Class
