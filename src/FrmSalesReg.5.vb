@@ -383,7 +383,7 @@ Partial Public Class FrmSalesReg
 
         If tabSales.SelectedTab.Text = "原価情報" Then
 
-            If IsNothing(grdCost.CurrentRow) Then Exit Sub
+            If IsNothing(grdCost.CurrentRow) OrElse grdCost.CurrentRow.IsNewRow Then Exit Sub
 
             iCurrentRow = grdCost.CurrentRow.Index
 
@@ -398,7 +398,7 @@ Partial Public Class FrmSalesReg
             End If
         Else
 
-            If IsNothing(grdSales.CurrentRow) Then Exit Sub
+            If IsNothing(grdSales.CurrentRow) OrElse grdSales.CurrentRow.IsNewRow Then Exit Sub
 
             iCurrentRow = grdSales.CurrentRow.Index
 

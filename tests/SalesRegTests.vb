@@ -114,6 +114,27 @@ Public Class SalesRegTests
     End Sub
 
     ''' <summary>
+    ''' 売上入力: 行削除 with the empty last row current, on either tab, leaves the slip as it is.
+    ''' </summary>
+    <Fact>
+    Public Sub DelRowOnTheEmptyLastRowLeavesTheSlip()
+        db.CreateDatabase("SalesDelRow").Dispose()
+        db.UseForProgram("SalesDelRow")
+        Using frm As New FrmSalesReg
+            frm.Show()
+            RegTestData.EnterLine(frm.grdSales, frm.DsSales.Tbl_SalesDetail, "机", "1", "1000")
+            frm.grdSales.CurrentCell = frm.grdSales(frm.grdSales_ProductName.Index, frm.grdSales.NewRowIndex)
+            frm.btnDelRow.PerformClick()
+            frm.tabSales.SelectedTab = frm.tbpCost
+            frm.grdCost.CurrentCell = frm.grdCost(frm.grdCost_ProductName.Index, frm.grdCost.NewRowIndex)
+            frm.btnDelRow.PerformClick()
+            Assert.Equal({"机"}, frm.DsSales.Tbl_SalesDetail.Select(Function(r) r.ProductName).ToArray())
+            Assert.Equal(1, frm.grdSales.NewRowIndex)
+            Assert.Equal(1, frm.grdCost.NewRowIndex)
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' 売上入力 with a customer: a model number typed on the new line fills it with that product at
     ''' the customer's own price; typed over with another product's model number (the product code
     ''' not filling lines by itself, as 環境設定 allows), the line takes the other product's price.
